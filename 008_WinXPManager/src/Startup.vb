@@ -1,0 +1,46 @@
+Imports Microsoft.Win32
+
+
+Module Startup
+
+    Dim objMutex As System.Threading.Mutex
+
+    Public Sub StartupCondition()
+
+        ' 检测程序是否已经运行
+        If LORVARA.InstanceRunning.prevInstance() Then
+            MessageBox.Show(LORVARA.SoftwareInfo.ProductName & "已经运行,如不能发现主窗口,请在下面的任务栏或通知区域查找！", "提示", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End
+        End If
+
+        '检测操作系统版本,不符合则退出
+        If LORVARA.DetectWindowsVersion.WindowsVersionOK = False Then End
+
+        '检测注册表中的Disable Performance Counters项目是否存在，若存在则移除该项目
+        Try
+            Dim regc As RegistryKey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Services\PerfProc\Performance", True)
+            regc.DeleteValue("Disable Performance Counters", False)
+
+        Catch
+        End Try
+
+        Try
+            '检测winmgmt服务状态
+            Dim regc As RegistryKey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Services\winmgmt")
+            ' A registry Start value of 4 means the service is disabled; a missing key gives a
+            ' null reference that the Catch below absorbs.
+            If regc.GetValue("Start") = 4 Then
+                ' sc.exe requires the space after "start=".
+                Shell("cmd /c sc.exe config winmgmt start= auto", AppWinStyle.Hide)
+                Shell("cmd /c sc.exe start winmgmt", AppWinStyle.Hide)
+
+                ' Shell returns without waiting, so this pause gives the service time to start.
+                System.Threading.Thread.Sleep(3000)
+            End If
+        Catch ex As Exception
+
+            '服务不存在，不处理
+        End Try
+
+    End Sub
+End Module

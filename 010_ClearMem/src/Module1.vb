@@ -1,0 +1,74 @@
+Imports Microsoft.Win32
+Imports System.Drawing.Drawing2D
+Module Module1
+
+
+    ''' <summary>
+    ''' Field order must match the native layout that GlobalMemoryStatus fills.
+    ''' </summary>
+    Public Structure MEMORYSTATUS
+        Public dwLength As Integer
+        Public dwMemoryLoad As Integer
+        Public dwTotalPhys As Integer
+        Public dwAvailPhys As Integer
+        Public dwTotalPageFile As Integer
+        Public dwAvailPageFile As Integer
+        Public dwTotalVirtual As Integer
+        Public dwAvailVirtual As Integer
+    End Structure
+
+    'Variable to grab memory usage values
+    Public lpBuffer As MEMORYSTATUS
+
+    'The Wonderful Api
+    Declare Sub GlobalMemoryStatus Lib "kernel32" (ByRef lpBuffer As MEMORYSTATUS)
+
+    Private Const SPACE As Int16 = 5
+    Private Const BAR_WIDTH As Int16 = 50
+
+    Private GraphPoints(99) As Integer
+
+    Public Sub DrawUsage(ByVal lUsage As Integer, ByVal picPercent As PictureBox)
+
+        Dim lCurrentBar As Integer
+
+        'Draws the actual meter part
+        For lCurrentBar = 0 To 10
+            Dim oRed As Pen = New Pen(ColorTranslator.FromOle(&HC000), 2)
+            Dim oGreen As Pen = New Pen(ColorTranslator.FromOle(&H4000), 2)
+            ' Bars sit 3 pixels apart, from y=5 down to y=35, each 50 pixels wide.
+            Dim oStartPoint As New Point(SPACE, SPACE + (lCurrentBar * 3))
+            Dim oEndPoint As New Point(BAR_WIDTH + SPACE, SPACE + (lCurrentBar * 3) + 1)
+
+
+            Dim oGraph As Graphics
+
+            oGraph = picPercent.CreateGraphics
+
+            ' Bar n turns red once usage reaches 100 - 10*n, so the top bar needs 100 and the
+            ' bottom needs any nonzero usage. For example, 45 lights bars 6 to 10.
+            If lUsage >= 100 - (lCurrentBar * 10) And Not lUsage = 0 Then
+                oGraph.DrawLine(oRed, oStartPoint, oEndPoint)
+            Else
+                oGraph.DrawLine(oGreen, oStartPoint, oEndPoint)
+            End If
+        Next
+    End Sub
+
+    Public Sub SetProcessWorkingSetSize()
+
+        Try
+            Dim myProcess As Process = System.Diagnostics.Process.GetCurrentProcess()
+
+            ' Passing -1 for both limits asks Windows to trim as many pages as possible from the
+            ' working set.
+            SetProcessWorkingSetSize(myProcess.Handle, -1, -1)
+
+        Catch ex As Exception
+            'no memory trimming for you :(
+        End Try
+    End Sub
+
+    Public Declare Auto Function SetProcessWorkingSetSize Lib "kernel32.dll" (ByVal procHandle As IntPtr, ByVal min As Int32, ByVal max As Int32) As Boolean
+
+End Module

@@ -1,0 +1,114 @@
+namespace LiveUpdateCopy.My {
+
+    [System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)]
+    [System.CodeDom.Compiler.GeneratedCodeAttribute("MyTemplate", "8.0.0.0")]
+    internal class MyApplication : Microsoft.VisualBasic.ApplicationServices.ConsoleApplicationBase {
+[System.Diagnostics.DebuggerNonUserCodeAttribute()]
+public MyApplication() {
+}
+    }
+
+    [System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)]
+    [System.CodeDom.Compiler.GeneratedCodeAttribute("MyTemplate", "8.0.0.0")]
+    internal class MyComputer : Microsoft.VisualBasic.Devices.Computer {
+[System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)]
+[System.Diagnostics.DebuggerHidden()]
+public MyComputer() {
+}
+    }
+}
+
+namespace LiveUpdateCopy {
+
+    [Microsoft.VisualBasic.CompilerServices.StandardModule]
+    internal sealed class CopyPublicArg {
+        public static string ExeFileName = "WinXP Manager.exe";
+        public static string tempFileDir = System.IO.Path.GetTempPath() + "liveupdate";
+    }
+    
+    [Microsoft.VisualBasic.CompilerServices.StandardModule]
+    internal sealed class MainCopy {
+        
+        [System.STAThreadAttribute()]
+        public static void main(string[] comArg) {
+            string Value;
+            if (comArg.Length == 0) {
+                Microsoft.VisualBasic.CompilerServices.ProjectData.EndApp();
+            }
+            try {
+                Value = comArg[0];
+
+                System.Diagnostics.Process ift = System.Diagnostics.Process.GetProcessById(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(Value));
+                while (!ift.HasExited) {
+                    System.Windows.Forms.Application.DoEvents();
+                }
+
+            }
+            catch (System.Exception ex) {
+                Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
+                Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
+            }
+
+            try {
+                string[] files = System.IO.Directory.GetFiles(CopyPublicArg.tempFileDir);
+                for (int i = 0; i < files.Length; i++) {
+                    string file = files[i];
+                    try {
+                        string fileName = System.IO.Path.GetFileName(file);
+                        System.IO.File.Copy(file, System.Windows.Forms.Application.StartupPath + "\\" + fileName, true);
+                    }
+                    catch (System.Exception ex3) {
+                        Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex3);
+                        System.Exception ex4 = ex3;
+                        System.Windows.Forms.MessageBox.Show(ex4.Message);
+                        Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
+                    }
+                }
+                string[] directories = System.IO.Directory.GetDirectories(CopyPublicArg.tempFileDir, "*", System.IO.SearchOption.AllDirectories);
+                for (int i = 0; i < directories.Length; i++) {
+                    string text = directories[i];
+                    string text2 = text.Replace(CopyPublicArg.tempFileDir, System.Windows.Forms.Application.StartupPath);
+                    if (!System.IO.Directory.Exists(text2)) {
+                        System.IO.Directory.CreateDirectory(text2);
+                    }
+                    string[] files2 = System.IO.Directory.GetFiles(text);
+                    for (int j = 0; j < files2.Length; j++) {
+                        string text3 = files2[j];
+                        string fileName = System.IO.Path.GetFileName(text3);
+                        System.IO.File.Copy(text3, text2 + "\\" + fileName, true);
+                    }
+                }
+                System.IO.Directory.Delete(CopyPublicArg.tempFileDir, true);
+            }
+            catch (System.Exception ex5) {
+                Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex5);
+                System.Exception ex6 = ex5;
+                System.Windows.Forms.MessageBox.Show(ex6.Message);
+                Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
+            }
+            Microsoft.VisualBasic.Interaction.Shell(System.Windows.Forms.Application.StartupPath + "\\" + CopyPublicArg.ExeFileName, Microsoft.VisualBasic.AppWinStyle.NormalFocus, false, -1);
+            Microsoft.VisualBasic.CompilerServices.ProjectData.EndApp();
+        }
+    }
+}
+
+namespace LiveUpdateCopy.My {
+    
+    
+    [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Advanced)]
+    [global::System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "8.0" +
+        ".0.0")]
+    internal sealed class MySettings : global::System.Configuration.ApplicationSettingsBase {
+        private static MySettings defaultInstance = ((MySettings)(global::System.Configuration.ApplicationSettingsBase.Synchronized(new MySettings())));
+
+        [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
+        public MySettings() {
+        }
+
+        public static MySettings Default {
+            get {
+                return defaultInstance;
+            }
+        }
+    }
+}
