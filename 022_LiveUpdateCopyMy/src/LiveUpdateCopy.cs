@@ -30,7 +30,7 @@ namespace LiveUpdateCopy {
     internal sealed class MainCopy {
         
         [System.STAThreadAttribute()]
-        public static void main(string[] comArg) {
+        public static void Main(string[] comArg) {
             string Value;
             if (comArg.Length == 0) {
                 Microsoft.VisualBasic.CompilerServices.ProjectData.EndApp();
@@ -55,7 +55,7 @@ namespace LiveUpdateCopy {
                     string file = files[i];
                     try {
                         string fileName = System.IO.Path.GetFileName(file);
-                        System.IO.File.Copy(file, System.Windows.Forms.Application.StartupPath + "\\" + fileName, true);
+                        System.IO.File.Copy(file, System.IO.Path.Combine(System.Windows.Forms.Application.StartupPath, fileName), true);
                     }
                     catch (System.Exception ex3) {
                         Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex3);
@@ -75,7 +75,7 @@ namespace LiveUpdateCopy {
                     for (int j = 0; j < files2.Length; j++) {
                         string text3 = files2[j];
                         string fileName = System.IO.Path.GetFileName(text3);
-                        System.IO.File.Copy(text3, text2 + "\\" + fileName, true);
+                        System.IO.File.Copy(text3, System.IO.Path.Combine(text2, fileName), true);
                     }
                 }
                 System.IO.Directory.Delete(CopyPublicArg.tempFileDir, true);
@@ -86,7 +86,7 @@ namespace LiveUpdateCopy {
                 System.Windows.Forms.MessageBox.Show(ex6.Message);
                 Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
             }
-            Microsoft.VisualBasic.Interaction.Shell(System.Windows.Forms.Application.StartupPath + "\\" + CopyPublicArg.ExeFileName, Microsoft.VisualBasic.AppWinStyle.NormalFocus, false, -1);
+            Microsoft.VisualBasic.Interaction.Shell(System.IO.Path.Combine(System.Windows.Forms.Application.StartupPath, CopyPublicArg.ExeFileName), Microsoft.VisualBasic.AppWinStyle.NormalFocus, false, -1);
             Microsoft.VisualBasic.CompilerServices.ProjectData.EndApp();
         }
     }
