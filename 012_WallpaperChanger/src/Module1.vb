@@ -176,7 +176,12 @@ Module Module1
                 End If
 
                 ' Saves the change to the user profile and notifies other windows of the change.
-                SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, wallpaper, SPIF_SENDWININICHANGE Or SPIF_UPDATEINIFILE)
+                Try
+                    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, wallpaper, SPIF_SENDWININICHANGE Or SPIF_UPDATEINIFILE)
+                Catch ex As EntryPointNotFoundException
+                    ' A host without user32's call (Mono) gets what SPIF_UPDATEINIFILE keeps in the profile.
+                    key.SetValue("Wallpaper", wallpaper)
+                End Try
                 Return True
             Catch
                 Return False
