@@ -128,7 +128,7 @@ Module Module1
             finfo = New FileInfo(FileName)
             fa = finfo.Attributes
             If FileName.Substring(FileName.Length() - 4, 4) = "lock" Then
-                unLockFile = FileName.Remove(FileName.Length() - 4, 4)
+                unLockFile = FileName.Remove(FileName.Length() - 5, 5)
             Else
                 Return True
             End If

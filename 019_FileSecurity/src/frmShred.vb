@@ -110,7 +110,11 @@ Public Class frmShred
 			Exit Sub
 		End If
 		StartWork()
-		For Each ObjLVI In livSelFile.Items
+		' Rows are removed as they are shredded, so the loop walks a copy of the list.
+		Dim arrLVI(livSelFile.Items.Count - 1) As ListViewItem
+		livSelFile.Items.CopyTo(arrLVI, 0)
+		For Each ObjLVI In arrLVI
+			Dim intIcon As Integer = ObjLVI.ImageIndex
 			Try
 				sbpDec.Text = ObjLVI.Text
 				Call Application.DoEvents()
@@ -124,8 +128,7 @@ Public Class frmShred
 					ObjLVI.Remove()
 				Else
 					ObjLVI.SubItems(1).Text = "Aborted"
-					' Image index 0 is the first icon added during loading.
-					ObjLVI.ImageIndex = 0
+					ObjLVI.ImageIndex = intIcon
 				End If
 			Catch
 			End Try
