@@ -144,7 +144,7 @@ Module Module4
                 Return "网上邻居"
             Case "{2227A280-3AEA-1069-A2DE-08002B30309D}"
                 Return "Printers"
-            Case "{645FF040-5081-101B-9F08-00AA002F984E}"
+            Case "{645FF040-5081-101B-9F08-00AA002F954E}"
                 Return "Recycle Bin"
             Case "{D6277990-4C6A-11CF-8D87-00AA0060F5BF}"
                 Return "Scheduled Tasks"

@@ -24,8 +24,8 @@ Public Class frmAppearance
                 nudHorizontalSpacing.Value = 200
             End If
         End If
-        infoApplied = SystemParametersInfo(13, 0, y, 0)
-        infoApplied = SystemParametersInfo(13, CInt(y), 0, 3)
+        infoApplied = SystemParametersInfo(24, 0, y, 0)
+        infoApplied = SystemParametersInfo(24, CInt(y), 0, 3)
         If infoApplied <> 0 Then
             If y <= 200 And y >= 1 Then
                 nudIconVerticalspacing.Value = y
