@@ -22,7 +22,7 @@ Public Class frmMain
 #Region "    Local"
     Const labelHeight As Integer = 75
     Dim currentPath As String
-    Dim mc As ManagementClass
+    Dim mc As New ManagementClass("Win32_Share")
     Dim mo As ManagementObject
     Dim search As ManagementObjectSearcher
     Dim inParams As ManagementBaseObject
@@ -144,12 +144,16 @@ Public Class frmMain
                 End If
             Next
 
-            ' Form1_Load adds labels from m_Location and numbers them from m_ControlCount. Both
-            ' are reset here so the reloaded list starts at the top with fresh names.
+            ' Form1_Load adds labels from m_Location and numbers them from m_ControlCount and
+            ' m_ControlCountOther. All are reset here so both reloaded lists start at the top with
+            ' fresh names, and no share is picked until one is clicked again.
             palShare.Controls.Clear()
+            palOther.Controls.Clear()
             m_Location = New Point(0, 0)
             m_ControlCount = 0
+            m_ControlCountOther = 0
             currentPath = ""
+            blnShareClick = False : btnDel.Enabled = False : btnOpen.Enabled = False
 
             Form1_Load(sender, e)
         End If
