@@ -36,7 +36,7 @@ Partial Class frmSysShareSet
         '
         Me.chkNoAutoShareWks.Location = New System.Drawing.Point(12, 12)
         Me.chkNoAutoShareWks.Name = "chkNoAutoShareWks"
-        Me.chkNoAutoShareWks.Size = New System.Drawing.Size(400, 20)
+        Me.chkNoAutoShareWks.Size = New System.Drawing.Size(440, 20)
         Me.chkNoAutoShareWks.TabIndex = 0
         Me.chkNoAutoShareWks.Text = "Disable the administrative shares (C$, ADMIN$) of this workstation"
         '
@@ -44,7 +44,7 @@ Partial Class frmSysShareSet
         '
         Me.chkNoAutoShareServer.Location = New System.Drawing.Point(12, 38)
         Me.chkNoAutoShareServer.Name = "chkNoAutoShareServer"
-        Me.chkNoAutoShareServer.Size = New System.Drawing.Size(400, 20)
+        Me.chkNoAutoShareServer.Size = New System.Drawing.Size(440, 20)
         Me.chkNoAutoShareServer.TabIndex = 1
         Me.chkNoAutoShareServer.Text = "Disable the administrative shares of a server"
         '
@@ -52,7 +52,7 @@ Partial Class frmSysShareSet
         '
         Me.chkRestrictAnonymous.Location = New System.Drawing.Point(12, 64)
         Me.chkRestrictAnonymous.Name = "chkRestrictAnonymous"
-        Me.chkRestrictAnonymous.Size = New System.Drawing.Size(400, 20)
+        Me.chkRestrictAnonymous.Size = New System.Drawing.Size(440, 20)
         Me.chkRestrictAnonymous.TabIndex = 2
         Me.chkRestrictAnonymous.Text = "Restrict anonymous access (IPC$)"
         '
@@ -60,7 +60,7 @@ Partial Class frmSysShareSet
         '
         Me.chkDisSharedFolder.Location = New System.Drawing.Point(12, 90)
         Me.chkDisSharedFolder.Name = "chkDisSharedFolder"
-        Me.chkDisSharedFolder.Size = New System.Drawing.Size(400, 20)
+        Me.chkDisSharedFolder.Size = New System.Drawing.Size(440, 20)
         Me.chkDisSharedFolder.TabIndex = 3
         Me.chkDisSharedFolder.Text = "Remove Shared Documents from My Computer"
         '
@@ -68,13 +68,13 @@ Partial Class frmSysShareSet
         '
         Me.chkNoRecentDocsNetHood.Location = New System.Drawing.Point(12, 116)
         Me.chkNoRecentDocsNetHood.Name = "chkNoRecentDocsNetHood"
-        Me.chkNoRecentDocsNetHood.Size = New System.Drawing.Size(400, 20)
+        Me.chkNoRecentDocsNetHood.Size = New System.Drawing.Size(440, 20)
         Me.chkNoRecentDocsNetHood.TabIndex = 4
         Me.chkNoRecentDocsNetHood.Text = "Do not add shares of recently opened documents to My Network Places"
         '
         'btnOK
         '
-        Me.btnOK.Location = New System.Drawing.Point(246, 148)
+        Me.btnOK.Location = New System.Drawing.Point(286, 148)
         Me.btnOK.Name = "btnOK"
         Me.btnOK.Size = New System.Drawing.Size(80, 23)
         Me.btnOK.TabIndex = 5
@@ -83,7 +83,7 @@ Partial Class frmSysShareSet
         'btnCancel
         '
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btnCancel.Location = New System.Drawing.Point(332, 148)
+        Me.btnCancel.Location = New System.Drawing.Point(372, 148)
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.Size = New System.Drawing.Size(80, 23)
         Me.btnCancel.TabIndex = 6
@@ -93,7 +93,7 @@ Partial Class frmSysShareSet
         '
         Me.AcceptButton = Me.btnOK
         Me.CancelButton = Me.btnCancel
-        Me.ClientSize = New System.Drawing.Size(424, 183)
+        Me.ClientSize = New System.Drawing.Size(464, 183)
         Me.Controls.Add(Me.chkNoAutoShareWks)
         Me.Controls.Add(Me.chkNoAutoShareServer)
         Me.Controls.Add(Me.chkRestrictAnonymous)
