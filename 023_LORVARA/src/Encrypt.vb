@@ -1,12 +1,29 @@
 Imports System.Text
 Imports Microsoft.Win32
-Imports WinXP_Manager.publicVarFun
 
-Module Encrypt
+''' <summary>
+''' Registration, trial and start-up password checks, shared by the main program and the other parts.
+''' </summary>
+Public Module Encrypt
     Public Class MyClsRegister
 
-        Private Shared ObjRK As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\" + ainfo.Company + _
+        Public Shared IsRegistered As Boolean
+        Private Shared ObjRK As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\" + SoftwareInfo.CompanyName + _
                                                                     "\WinXP Manager")
+        'the calling program's version: "V<major>.<minor>", with ".<build>" when the build is not 0
+        Private Shared Function Version() As String
+            With My.Application.Info.Version
+                Return "V" & .Major & "." & .Minor & If(.Build = 0, "", "." & .Build)
+            End With
+        End Function
+
+        'write registration value, read at the next check
+        Public Shared Sub WriteRegisterCode(ByVal RegCode As String, ByVal RegName As String)
+            ObjRK = Registry.CurrentUser.CreateSubKey("Software\" + SoftwareInfo.CompanyName + "\WinXP Manager")
+            ObjRK.SetValue("Name", RegName)
+            ObjRK.SetValue("Date", RegCode)
+        End Sub
+
         'read regutration value
         Public Shared Function GetRegCodeValue() As String
             Try
@@ -41,7 +58,7 @@ Module Encrypt
                 End Try
 
                 'verify the register code,return True or else
-                If RegValue4 <> GetRegisterCode(RegValue1 + RegValue2 + ainfo.Version.Substring(0, 5), RegValue3 _
+                If RegValue4 <> GetRegisterCode(RegValue1 + RegValue2 + Version.Substring(0, 5), RegValue3 _
                    ) Then
                     IsRegistered = False
                 Else
