@@ -3,6 +3,18 @@
 ''' </summary>
 Public Class InstanceRunning
     Public Shared Function prevInstance() As Boolean
-        Return Process.GetProcessesByName(Process.GetCurrentProcess.ProcessName).Length > 1
+        Dim objCurrent As Process = Process.GetCurrentProcess
+        If Process.GetProcessesByName(objCurrent.ProcessName).Length > 1 Then Return True
+        ' Under Mono another copy is named after the runtime (mono-sgen), not after the program, so
+        ' the program file is looked for in the other processes' command lines.
+        If Environment.OSVersion.Platform <> PlatformID.Unix Then Return False
+        For Each objProcess As Process In Process.GetProcesses()
+            Try
+                If objProcess.Id <> objCurrent.Id AndAlso IO.File.ReadAllText("/proc/" & objProcess.Id & "/cmdline").Split(ChrW(0)).Any( _
+                    Function(s) s.EndsWith(".exe", StringComparison.OrdinalIgnoreCase) AndAlso IO.Path.GetFileNameWithoutExtension(s) = objCurrent.ProcessName) Then Return True
+            Catch
+            End Try
+        Next
+        Return False
     End Function
 End Class
