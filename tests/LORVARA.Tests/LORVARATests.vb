@@ -34,6 +34,17 @@ Public Class RegistrationTests
     End Sub
 
     <Fact>
+    Public Sub CodeThatDoesNotCheckOutLeavesTheTrial()
+        LORVARA.Encrypt.MyClsRegister.WriteRegisterCode("AAAAA-BBBBB-CCCCC-DDDDD", "Tester")
+        Try
+            Assert.Equal("15", LORVARA.MyClsDetermineRegister.DetermineRegistered())
+            Assert.False(LORVARA.Encrypt.MyClsRegister.IsRegistered)
+        Finally
+            Registry.CurrentUser.DeleteSubKeyTree("Software\" & LORVARA.SoftwareInfo.CompanyName & "\WinXP Manager", False)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub StartupPasswordIsCheckedOnlyWhenSet()
         LORVARA.DeterminePassword.WriteRegPwd("secret")
         Assert.True(LORVARA.DeterminePassword.PwdIsRight("secret"))
