@@ -30,7 +30,12 @@ Public Class RegistrationTests
     Public Sub ExpireFlagEndsTheTrial()
         LORVARA.MyClsDetermineRegister.DetermineRegistered()
         rkInternet.SetValue("Expire", 1)
-        Assert.Equal("Expired", LORVARA.MyClsDetermineRegister.DetermineRegistered())
+        Try
+            Assert.Equal("Expired", LORVARA.MyClsDetermineRegister.DetermineRegistered())
+        Finally
+            ' The other parts' tests may share this registry, and the flag ends them.
+            rkInternet.DeleteValue("Expire", False)
+        End Try
     End Sub
 
     <Fact>
