@@ -1,5 +1,3 @@
-Imports WinXP_Manager.publicVarFun
-
 'The registration, trial and start-up password code is LORVARA's (LORVARA Encrypt.vb); these names reach it.
 Module Encrypt
     Public Class MyClsRegister
