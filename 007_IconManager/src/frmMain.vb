@@ -27,5 +27,17 @@ Public Class frmMain
         tabPages.TabPages.Add(tpPage)
         frmPage.Show()
     End Sub
+
+    Private Sub frmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ' The window grows to hold the largest page, whose controls are scaled to the host's fonts.
+        For Each frmPage As Form In New Form() {frmAppearancePage, frmRepairPage}
+            Dim rcPage As Rectangle = frmPage.ClientRectangle
+            For Each ctlPage As Control In frmPage.Controls
+                rcPage = Rectangle.Union(rcPage, ctlPage.Bounds)
+            Next
+            Me.ClientSize = New Size(Me.ClientSize.Width + Math.Max(0, rcPage.Right + 8 - frmPage.Width), _
+                                     Me.ClientSize.Height + Math.Max(0, rcPage.Bottom + 8 - frmPage.Height))
+        Next
+    End Sub
 End Class
 End Namespace
