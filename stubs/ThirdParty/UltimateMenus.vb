@@ -113,9 +113,10 @@ Namespace UltimateMenus
                 Return
             End If
             Dim f As Font = ItemFont(False)
-            Dim sz As SizeF = e.Graphics.MeasureString(ItemText() & "    " & ShortcutText(), f)
+            Dim sz As SizeF = e.Graphics.MeasureString(ItemText(), f)
+            Dim sc As SizeF = e.Graphics.MeasureString(ShortcutText(), f)
             e.ItemHeight = Math.Max(CInt(sz.Height) + 6, If(Image Is Nothing, 0, Image.Height + 4))
-            e.ItemWidth = CInt(sz.Width) + SideWidth + 16
+            e.ItemWidth = CInt(sz.Width + sc.Width) + SideWidth + 40
         End Sub
 
         Protected Overrides Sub OnDrawItem(ByVal e As DrawItemEventArgs)
@@ -169,8 +170,12 @@ Namespace UltimateMenus
                 sf.LineAlignment = StringAlignment.Center
                 sf.HotkeyPrefix = Drawing.Text.HotkeyPrefix.Show
                 g.DrawString(Text, ItemFont(selected), b, tr, sf)
-                sf.Alignment = StringAlignment.Far
-                g.DrawString(ShortcutText(), ItemFont(selected), b, tr, sf)
+                ' The shortcut goes to the right edge when the popup leaves room for it beside the text.
+                Dim textW As Single = g.MeasureString(ItemText(), ItemFont(selected)).Width
+                If textW + g.MeasureString(ShortcutText(), ItemFont(selected)).Width + 8 <= tr.Width Then
+                    sf.Alignment = StringAlignment.Far
+                    g.DrawString(ShortcutText(), ItemFont(selected), b, tr, sf)
+                End If
             End Using
         End Sub
     End Class
