@@ -483,4 +483,69 @@ Module MyClsOther
             ObjRK.DeleteValue(ValueName, False)
         End Sub
     End Class
+
+    ''' <summary>
+    ''' 容量单位换算
+    ''' </summary>
+    Public Class MyClsConvertMathUnit
+        Public Shared Function KBToMB(ByVal KB As Long) As Integer
+            Return CInt(KB \ 1024)
+        End Function
+        Public Shared Function KBToGB(ByVal KB As Long) As Integer
+            Return CInt(KB \ 1024 \ 1024)
+        End Function
+        Public Shared Function ByteToGB(ByVal Bytes As Long) As Integer
+            Return CInt(Bytes \ 1024 \ 1024 \ 1024)
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' 本机连接 Internet 的方式
+    ''' </summary>
+    Public Class MyClsCheckInternetConnection
+        Public Function ConnectionTypeMsg() As String
+            If Not System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable Then
+                Return "You are currently not connected to the internet."
+            End If
+            For Each ni As System.Net.NetworkInformation.NetworkInterface In System.Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces
+                If ni.OperationalStatus = System.Net.NetworkInformation.OperationalStatus.Up AndAlso ni.NetworkInterfaceType = System.Net.NetworkInformation.NetworkInterfaceType.Ppp Then
+                    Return "You are connected to the internet via a modem."
+                End If
+            Next
+            Return "You are connected to the internet via a LAN."
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' 测试网址能否访问:可访问返回 "OK",不是 http 网址返回 "NoHttp",否则返回错误信息
+    ''' </summary>
+    Public Class MyClsTestNet
+        Public Shared intTimeOut As Integer = 10000
+        Public Shared Function IsWebAccessible(ByVal URL As String) As String
+            If Not URL.ToLower.StartsWith("http") Then Return "NoHttp"
+            Try
+                Dim req As System.Net.HttpWebRequest = CType(System.Net.WebRequest.Create(URL), System.Net.HttpWebRequest)
+                req.Timeout = intTimeOut
+                req.GetResponse.Close()
+                Return "OK"
+            Catch ex As Exception
+                Return ex.Message
+            End Try
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' 选择文件夹,返回以 "\" 结尾的路径;取消时返回 ""
+    ''' </summary>
+    Public Class MyClsDirBrowserClass
+        Public Shared Function ShowDialog() As String
+            Using fbd As New FolderBrowserDialog
+                If fbd.ShowDialog = DialogResult.OK Then
+                    If fbd.SelectedPath.EndsWith("\") Then Return fbd.SelectedPath
+                    Return fbd.SelectedPath & "\"
+                End If
+            End Using
+            Return ""
+        End Function
+    End Class
 End Module

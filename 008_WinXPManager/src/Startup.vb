@@ -43,4 +43,33 @@ Module Startup
         End Try
 
     End Sub
+
+    ''' <summary>
+    ''' 读取侧栏颜色、界面图片及注册、试用信息
+    ''' </summary>
+    Public Sub InitPublicVar()
+        MySideBarColor = MyClsOther.MyClsRegConfig.ReadRegConfig("ColorScheme")
+        If MySideBarColor = "" Then MySideBarColor = DefaultColorScheme
+
+        BG = My.Resources.BG
+        [OF] = My.Resources.OF
+        OK = My.Resources.OK
+        NoOK = My.Resources.NoOK
+        reg = My.Resources.reg
+        MyXP = My.Resources.MyXP
+        Line = My.Resources.Line
+
+        Try
+            Encrypt.MyClsRegister.Registered()
+        Catch
+        End Try
+        '未注册时计算剩余试用天数
+        If IsRegistered = False Then
+            If Encrypt.MyClsExpired.IsExpired(15) Then
+                RemainDays = "已过期"
+            Else
+                RemainDays = CStr(Encrypt.MyClsExpired.RemainDays(15))
+            End If
+        End If
+    End Sub
 End Module

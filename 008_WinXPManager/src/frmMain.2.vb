@@ -66,7 +66,7 @@ Partial Public Class frmMain
 #End Region
 
 #Region "窗体Sidebar"
-    Private Sub SideBar1_ItemClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SideBar1_ItemClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SideBar1.ItemClick
         Me.Cursor = Cursors.WaitCursor
         Try
             Dim objButtonItem As ButtonItem
@@ -208,7 +208,7 @@ Partial Public Class frmMain
                     BIStatus.Text = "系统个性设置."
                 Case "鼠标右键"
                     If ObjfrmContextMenu Is Nothing Then
-                        ObjfrmContextMenu = New frmContextMenu
+                        ObjfrmContextMenu = New frmMouseRight
                         ObjfrmContextMenu.MdiParent = Me
                         ObjfrmContextMenu.Show()
                     Else
@@ -356,7 +356,7 @@ Partial Public Class frmMain
         Me.Cursor = Cursors.Default
     End Sub
     '定时检查注册
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         If IsRegistered = False Then
             Timer2.Enabled = True
         End If
@@ -364,7 +364,7 @@ Partial Public Class frmMain
         ' only once per session.
         Timer1.Dispose()
     End Sub
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         ' Stopped before ShowDialog because a modal dialog keeps pumping messages; a running timer
         ' would keep ticking and stack further register dialogs.
         Timer2.Stop()
@@ -403,17 +403,21 @@ Partial Public Class frmMain
             lblVer.Text = LORVARA.SoftwareInfo.ProductVersion
         End If
     End Sub
-    Private Sub panTitle_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub panTitle_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panTitle.MouseDown
         ' Only the left button starts a window drag. Other buttons pass through untouched.
         If e.Button = Windows.Forms.MouseButtons.Left Then
-            ReleaseCapture()
-            ' Drag-to-move for the borderless window. Capture is released first, then a Win32
-            ' non-client left-button-down on the caption is sent, so Windows runs the move loop as
-            ' if the real title bar had been pressed.
-            SendMessage(Me.Handle.ToInt32, &HA1, 2, 0)
+            Try
+                ReleaseCapture()
+                ' Drag-to-move for the borderless window. Capture is released first, then a Win32
+                ' non-client left-button-down on the caption is sent, so Windows runs the move loop as
+                ' if the real title bar had been pressed.
+                SendMessage(Me.Handle.ToInt32, &HA1, 2, 0)
+            Catch
+                ' Mono 没有 user32,标题栏不能拖动
+            End Try
         End If
     End Sub
-    Private Sub picClose_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub picClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picClose.Click, picUpdate.Click, picMin.Click
         If sender Is picClose Then
             Me.Close()
         ElseIf sender Is picUpdate Then
@@ -429,7 +433,7 @@ Partial Public Class frmMain
             Me.WindowState = FormWindowState.Minimized
         End If
     End Sub
-    Private Sub picAbout_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picAbout_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picAbout.MouseClick
         If e.Button = MouseButtons.Left Then
             ' Point (0, Height) is relative to the picture box. For example, with a height of 24
             ' the menu opens at (0, 24), directly under the icon and aligned to its left edge.
@@ -437,7 +441,7 @@ Partial Public Class frmMain
             CMSAbout.Show(DirectCast(sender, PictureBox), loc)
         End If
     End Sub
-    Private Sub picClose_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picClose_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picClose.MouseEnter, picUpdate.MouseEnter, picAbout.MouseEnter, picMin.MouseEnter
         If sender Is picClose Then
             picClose.Image = closeEnter
         ElseIf sender Is picUpdate Then
@@ -450,7 +454,7 @@ Partial Public Class frmMain
             picMin.Image = minEnter
         End If
     End Sub
-    Private Sub picClose_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub picClose_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles picClose.MouseLeave, picUpdate.MouseLeave, picAbout.MouseLeave, picMin.MouseLeave
         If sender Is picClose Then
             picClose.Image = closeNormal
         ElseIf sender Is picUpdate Then

@@ -46,7 +46,7 @@ Partial Public Class frmMain
     Friend WithEvents MIPrivacyProtector As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MIRepairCenter As System.Windows.Forms.ToolStripMenuItem
 
-    Private Sub picClose_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picClose_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picClose.MouseDown, picMin.MouseDown
         ' Shared by both buttons, so any sender other than picClose gets the minimize image.
         If sender Is picClose Then
             picClose.Image = closeDown
@@ -61,7 +61,7 @@ Partial Public Class frmMain
     ''' Shrinks the window in 15-pixel steps, height down to 80 and then width toward 0, before the
     ''' settings are saved and the process ends.
     ''' </summary>
-    Private Sub frmMain_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmMain_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         Try
             ' A Byte holds 0 to 255, so the loop bound of 249 fits.
             Dim i As Byte
@@ -73,7 +73,10 @@ Partial Public Class frmMain
             Next
             For i = 0 To 249
                 While Me.Width <> 0
+                    Dim w As Integer = Me.Width
                     Me.Width -= 15
+                    ' Mono 下宽度最小为 2,不再变小时结束
+                    If Me.Width = w Then Exit While
                 End While
             Next
         Catch ex As Exception
@@ -88,7 +91,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub TSMISettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TSMISettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMISettings.Click
         ' Keeps a single settings child window and brings it forward on later clicks instead of
         ' opening another.
         If ObjSoftwareSet Is Nothing Then
@@ -101,7 +104,7 @@ Partial Public Class frmMain
         BIStatus.Text = "设置登录" & SoftwareInfo.ProductName & "的密码,改变皮肤及颜色."
     End Sub
 
-    Private Sub TSMIBuy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TSMIBuy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMIBuy.Click
         ' An already registered copy only shows the registered name and returns.
         If IsRegistered Then
             MessageBox.Show(SoftwareInfo.ProductName & "已注册到" & MyClsDetermineRegister.GetRegName, "提示", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -120,7 +123,7 @@ Partial Public Class frmMain
         BIStatus.Text = "指导您注册" & SoftwareInfo.ProductName & "."
     End Sub
 
-    Private Sub TSMIHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TSMIHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMIHelp.Click
         Try
             ' A missing help file, or no program to open it, lands in the error message.
             Diagnostics.Process.Start(Application.StartupPath & "\help.chm") '打开帮助文件。
@@ -129,7 +132,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub TSMIAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TSMIAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMIAbout.Click
         With New frmAbout
             .ShowDialog()
             ' A form shown with ShowDialog is not disposed on close, so it is disposed here.
@@ -137,7 +140,7 @@ Partial Public Class frmMain
         End With
     End Sub
 
-    Private Sub frmMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         ' Hides to the tray only when NoTray is not set, and syncs the balloon checkmark from the
         ' registry on each minimize so it matches the stored value.
         If Me.WindowState = FormWindowState.Minimized Then
@@ -156,7 +159,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub NotifyIcon1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NotifyIcon1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles NotifyIcon1.DoubleClick
         ' Show comes before restoring the state because the window was hidden on minimize, and the
         ' tray icon is hidden once the window is back.
         Me.Show()
@@ -165,7 +168,7 @@ Partial Public Class frmMain
         Me.NotifyIcon1.Visible = False '开始图标不可见
     End Sub
 
-    Private Sub MIOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MIOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MIOpen.Click
         Me.Show()
         Me.WindowState = FormWindowState.Normal
         Me.Activate()
@@ -176,7 +179,7 @@ Partial Public Class frmMain
     ''' Unchecking deletes DisableBallboon rather than writing "False", and any value other than
     ''' "True" leaves balloons on.
     ''' </summary>
-    Private Sub MINoBalloon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MINoBalloon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MINoBalloon.Click
         Me.MINoBalloon.Checked = Not MINoBalloon.Checked
         If Me.MINoBalloon.Checked Then
             MyClsOther.MyClsRegConfig.WriteRegConfig("DisableBallboon", "True")
@@ -188,7 +191,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Unchecking deletes NoTray rather than storing a false value.
     ''' </summary>
-    Private Sub MINoTray_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MINoTray_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MINoTray.Click
         Me.MINoTray.Checked = Not MINoTray.Checked
         If Me.MINoTray.Checked Then
             MyClsOther.MyClsRegConfig.WriteRegConfig("NoTray", "True")
@@ -197,7 +200,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub MIQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MIQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MIQuit.Click
         ' Hides the tray icon before closing so it does not stay in the tray.
         Me.NotifyIcon1.Visible = False
         Me.Close()
@@ -208,7 +211,7 @@ Partial Public Class frmMain
     ''' start. Bare file names mean each tool must be found from the current directory or the search
     ''' path. A failed start is silently ignored.
     ''' </summary>
-    Private Sub CMSTray_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CMSTray_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MISystemInfo.Click, MIProcess.Click, MI1ClickCleaner.Click, MIRepairCenter.Click, MIServiceManager.Click, MIStartup.Click, MIMemory.Click, MIDiskAnalyzer.Click, MIJunkFileCleaner.Click, MIDuplicateFilesFinder.Click, MIRegCleaner.Click, MIRegDefrag.Click, MIUninstaller.Click, MIDesktopCleaner.Click, MIIcon.Click, MIWallpaper.Click, MIRunShortcutCreator.Click, MIFileSecurity.Click, MIOptimizationWizard.Click, MIPrivacyProtector.Click, MIIEManager.Click, MIWindows.Click, MIShutdown.Click, MIFileSplitter.Click
         Try
             If sender Is Me.MISystemInfo Then Process.Start("SystemInfo.exe")
             If sender Is Me.MIProcess Then Process.Start("ProcessManager.exe")
@@ -245,10 +248,14 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub CreatRoundRect()
         Dim IRgn As Integer
-        IRgn = CreateRoundRectRgn(0, 0, Me.Width + 1, Me.Height + 11, 23, 23)
-        ' After SetWindowRgn succeeds the system owns the region, so the handle is not deleted
-        ' here.
-        SetWindowRgn(Me.Handle.ToInt32(), IRgn, True)
+        Try
+            IRgn = CreateRoundRectRgn(0, 0, Me.Width + 1, Me.Height + 11, 23, 23)
+            ' After SetWindowRgn succeeds the system owns the region, so the handle is not deleted
+            ' here.
+            SetWindowRgn(Me.Handle.ToInt32(), IRgn, True)
+        Catch
+            ' Mono 没有 gdi32/user32 的窗口区域函数,窗口保持矩形
+        End Try
     End Sub
 
 

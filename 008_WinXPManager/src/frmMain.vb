@@ -1176,6 +1176,117 @@ Partial Public Class frmMain
 
     End Sub
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents panTitle As System.Windows.Forms.Panel
+    Friend WithEvents picAbout As System.Windows.Forms.PictureBox
+    Friend WithEvents picUpdate As System.Windows.Forms.PictureBox
+    Friend WithEvents lblVer As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents panLLine As System.Windows.Forms.Panel
+    Friend WithEvents panRLine As System.Windows.Forms.Panel
+    Friend WithEvents panBLine As System.Windows.Forms.Panel
+    Friend WithEvents ButtonItem34 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem36 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem35 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem32 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem33 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem29 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BIProductKey As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem30 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem27 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SideBarPanelItem7 As DevComponents.DotNetBar.SideBarPanelItem
+    Friend WithEvents ButtonItem28 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SideBar1 As DevComponents.DotNetBar.SideBar
+    Friend WithEvents SideBarPanelItem1 As DevComponents.DotNetBar.SideBarPanelItem
+    Friend WithEvents BIWelcome As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BIProcessManager As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BIOptimizeWizard As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BI1ClickCleaner As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SideBarPanelItem2 As DevComponents.DotNetBar.SideBarPanelItem
+    Friend WithEvents ButtonItem2 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem3 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem4 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem8 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SideBarPanelItem3 As DevComponents.DotNetBar.SideBarPanelItem
+    Friend WithEvents ButtonItem5 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem12 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem13 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem10 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem6 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem11 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem1 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem14 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SideBarPanelItem4 As DevComponents.DotNetBar.SideBarPanelItem
+    Friend WithEvents ButtonItem15 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem16 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem21 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem22 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem7 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem23 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SideBarPanelItem5 As DevComponents.DotNetBar.SideBarPanelItem
+    Friend WithEvents ButtonItem17 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem18 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem19 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem20 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem24 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SideBarPanelItem6 As DevComponents.DotNetBar.SideBarPanelItem
+    Friend WithEvents ButtonItem25 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem26 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
+    Friend WithEvents ProgressBarItem1 As DevComponents.DotNetBar.ProgressBarItem
+    Friend WithEvents CMSAbout As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TSMISettings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSMIBuy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSMIHelp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSMIAbout As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSTray As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents MIOpen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MIUtilities As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MIQuit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BIRepairCenter As DevComponents.DotNetBar.ButtonItem
+
 #End Region
+
+    Friend Shared ObjfrmSplash As frmSplash
+    Private ObjfrmWelcome As System.Windows.Forms.Form
+    Private ObjfrmSysSpeed As System.Windows.Forms.Form
+    Private ObjfrmMultimedia As System.Windows.Forms.Form
+    Private ObjfrmSysReduce As System.Windows.Forms.Form
+    Private ObjfrmSysPerSet As System.Windows.Forms.Form
+    Private ObjfrmContextMenu As System.Windows.Forms.Form
+    Private ObjfrmIME As System.Windows.Forms.Form
+    Private ObjfrmSysSecurity As System.Windows.Forms.Form
+    Private ObjSecDrvFile As System.Windows.Forms.Form
+    Private ObjfrmFileFolderSec As System.Windows.Forms.Form
+    Private ObjfrmBackupData As System.Windows.Forms.Form
+    Private ObjfrmNet As System.Windows.Forms.Form
+    Private ObjfrmOE As System.Windows.Forms.Form
+    Private ObjfrmProductKey As System.Windows.Forms.Form
+    Private ObjLogonTime As System.Windows.Forms.Form
+    Private CheckedButtonItem As DevComponents.DotNetBar.ButtonItem
+    Private minEnter, minNormal, closeEnter, closeNormal, update1, update2, about1, about2 As Image
+    Private Declare Function ReleaseCapture Lib "user32" () As Integer
+    Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
+
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        InitMain()
+    End Sub
 
 End Class

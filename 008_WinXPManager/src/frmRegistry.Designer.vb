@@ -1,4 +1,4 @@
-Partial Public Class frmRegistry
+Partial Public Class frmRegister
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents Label2 As System.Windows.Forms.Label

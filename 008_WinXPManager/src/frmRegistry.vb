@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On 
-Partial Public Class frmRegistry
+Partial Public Class frmRegister
     Inherits System.Windows.Forms.Form
 
     Public Shared ObjfrmMain As frmMain

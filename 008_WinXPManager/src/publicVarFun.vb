@@ -14,6 +14,9 @@ Module publicVarFun
     Public reg As Bitmap
     Public MyXP As Bitmap
     Public Line As Bitmap
+    Public BG As Bitmap
+    Public ainfo As New MyclsAssemblyInfo
+    Public ObjMyClsAccessINI As New MyClsAccessINI
     Public AutoOptimizeLog As String
     '调用API,检测CapsLock是否打开
     Private Declare Function GetKeyboardState Lib "user32" (ByRef pbKeyState As Byte) As Integer
