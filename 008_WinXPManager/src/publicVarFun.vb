@@ -158,7 +158,12 @@ Module publicVarFun
         Dim objWMIService As Object
         Dim objItems As Object
         Dim objItem As Object
-        objWMIService = GetObject("WinMgmts:/root/cimv2")
+        Try
+            objWMIService = GetObject("WinMgmts:/root/cimv2")
+        Catch
+            ' Mono 没有 COM 名字对象,由 ProgId 相同的 WMI 替身回答
+            objWMIService = CreateObject("WinMgmts:/root/cimv2")
+        End Try
         objItems = objWMIService.ExecQuery("SELECT * From Win32_processor")
         For Each objItem In objItems
             Try
@@ -176,7 +181,12 @@ Module publicVarFun
 
     Public Sub CreateSystemPoint()
         Dim objService As Object
-        objService = GetObject("WinMgmts:/root/default:SystemRestore")
+        Try
+            objService = GetObject("WinMgmts:/root/default:SystemRestore")
+        Catch
+            ' Mono 没有 COM 名字对象,由 ProgId 相同的 WMI 替身回答
+            objService = CreateObject("WinMgmts:/root/default:SystemRestore")
+        End Try
         Dim CR As String
         ' Type 12 is MODIFY_SETTINGS and 100 is BEGIN_SYSTEM_CHANGE. A return of 0 means success.
         CR = objService.CreateRestorePoint(LORVARA.SoftwareInfo.ProductName & LORVARA.SoftwareInfo.ProductVersion & "还原点", 12, 100)
