@@ -5,7 +5,7 @@ Imports WinXP_Manager
 Public Class TrialTests
     ' 试用期:开始日期按 Encrypt 自己的编码写入 Ksrq,再经程序启动时的 InitPublicVar 算出剩余天数
     Private Shared Function Encode(ByVal day As Date) As String
-        Dim m = GetType(Encrypt).GetMethod("Encode", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        Dim m = GetType(LORVARA.Encrypt).GetMethod("Encode", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
         Return CStr(m.Invoke(Nothing, New Object() {CStr(day), CShort(5)}))
     End Function
 
