@@ -7,11 +7,16 @@ Namespace clsShortcut
 
         Private ReadOnly m_LinkPath As String
         Private m_Path As String = ""
+        ' Written when set (IWshRuntimeLibrary's shortcut sets them); "file,index" for the icon.
+        Protected m_Arguments As String = ""
+        Protected m_IconLocation As String = ""
 
         Private Const HasLinkTargetIDList As Integer = &H1
         Private Const HasLinkInfo As Integer = &H2
         Private Const HasName As Integer = &H4
         Private Const HasRelativePath As Integer = &H8
+        Private Const HasArguments As Integer = &H20
+        Private Const HasIconLocation As Integer = &H40
         Private Const IsUnicode As Integer = &H80
         Private Shared ReadOnly LinkClsid As New Guid("00021401-0000-0000-C000-000000000046")
 
@@ -98,14 +103,19 @@ Namespace clsShortcut
             BitConverter.GetBytes(&H11).CopyTo(volume, 0)       ' VolumeIDSize
             BitConverter.GetBytes(3).CopyTo(volume, 4)          ' DRIVE_FIXED
             BitConverter.GetBytes(&H10).CopyTo(volume, 12)      ' VolumeLabelOffset (empty label)
+            Dim iconFile As String = m_IconLocation, iconIndex As Integer = 0
+            If iconFile.Contains(",") Then
+                iconIndex = CInt(Val(iconFile.Substring(iconFile.LastIndexOf(",") + 1)))
+                iconFile = iconFile.Substring(0, iconFile.LastIndexOf(","))
+            End If
             Using ms As New IO.MemoryStream, w As New IO.BinaryWriter(ms)
                 w.Write(&H4C)
                 w.Write(LinkClsid.ToByteArray())
-                w.Write(HasLinkInfo Or IsUnicode)
+                w.Write(HasLinkInfo Or IsUnicode Or If(m_Arguments <> "", HasArguments, 0) Or If(iconFile <> "", HasIconLocation, 0))
                 w.Write(0)                                      ' FileAttributes
                 w.Write(New Byte(23) {})                        ' creation, access, write times
                 w.Write(0)                                      ' FileSize
-                w.Write(0)                                      ' IconIndex
+                w.Write(iconIndex)
                 w.Write(1)                                      ' SW_SHOWNORMAL
                 w.Write(CShort(0))                              ' HotKey
                 w.Write(New Byte(9) {})                         ' reserved
@@ -130,6 +140,12 @@ Namespace clsShortcut
                 w.Write(CByte(0))
                 w.Write(uni)
                 w.Write(CShort(0))
+                For Each item As String In New String() {m_Arguments, iconFile}
+                    If item <> "" Then
+                        w.Write(CShort(item.Length))
+                        w.Write(Text.Encoding.Unicode.GetBytes(item))
+                    End If
+                Next
                 w.Write(0)                                      ' TerminalBlock
                 IO.File.WriteAllBytes(m_LinkPath, ms.ToArray())
             End Using
