@@ -397,8 +397,7 @@ Namespace DevComponents.DotNetBar
                 Return m_Value
             End Get
             Set(ByVal value As Integer)
-                If value < Minimum OrElse value > m_Maximum Then Throw New ArgumentOutOfRangeException("Value")
-                m_Value = value
+                m_Value = Math.Max(Minimum, Math.Min(m_Maximum, value))
                 Changed()
             End Set
         End Property
