@@ -101,7 +101,13 @@ Public Class frmMain
                 ' has no ".exe", which is why the filter also checks "idle" and "system".
                 strProgramName(0) = app1.MainModule.ModuleName
             Catch ErrorMsg
-                strProgramName(0) = app1.ProcessName
+                Try
+                    strProgramName(0) = app1.ProcessName
+                Catch
+                    ' Mono reads the name live and throws for a process gone since GetProcesses (.NET keeps
+                    ' the snapshot's name): skip it.
+                    Continue For
+                End Try
             End Try
             If BlnSystemProcess(strProgramName(0)) = False Then
                 ' The Id goes into the zero-width second column and is read back when the program
@@ -148,7 +154,8 @@ Public Class frmMain
         Timer1.Enabled = False
         Try
             '设置计数器属性
-            objPC.InstanceName = objProcess.ProcessName
+            ' Mono names Process instances by process id, Windows by process name.
+            objPC.InstanceName = If(Type.GetType("Mono.Runtime") Is Nothing, objProcess.ProcessName, CStr(objProcess.Id))
             '获取进程当前CPU使用率
             perCount = objPC.NextValue()
             lblCpuTip.Text = "当前进程的CPU使用率： " & perCount & "%"
