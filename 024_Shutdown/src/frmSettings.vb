@@ -12,6 +12,16 @@ Partial Public Class frmSettings
     End Sub
 
     ''' <summary>
+    ''' Shows the saved options; each check box and the wav path are kept under its control name.
+    ''' </summary>
+    Private Sub frmPWD_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        For Each chk As CheckBox In New CheckBox() {chkDisableTM, chkDisableRE, chkRelease, chkAutoDisable, chkEveryDay, chkPlaySound, chkLoop}
+            chk.Checked = (RegistryPro.objMyClsProReg(chk.Name) = "True")
+        Next
+        txtWavFile.Text = RegistryPro.objMyClsProReg(txtWavFile.Name)
+    End Sub
+
+    ''' <summary>
     ''' The old password must encrypt to the stored value, and a blank old password passes only when
     ''' nothing is stored. The new password and its confirmation must then match, so two blanks are
     ''' accepted.
@@ -31,6 +41,24 @@ Partial Public Class frmSettings
         End If
         Return True
     End Function
+
+    Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        If verifyPWD() = False Then
+            MessageBox.Show("The original password is wrong, or the new passwords do not match!", "Options", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        ' A blank new password removes the startup password.
+        If txtNewPWD.Text <> "" Then
+            LORVARA.DeterminePassword.WriteRegPwd(txtNewPWD.Text)
+        ElseIf RegistryPro.objMyClsProReg.setPWD <> "" Then
+            LORVARA.DeterminePassword.RemoveRegPwd()
+        End If
+        For Each chk As CheckBox In New CheckBox() {chkDisableTM, chkDisableRE, chkRelease, chkAutoDisable, chkEveryDay, chkPlaySound, chkLoop}
+            RegistryPro.objMyClsProReg(chk.Name) = chk.Checked.ToString
+        Next
+        RegistryPro.objMyClsProReg(txtWavFile.Name) = txtWavFile.Text
+        Me.Close()
+    End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Me.Close()
