@@ -72,9 +72,9 @@ Partial Public Class frmSettings
 
     Private Sub btnFindWav_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFindWav.Click
         OpenFileDialog1.Filter = "Wave Sound Files(*.wav)|*.wav"
-        ' Parent of the system directory plus \media; for example, C:\Windows\System32 gives
-        ' C:\Windows\media.
-        OpenFileDialog1.InitialDirectory = System.IO.Directory.GetParent(System.Environment.SystemDirectory).ToString & "\media"
+        ' The Windows folder plus \media, for example C:\Windows\media (Mono has no system directory,
+        ' whose parent this was taken from).
+        OpenFileDialog1.InitialDirectory = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Windows) & "\media"
         OpenFileDialog1.ShowDialog()
         If OpenFileDialog1.FileName <> "" Then
             txtWavFile.Text = OpenFileDialog1.FileName
