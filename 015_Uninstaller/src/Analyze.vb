@@ -21,7 +21,12 @@ Public Class Analyze
         ' The API writes the shortened path back into the same string and ends it with a null
         ' character. Only the text before that null is kept. If no null is found, InStr returns 0,
         ' coll becomes -1, and the whole string is returned.
-        Dim Result As Boolean = PathCompactPath(hDC, Path, MaxWidth)
+        Dim Result As Boolean
+        Try
+            Result = PathCompactPath(hDC, Path, MaxWidth)
+        Catch ex As DllNotFoundException
+            ' Mono has no shlwapi: the path is shown whole.
+        End Try
         Destination.ReleaseHdc(hDC)
         If Result Then
             Dim coll As Integer = InStr(Path, vbNullChar) - 1
@@ -207,15 +212,15 @@ Public Class Analyze
                             ' here. The catch skips them.
                             Dim tmpRegValue As String = RegKey.GetValue(RegValueName, "").ToLower '获取注册表值，再转换成小写
                             '判断注册表值是否和要搜索的文件名完全匹配
-                            If ItemFileName IsNot String.Empty AndAlso tmpRegValue = ItemFileName.ToLower Then
+                            If ItemFileName <> String.Empty AndAlso tmpRegValue = ItemFileName.ToLower Then
                                 AddListViewItem(RegKey.Name, ItemFileName, "注册表")
                                 Exit For
                                 '判断注册表值是否和要搜索软件名完全匹配
-                            ElseIf (ItemName IsNot String.Empty) AndAlso (tmpRegValue = ItemName.ToLower) Then
+                            ElseIf (ItemName <> String.Empty) AndAlso (tmpRegValue = ItemName.ToLower) Then
                                 AddListViewItem(RegKey.Name, ItemName, "注册表")
                                 Exit For
                                 '判断注册表值中是否包含安装位置
-                            ElseIf (ItemInstallLocation IsNot String.Empty) AndAlso (InStr(tmpRegValue, ItemInstallLocation.ToLower) <> 0) Then
+                            ElseIf (ItemInstallLocation <> String.Empty) AndAlso (InStr(tmpRegValue, ItemInstallLocation.ToLower) <> 0) Then
                                 AddListViewItem(RegKey.Name, ItemInstallLocation, "注册表")
                                 Exit For
                                 '判断注册表值是否等于子键名
@@ -241,7 +246,7 @@ Public Class Analyze
                             ' Subkey names are compared with ItemSubKey case-sensitively and with
                             ' the file name case-insensitively. A matching key is listed and not
                             ' searched further.
-                            If CurSubKeyName = ItemSubKey OrElse (ItemFileName IsNot String.Empty AndAlso CurSubKeyName.ToLower = ItemFileName.ToLower) Then
+                            If CurSubKeyName = ItemSubKey OrElse (ItemFileName <> String.Empty AndAlso CurSubKeyName.ToLower = ItemFileName.ToLower) Then
                                 objFrmAnalyze.DotNetBarManager1.Bars("statusBar1").Items("LIStatus").Text = CompactPath(RegKey.Name & "\" & CurSubKeyName, g, txtStatusWidth)
                                 System.Windows.Forms.Application.DoEvents()
                                 If CurSubKeyName = ItemSubKey Then

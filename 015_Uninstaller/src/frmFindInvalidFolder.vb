@@ -7,6 +7,8 @@ Public Class frmFindInvalidFolder
         Me.Cursor = Cursors.WaitCursor
         livInvalidProgramFilesDir.Items.Clear()
         Dim sRealProgramFiles As String = System.Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles).ToString
+        ' Mono gives "" for ProgramFiles; Windows keeps the same folder in the registry.
+        If sRealProgramFiles = "" Then sRealProgramFiles = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion", "ProgramFilesDir", "")
         ScanInvalidProgramFile(sRealProgramFiles, livInvalidProgramFilesDir, ToolStripStatusLabel1)
         Me.Cursor = Cursors.Default
         ' Called with Nothing to refresh the Open Folder button, since the list was cleared and
@@ -63,7 +65,9 @@ Public Class frmFindInvalidFolder
             Catch ex As Exception
 
             End Try
-            itmItem.Remove()
+            ' DeleteMoveToNext removes the selected row, so the deleted row is made the only selected one.
+            livInvalidProgramFilesDir.SelectedItems.Clear()
+            itmItem.Selected = True
             LORVARA.ListViewMoveToNext.DeleteMoveToNext(livInvalidProgramFilesDir)
             intCounts += 1
             Application.DoEvents()
@@ -117,7 +121,7 @@ Public Class frmFindInvalidFolder
             btnSelectAll.Enabled = False
             btnDeselectAll.Enabled = True
             btnDelete.Enabled = True
-        ElseIf 0 < checkedItemCounts < itemCounts Then
+        ElseIf 0 < checkedItemCounts AndAlso checkedItemCounts < itemCounts Then
             '条目数>勾选的项目>0，将所有的按钮开放
             btnSelectAll.Enabled = True
             btnDeselectAll.Enabled = True
