@@ -2,120 +2,6 @@ Imports System.Runtime.InteropServices
 Imports System.IO
 Imports Microsoft.Win32
 Module Module1
-    Public Class MyClsIcon
-
-#Region "Only example Fields"
-
-        'in this example file main field of this class used only for example 
-        'and you can use your favorite icon extraction class or function
-
-#Region "Win32 structures and constants"
-        Private Declare Auto Function SHGetFileInfo Lib "shell32" Alias "SHGetFileInfo" (ByVal pszPath As String, ByVal dwFileAttributes As Integer, ByRef psfi As SHFILEINFO, ByVal cbFileInfo As Integer, ByVal uFlagsn As SHGFI) As Integer
-
-        Private Structure _
-      SHFILEINFO
-
-            ''' <summary>
-            ''' Structures cannot declare a parameterless constructor, so B is a dummy argument used
-            ''' only to reset every field.
-            ''' </summary>
-            Public Sub New(ByVal B As Boolean)
-                hIcon = IntPtr.Zero
-                iIcon = 0
-                dwAttributes = 0
-                szDisplayName = Nothing
-                szTypeName = Nothing
-            End Sub
-
-            Public hIcon As IntPtr
-            ' : icon 
-            Public iIcon As Int32
-            ' : icoIndex 
-            Public dwAttributes As Int32
-            ' : SFGAO_ flags 
-            <MarshalAs(UnmanagedType.LPStr)> Public szDisplayName As String ' : Display name (or path) 
-            <MarshalAs(UnmanagedType.LPStr)> Public szTypeName As String ' : Type name 
-
-        End Structure
-
-        'Param to specify what attributes to get 
-        <Flags()> Private Enum SHGFI
-
-            SmallIcon = &H1 ' : get small icon 
-            LargeIcon = &H0 ' : (default) get large icon 
-            Icon = &H100 ' : get icon 
-            DisplayName = &H200 ' : get display name 
-            Typename = &H400 ' : get type name - 
-            SysIconIndex = &H4000 ' : get system icon index 
-            UseFileAttributes = &H10 ' : use passed dwFileAttribute 
-        End Enum
-#End Region
-
-
-        'This only needed to get and return icon size from user 
-        Enum IconSize
-
-            ''' <summary>
-            ''' These values equal the SHGFI size bits so they can be added straight into the flags.
-            ''' </summary>
-            SmallIcon = SHGFI.SmallIcon
-            LargeIcon = SHGFI.LargeIcon
-
-        End Enum
-
-
-        'I Add SharedFunction To use of them without need to an instance
-
-        Public Shared Function GetDefaultIcon(ByVal Path As String, Optional ByVal IconSize As IconSize = IconSize.SmallIcon, Optional ByVal SaveIconPath As String = "") _
-        As Icon
-
-            Dim SHFI As New SHFILEINFO(True)
-
-            'Create Need Object And Specify What Flags We Want 
-
-            Dim Size As Integer = Marshal.SizeOf(SHFI)
-
-            ' Icon Or UseFileAttributes is &H110, and adding IconSize gives &H111 for small or
-            ' &H110 for large; "+" works only because bit 0 is clear in the other two flags. With
-            ' UseFileAttributes the icon comes from the path's type and the 256 attribute, not
-            ' from reading the file.
-            Dim T As SHGFI = (SHGFI.Icon Or SHGFI.UseFileAttributes) + _
-                             IconSize ' : Specify Large Icon Or Small 
-
-            'Get Hicon 
-
-            SHGetFileInfo(Path, 256, SHFI, Size, T)
-
-            'Convert New Icon 
-
-            Dim Icon As Icon = Icon.FromHandle(SHFI.hIcon)
-
-            'If Needed Then Save As a File 
-
-            If SaveIconPath <> "" Then
-                Dim MyIcon As New FileStream(SaveIconPath, FileMode.Create)
-                Icon.Save(MyIcon)
-                MyIcon.Close()
-
-            End If
-            Return Icon
-
-        End Function
-
-        Public Shared Function ImageToIcon(ByVal SourceImage As Image) As Icon
-
-            ' : Allocate Memory And Create An Instance Of Bitmap 
-
-            Dim bm As New Bitmap(SourceImage)
-            ' GetHicon makes its own icon handle, so disposing bm afterwards leaves the icon
-            ' usable.
-            ImageToIcon = Icon.FromHandle(bm.GetHicon)
-            bm.Dispose()
-        End Function
-
-#End Region
-
-    End Class
 
 
         ' This Function returns the address of the icon as a System.Drawing.Bitmap
@@ -127,11 +13,16 @@ Module Module1
             Dim icoInfo As ICONINFO
 
             'get one icon out of the file
-            If ExtractIconEx(strIconPath, StartIndex, hIconEx, IntPtr.Zero, 1) = False Then
-                ' Nothing means no icon was found at StartIndex, for example when the file has
-                ' fewer icons than that.
+            Try
+                If ExtractIconEx(strIconPath, StartIndex, hIconEx, IntPtr.Zero, 1) = False Then
+                    ' Nothing means no icon was found at StartIndex, for example when the file has
+                    ' fewer icons than that.
+                    Return Nothing
+                End If
+            Catch ex As DllNotFoundException
+                ' Mono has no shell32: the caller falls back to the default icon.
                 Return Nothing
-            End If
+            End Try
             'get the icon info
             If GetIconInfo(hIconEx(0), icoInfo) = False Then
                 Return Nothing
@@ -168,7 +59,8 @@ Module Module1
         Public Function GetFilePath(ByVal FilePath As String) As String
             ' InStr is 1-based, so subtracting 2 gives the 0-based index of the drive letter:
             ' "\??\C:\a.exe" finds ":\" at 6, and Substring(4) returns "C:\a.exe". The path must
-            ' contain ":\", or the index is -2 and Substring throws.
+            ' contain ":\", or the index is -2 and Substring throws. A Unix path (Mono) is taken as is.
+            If FilePath.StartsWith("/") Then Return FilePath
             Return FilePath.Substring(InStr(FilePath, ":\") - 2)
         End Function
         Public Sub SetPicImage(ByVal picProcess As PictureBox, ByVal ProcessPath As String)

@@ -157,14 +157,14 @@ Public Class frmDetails
 
         Try
             strArray(0) = "TotalProcessorTime"
-            strArray(1) = (SelProcess.TotalProcessorTime.Seconds & " Seconds")
+            strArray(1) = (Int(SelProcess.TotalProcessorTime.TotalSeconds) & " Seconds")
             AddLivItem(strArray, livProcessInfo)
         Catch
         End Try
 
         Try
             strArray(0) = "UserProcessorTime"
-            strArray(1) = (SelProcess.UserProcessorTime.Seconds & " Seconds")
+            strArray(1) = (Int(SelProcess.UserProcessorTime.TotalSeconds) & " Seconds")
             AddLivItem(strArray, livProcessInfo)
         Catch
         End Try

@@ -71,12 +71,9 @@ Public Class frmMain
         livProcess.Items.Clear()
         ' Image 0 is kept as the generic icon for rows without a readable path. Per-process icons
         ' added after it by the last listing are dropped, so new indexes start at 1 again.
-        ' ILSystem is trimmed in the same pass, and its image 0 is the fallback picture in the
-        ' detail panel.
-        Do While ILFile.Images.Count <> 1
+        Do While ILFile.Images.Count > 1
             Try
                 ILFile.Images.RemoveAt(ILFile.Images.Count - 1)
-                ILSystem.Images.RemoveAt(ILSystem.Images.Count - 1)
             Catch ex As Exception
 
             End Try

@@ -1,4 +1,4 @@
-Imports ProcessIcon.MyClsIcon
+Imports LORVARA.MyClsIcon
 Imports clsShortcut
 Imports Microsoft.Win32
 Imports System.IO
@@ -66,9 +66,9 @@ Public Class MyClsAutoRun
                 Case "Startup folder\All Users"
                     ' Swaps the current user name in the Startup path for "All Users". Every
                     ' occurrence of the name in the path is replaced.
-                    Return Environment.GetFolderPath(Environment.SpecialFolder.Startup).Replace(Environment.UserName, "All Users")
+                    Return StartMenuFolder(Environment.SpecialFolder.Startup).Replace(Environment.UserName, "All Users")
                 Case "Startup folder\Current User"
-                    Return Environment.GetFolderPath(Environment.SpecialFolder.Startup)
+                    Return StartMenuFolder(Environment.SpecialFolder.Startup)
                 Case Else
             End Select
         Else
@@ -106,15 +106,25 @@ Public Class MyClsAutoRun
                 Case "Startup folder\All Users"
                     ' Disabled shortcuts are kept under Start Menu\Programs\DisableStartup rather
                     ' than in a second Startup folder.
-                    KeyPath2 = Environment.GetFolderPath(Environment.SpecialFolder.StartMenu) & "\Programs\DisableStartup"
+                    KeyPath2 = StartMenuFolder(Environment.SpecialFolder.StartMenu) & "\Programs\DisableStartup"
                     Return KeyPath2.Replace(Environment.UserName, "All Users")
                 Case "Startup folder\Current User"
-                    Return Environment.GetFolderPath(Environment.SpecialFolder.StartMenu) & "\Programs\DisableStartup"
+                    Return StartMenuFolder(Environment.SpecialFolder.StartMenu) & "\Programs\DisableStartup"
                 Case Else
             End Select
         End If
         ' Reached for any section name not listed above.
         Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Mono gives "" for the Start menu and Startup folders; they are then taken where Windows keeps
+    ''' them, under the user's application data.
+    ''' </summary>
+    Private Function StartMenuFolder(ByVal folder As Environment.SpecialFolder) As String
+        Dim strPath As String = Environment.GetFolderPath(folder)
+        If strPath = "" Then strPath = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Microsoft\Windows\Start Menu" & If(folder = Environment.SpecialFolder.Startup, "\Programs\Startup", "")
+        Return strPath
     End Function
 
     Public Sub GetRegAllRun()

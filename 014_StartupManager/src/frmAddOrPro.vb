@@ -30,13 +30,13 @@ Public Class frmAddOrPro
             picImage.Image = ProcessIcon.ShellIcon(strFileTarget, 0)
             If picImage.Image Is Nothing Then
                 ' ShellIcon can return Nothing, so the default icon is used instead.
-                picImage.Image = ProcessIcon.MyClsIcon.GetDefaultIcon(strFileTarget, ProcessIcon.MyClsIcon.IconSize.LargeIcon, "").ToBitmap
+                picImage.Image = LORVARA.MyClsIcon.GetDefaultIcon(strFileTarget, LORVARA.MyClsIcon.IconSize.LargeIcon, "").ToBitmap
             End If
             cboSection.Text = objFrmMain.livStartup.SelectedItems(0).SubItems(3).Text
         Else
             txtName.Text = "New application"
             txtTarget.Text = ""
-            picImage.Image = ProcessIcon.MyClsIcon.GetDefaultIcon("", ProcessIcon.MyClsIcon.IconSize.LargeIcon, "").ToBitmap
+            picImage.Image = LORVARA.MyClsIcon.GetDefaultIcon("", LORVARA.MyClsIcon.IconSize.LargeIcon, "").ToBitmap
             cboSection.Text = "Registry\All Users\Run"
         End If
     End Sub
@@ -63,7 +63,7 @@ Public Class frmAddOrPro
         System.Windows.Forms.Application.DoEvents()
         picImage.Image = ProcessIcon.ShellIcon(strFileTarget, 0)
         If picImage.Image Is Nothing Then
-            picImage.Image = ProcessIcon.MyClsIcon.GetDefaultIcon(strFileTarget, ProcessIcon.MyClsIcon.IconSize.LargeIcon, "").ToBitmap
+            picImage.Image = LORVARA.MyClsIcon.GetDefaultIcon(strFileTarget, LORVARA.MyClsIcon.IconSize.LargeIcon, "").ToBitmap
         End If
     End Sub
 
@@ -88,8 +88,8 @@ Public Class frmAddOrPro
             ' An edit removes the old entry and then adds a new one. Delete failures are ignored.
             If Me.Text = "Properties" Then
                 Try
+                    ' The row stays selected, so the entry is re-added on its own side; GetAutoRun reloads the list.
                     ObjMyClsAutoRun.DelSelItem(objFrmMain.livStartup.SelectedItems(0))
-                    objFrmMain.livStartup.SelectedItems(0).Remove()
                 Catch
                 End Try
             End If

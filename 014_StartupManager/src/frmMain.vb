@@ -180,6 +180,7 @@ Public Class frmMain
 		' Only the file name is compared, so any process with that executable name matches,
 		' whatever its folder.
 		Dim FileName As String = IO.Path.GetFileName(objComList.GetFileTarget(livStartup.SelectedItems(0).SubItems(1).Text))
+		Dim blnKilled As Boolean = False
 
 		Try
 			Dim Processes() As Process = Process.GetProcesses()
@@ -198,6 +199,7 @@ Public Class frmMain
 				If ModuleName <> "" AndAlso ModuleName = FileName Then
 					Try
 						CurProcess.Kill()
+						blnKilled = True
 						' Only the first matching process is killed.
 						Exit For
 
@@ -215,6 +217,7 @@ Public Class frmMain
 					If InStr(CurProcess.MainWindowTitle, FileName) Then
 						Try
 							CurProcess.Kill()
+							blnKilled = True
 							Exit For
 
 						Catch ex As Exception
@@ -226,9 +229,9 @@ Public Class frmMain
 
 			Next
 
-			' Reached both after a kill and when no process matched.
+			' Reached both after a kill and when no process matched; success is told only after a kill.
 			livStartup.SelectedItems(0).SubItems(4).Text = "No"
-			MessageBox.Show("This application has been terminated successfully!", "Finish", _
+			If blnKilled Then MessageBox.Show("This application has been terminated successfully!", "Finish", _
 						MessageBoxButtons.OK, MessageBoxIcon.Information)
 		Catch ex As Exception
 		End Try
@@ -499,7 +502,7 @@ Public Class frmMain
 		' Get the default icon
 		If picTxtFileInfo.Image Is Nothing Then
 			' Used when ShellIcon returns no image.
-			picTxtFileInfo.Image = ProcessIcon.MyClsIcon.GetDefaultIcon(FilePath, ProcessIcon.MyClsIcon.IconSize.LargeIcon, "").ToBitmap
+			picTxtFileInfo.Image = LORVARA.MyClsIcon.GetDefaultIcon(FilePath, LORVARA.MyClsIcon.IconSize.LargeIcon, "").ToBitmap
 		End If
 	End Sub
 
