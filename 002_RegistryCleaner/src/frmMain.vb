@@ -86,13 +86,13 @@ Public Class frmMain
         ' The scan thread must reach Stopped before the hive handles it uses are closed. The hives
         ' are closed only if a scan was ever started.
         If Not ScanThread Is Nothing Then
-            If ScanThread.ThreadState <> ThreadState.Stopped Then
+            If (ScanThread.ThreadState And ThreadState.Stopped) = 0 Then
                 StatusBar1.Text = "Stopping scan thread..."
                 Application.DoEvents()
                 ' After Abort, the loop polls until the thread reports Stopped and pumps messages
                 ' meanwhile.
                 ScanThread.Abort()
-                While ScanThread.ThreadState <> ThreadState.Stopped
+                While (ScanThread.ThreadState And ThreadState.Stopped) = 0
                     Application.DoEvents()
                 End While
             End If
@@ -116,9 +116,9 @@ Public Class frmMain
         ' If the scanner is in the middle of adding a row, wait until it finishes before aborting,
         ' so the thread is never aborted midway through an add. The DoEvents loops keep the form
         ' responsive while waiting.
-        If Not objMyClsScanReg.blnAdding Then
+        If objMyClsScanReg Is Nothing OrElse Not objMyClsScanReg.blnAdding Then
             ScanThread.Abort()
-            While ScanThread.ThreadState <> ThreadState.Stopped
+            While (ScanThread.ThreadState And ThreadState.Stopped) = 0
                 Application.DoEvents()
             End While
         Else
@@ -126,7 +126,7 @@ Public Class frmMain
                 Application.DoEvents()
             End While
             ScanThread.Abort()
-            While ScanThread.ThreadState <> ThreadState.Stopped
+            While (ScanThread.ThreadState And ThreadState.Stopped) = 0
                 Application.DoEvents()
             End While
         End If
@@ -264,6 +264,7 @@ Public Class frmMain
 
         '为删除窗口初始化
         Dim chkItmDelete As ListView.CheckedListViewItemCollection = ListViewName.CheckedItems
+        Dim intTotal As Integer = chkItmDelete.Count
         objPD = New ProgressDialog
         objPD.ProgressAnimation = ProgressDialog.StandardProgressAnimations.PermanentDelete
         objPD.Show(Me.Handle.ToInt32, "Delete Registry Entries", "WinXP Manager is deleting invalid Registry entries...")
@@ -279,7 +280,7 @@ Public Class frmMain
             ' UpdateProgress returns True when the user cancels. Deletion then stops, and rows
             ' already handled stay removed while the rest stay listed. intListView starts at 0, so
             ' the first update shows 0 of N.
-            If objPD.UpdateProgress(intListView, chkItmDelete.Count, "Deleting " & strKeyName & "\" & strMainKey & "\" & strSubKey) Then
+            If objPD.UpdateProgress(intListView, intTotal, "Deleting " & strKeyName & "\" & strMainKey & "\" & strSubKey) Then
                 objPD.Dispose()
                 Exit Sub
             End If
@@ -406,7 +407,10 @@ Public Class frmMain
                 Try
                     ' regedit /s imports the file without prompting. The path is the parent of the
                     ' System folder, for example C:\Windows for C:\Windows\System32.
-                    Shell(System.IO.Directory.GetParent(System.Environment.GetFolderPath(Environment.SpecialFolder.System)).ToString() & "\regedit.exe /s """ & strRestoreReg & """", AppWinStyle.NormalFocus, True)
+                    ' Mono has no System folder: regedit.exe is then found on the PATH.
+                    Dim strRegedit As String = "regedit.exe"
+                    If System.Environment.GetFolderPath(Environment.SpecialFolder.System) <> "" Then strRegedit = System.IO.Directory.GetParent(System.Environment.GetFolderPath(Environment.SpecialFolder.System)).ToString() & "\regedit.exe"
+                    Shell(strRegedit & " /s """ & strRestoreReg & """", AppWinStyle.NormalFocus, True)
                     MessageBox.Show("Registry has been restored!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     StatusBar1.Text = "Registry has been restored!"
                 Catch
