@@ -175,9 +175,9 @@ InvalidDrive:
                 ' blnAdding to clear before aborting, so the abort does not land inside that
                 ' add. Messages keep pumping while it waits, and again until the thread
                 ' reports Stopped.
-                If ObjMyClsScanDirAndFile.blnAdding = False Then
+                If ObjMyClsScanDirAndFile Is Nothing OrElse ObjMyClsScanDirAndFile.blnAdding = False Then
                     ScanThread.Abort()
-                    Do Until ScanThread.ThreadState = Threading.ThreadState.Stopped
+                    Do Until (ScanThread.ThreadState And Threading.ThreadState.Stopped) <> 0
                         Application.DoEvents()
                     Loop
                 Else
@@ -185,7 +185,7 @@ InvalidDrive:
                         Application.DoEvents()
                     Loop
                     ScanThread.Abort()
-                    Do Until ScanThread.ThreadState = Threading.ThreadState.Stopped
+                    Do Until (ScanThread.ThreadState And Threading.ThreadState.Stopped) <> 0
                         Application.DoEvents()
                     Loop
                 End If
@@ -269,6 +269,7 @@ InvalidDrive:
         'User has chosen an item from ListView
         Dim lvItem As ListViewItem
         Dim usersItems As ListView.CheckedListViewItemCollection = livScanFile.CheckedItems
+        Dim intTotal As Integer = usersItems.Count
         Dim delCounts As Integer
         Dim destination As String
         Dim dr As DialogResult
@@ -286,7 +287,7 @@ InvalidDrive:
                 System.Threading.Thread.Sleep(1000)
                 For Each lvItem In usersItems
                     '----------- To show progress ---------
-                    If objPD.UpdateProgress(PresentProgress, usersItems.Count, "Removing " & lvItem.Text) Then
+                    If objPD.UpdateProgress(PresentProgress, intTotal, "Removing " & lvItem.Text) Then
                         objPD.Dispose()
                         Exit Sub
                     End If
@@ -319,7 +320,7 @@ InvalidDrive:
                     System.Threading.Thread.Sleep(1000)
                     For Each lvItem In usersItems
                         '----------- To show progress ---------
-                        If objPD.UpdateProgress(PresentProgress, usersItems.Count, "Removing " & lvItem.Text) Then
+                        If objPD.UpdateProgress(PresentProgress, intTotal, "Removing " & lvItem.Text) Then
                             objPD.Dispose()
                             Exit Sub
                         End If
@@ -348,7 +349,7 @@ InvalidDrive:
                     System.Threading.Thread.Sleep(1000)
                     For Each lvItem In usersItems
                         '----------- To show progress ---------
-                        If objPD.UpdateProgress(PresentProgress, usersItems.Count, "Moving " & lvItem.Text) Then
+                        If objPD.UpdateProgress(PresentProgress, intTotal, "Moving " & lvItem.Text) Then
                             objPD.Dispose()
                             Exit Sub
                         End If
@@ -475,11 +476,11 @@ InvalidDrive:
         ' A scan still running when the form closes is aborted, and the handler waits until
         ' the thread reports Stopped.
         If Not ScanThread Is Nothing Then
-            If Not ScanThread.ThreadState = Threading.ThreadState.Stopped Then
+            If (ScanThread.ThreadState And Threading.ThreadState.Stopped) = 0 Then
                 Me.StatusBar1.Text = "Stopping scan thread..."
                 Application.DoEvents()
                 ScanThread.Abort()
-                Do Until ScanThread.ThreadState = Threading.ThreadState.Stopped
+                Do Until (ScanThread.ThreadState And Threading.ThreadState.Stopped) <> 0
                     Application.DoEvents()
                 Loop
             End If
