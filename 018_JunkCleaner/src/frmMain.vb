@@ -75,13 +75,13 @@ Public Class frmMain
                 lstLineSplit(1) = "Local Disk"
 
                 '----------------处理 硬盘柱状图数据片-------------------
-                totalSpaceGB += CType(GetDiskTotalSpaceGB(strDrive), Double)
-                freeSpaceGB += CType(GetDiskFreeSpaceGB(strDrive), Double)
-                lstLineSplit(2) = GetDiskTotalSpaceGB(strDrive) & " GB"
-                lstLineSplit(3) = GetDiskFreeSpaceGB(strDrive) & " GB"
+                totalSpaceGB += CType(GetDiskTotalSpacGB(strDrive), Double)
+                freeSpaceGB += CType(GetDiskFreeSpacGB(strDrive), Double)
+                lstLineSplit(2) = GetDiskTotalSpacGB(strDrive) & " GB"
+                lstLineSplit(3) = GetDiskFreeSpacGB(strDrive) & " GB"
                 ' Format "0.0%" multiplies by 100, so 12.5 GB free of 50 GB gives 0.25 and
                 ' shows as "25.0%".
-                lstLineSplit(4) = Format(CType(GetDiskFreeSpaceGB(strDrive), Double) / CType(GetDiskTotalSpaceGB(strDrive), Double), "0.0%")
+                lstLineSplit(4) = Format(CType(GetDiskFreeSpacGB(strDrive), Double) / CType(GetDiskTotalSpacGB(strDrive), Double), "0.0%")
 
             Catch
             End Try
