@@ -4,24 +4,29 @@ Module Module1
 
 
     ''' <summary>
-    ''' Field order must match the native layout that GlobalMemoryStatus fills.
+    ''' Memory figures in bytes, 64-bit so that sizes above 2 GB do not overflow.
     ''' </summary>
     Public Structure MEMORYSTATUS
         Public dwLength As Integer
         Public dwMemoryLoad As Integer
-        Public dwTotalPhys As Integer
-        Public dwAvailPhys As Integer
-        Public dwTotalPageFile As Integer
-        Public dwAvailPageFile As Integer
-        Public dwTotalVirtual As Integer
-        Public dwAvailVirtual As Integer
+        Public dwTotalPhys As Long
+        Public dwAvailPhys As Long
+        Public dwTotalPageFile As Long
+        Public dwAvailPageFile As Long
+        Public dwTotalVirtual As Long
+        Public dwAvailVirtual As Long
     End Structure
 
     'Variable to grab memory usage values
     Public lpBuffer As MEMORYSTATUS
 
-    'The Wonderful Api
-    Declare Sub GlobalMemoryStatus Lib "kernel32" (ByRef lpBuffer As MEMORYSTATUS)
+    'Fills the figures from this machine (kernel32's GlobalMemoryStatus is not there under Mono)
+    Public Sub GlobalMemoryStatus(ByRef lpBuffer As MEMORYSTATUS)
+        lpBuffer.dwTotalPhys = My.Computer.Info.TotalPhysicalMemory
+        lpBuffer.dwAvailPhys = My.Computer.Info.AvailablePhysicalMemory
+        lpBuffer.dwTotalPageFile = My.Computer.Info.TotalVirtualMemory
+        lpBuffer.dwAvailPageFile = My.Computer.Info.AvailableVirtualMemory
+    End Sub
 
     Private Const SPACE As Int16 = 5
     Private Const BAR_WIDTH As Int16 = 50
