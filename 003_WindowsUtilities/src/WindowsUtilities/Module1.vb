@@ -30,7 +30,7 @@ Module Module1
             arrItem(2) = Arg
             arrItem(3) = CStr(cmd)
 
-            ObjLVI = New ListViewItem(arrItem, Explain)
+            ObjLVI = New ListViewItem(arrItem)
             ObjLVI.ToolTipText = Explain
             ico = GetDefaultIcon(Path, IconSize.Large, "")
             ILName.Images.Add(ico)

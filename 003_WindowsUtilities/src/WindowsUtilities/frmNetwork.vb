@@ -23,10 +23,11 @@ Public Class frmNetwork
 
         '取得文件夹
         stSystemDir = Environment.SystemDirectory
-        stWinDir = Directory.GetParent(Environment.GetFolderPath(Environment.SpecialFolder.System)).ToString
+        ' Under Mono these folders read as "" and have no parent; the paths below then start at "\".
+        If stSystemDir <> "" Then stWinDir = Directory.GetParent(Environment.GetFolderPath(Environment.SpecialFolder.System)).ToString
         ' This is the parent of Common Files, so C:\Program Files\Common Files gives C:\Program
         ' Files. NetMeeting is looked up under it.
-        stProDir = Directory.GetParent(Environment.GetFolderPath(Environment.SpecialFolder.CommonProgramFiles)).ToString
+        If Environment.GetFolderPath(Environment.SpecialFolder.CommonProgramFiles) <> "" Then stProDir = Directory.GetParent(Environment.GetFolderPath(Environment.SpecialFolder.CommonProgramFiles)).ToString
 
         ''''''''''''''''''''''''''''''''''''''''''''''
         'Root level

@@ -26,7 +26,6 @@ Public Class frmOther
         '取得文件夹
         stSystemDir = Environment.SystemDirectory
 
-        livOther.EndUpdate()
         Me.Cursor = Cursors.Default
 
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''

@@ -29,7 +29,8 @@ Public Class frmSystem
         stSystemDir = Environment.SystemDirectory
         ' This is the parent of the system folder, so C:\Windows\System32 gives C:\Windows. Only
         ' regedit and msconfig are looked up there.
-        stWinDir = Directory.GetParent(Environment.GetFolderPath(Environment.SpecialFolder.System)).ToString
+        ' Under Mono the system folder reads as "" and has no parent; both folders stay empty.
+        If stSystemDir <> "" Then stWinDir = Directory.GetParent(Environment.GetFolderPath(Environment.SpecialFolder.System)).ToString
 
         ''''''''''''''''''''''''''''''''''''''''''''''
         'GetItem
@@ -57,7 +58,7 @@ Public Class frmSystem
                 "configuration issues.")
 
         GetItem(stSystemDir + "\sysedit.exe", "System Configuration Editor", livSystem, ILSysCom, , "Edits AUTOEXEC.BAT、CONFIG.SYS、WIN.INI、SYSTEM.INI.")
-        GetItem(stSystemDir + "\drwtsn32.exe", "r.Watson Debugger", livSystem, ILSysCom, , "Dr. Watson for Windows is a program error debugger.")
+        GetItem(stSystemDir + "\drwtsn32.exe", "Dr.Watson Debugger", livSystem, ILSysCom, , "Dr. Watson for Windows is a program error debugger.")
 
         ' Looked up in the Restore subfolder of the system directory.
         GetItem(stSystemDir + "\Restore\rstrui.exe", "System Restore", livSystem, ILSysCom, , "You can use System Restore to undo harmful changes to your computer and restore" & vbCrLf & _
