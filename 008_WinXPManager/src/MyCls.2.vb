@@ -25,6 +25,116 @@ Partial Module MyCls
                 MyClsBlnREG_DWORD.SetRegValue("SOFTWARE\Microsoft\Direct3D\Drivers", "SoftwareOnly", Value)
             End Set
         End Property
+        Public Property DirectXVersion() As String
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsREG_SZ.GetRegValue("SOFTWARE\Microsoft\DirectX", "Version")
+            End Get
+            Set(ByVal Value As String)
+                MainRK = Registry.LocalMachine
+                MyClsREG_SZ.SetRegValue("SOFTWARE\Microsoft\DirectX", "Version", Value)
+            End Set
+        End Property
+        Public Property ForceNoSysLock() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_DWORD.RegIsSeted("SOFTWARE\Microsoft\DirectDraw", "ForceNoSysLock")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_DWORD.SetRegValue("SOFTWARE\Microsoft\DirectDraw", "ForceNoSysLock", Value)
+            End Set
+        End Property
+        Public Property DisableNoSysLock() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_DWORD.RegIsSeted("SOFTWARE\Microsoft\DirectDraw", "DisableNoSysLock")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_DWORD.SetRegValue("SOFTWARE\Microsoft\DirectDraw", "DisableNoSysLock", Value)
+            End Set
+        End Property
+        Public Property DisableMMX() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_DWORD.RegIsSeted("SOFTWARE\Microsoft\DirectDraw", "DisableMMX")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_DWORD.SetRegValue("SOFTWARE\Microsoft\DirectDraw", "DisableMMX", Value)
+            End Set
+        End Property
+        Public Property DisableWiderSurfaces() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_DWORD.RegIsSeted("SOFTWARE\Microsoft\DirectDraw", "DisableWiderSurfaces")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_DWORD.SetRegValue("SOFTWARE\Microsoft\DirectDraw", "DisableWiderSurfaces", Value)
+            End Set
+        End Property
+        Public Property EnablePrintScreen() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_DWORD.RegIsSeted("SOFTWARE\Microsoft\DirectDraw", "EnablePrintScreen")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_DWORD.SetRegValue("SOFTWARE\Microsoft\DirectDraw", "EnablePrintScreen", Value)
+            End Set
+        End Property
+        Public Property ShowFrameRate() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_DWORD.RegIsSeted("SOFTWARE\Microsoft\DirectDraw", "ShowFrameRate")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_DWORD.SetRegValue("SOFTWARE\Microsoft\DirectDraw", "ShowFrameRate", Value)
+            End Set
+        End Property
+        Public Property EmulationOnly() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_DWORD.RegIsSeted("SOFTWARE\Microsoft\DirectDraw", "EmulationOnly")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_DWORD.SetRegValue("SOFTWARE\Microsoft\DirectDraw", "EmulationOnly", Value)
+            End Set
+        End Property
+        Public Property DisableAGPSupport() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_DWORD.RegIsSeted("SOFTWARE\Microsoft\DirectDraw", "DisableAGPSupport")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_DWORD.SetRegValue("SOFTWARE\Microsoft\DirectDraw", "DisableAGPSupport", Value)
+            End Set
+        End Property
+        Public Property Enablevia4x() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_DWORD.RegIsSeted("SOFTWARE\Microsoft\DirectDraw", "EnableVIA4X")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_DWORD.SetRegValue("SOFTWARE\Microsoft\DirectDraw", "EnableVIA4X", Value)
+            End Set
+        End Property
+        Public Property DisableDP2() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_DWORD.RegIsSeted("SOFTWARE\Microsoft\Direct3D", "DisableDP2")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_DWORD.SetRegValue("SOFTWARE\Microsoft\Direct3D", "DisableDP2", Value)
+            End Set
+        End Property
         Public ReadOnly Property MediaplayerVersion() As String
             Get
                 Try

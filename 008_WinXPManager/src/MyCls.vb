@@ -98,7 +98,7 @@ Partial Module MyCls
         ''' 清空预读信息
         ''' </summary>
         ''' <remarks></remarks>
-        Public Sub ClearPrefetch()
+        Public Shared Sub ClearPrefetch()
             Try
                 ' The prefetch folder is taken as a sibling of the system folder. For example,
                 ' C:\Windows\System32 gives C:\Windows\prefetch\. The folder itself is deleted
@@ -114,7 +114,7 @@ Partial Module MyCls
         ''' <value></value>
         ''' <returns></returns>
         ''' <remarks></remarks>
-        Public Property IDE() As String
+        Public Shared Property IDE() As String
             Get
                 Try
                     blnIDE1()
@@ -178,13 +178,13 @@ Partial Module MyCls
                 End Try
             End Set
         End Property
-        Private blnNone1 As Boolean
+        Private Shared blnNone1 As Boolean
         ''' <summary>
         ''' When both MasterDeviceType and SlaveDeviceType are non-zero, this sets blnNone1 and
         ''' falls off the end, returning False. The IDE getter depends on that flag, not on this
         ''' return value.
         ''' </summary>
-        Private Function blnIDE1() As Boolean
+        Private Shared Function blnIDE1() As Boolean
             Try
                 ObjRK = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Class\{4D36E96A-E325-11CE-BFC1-08002BE10318}\0001")
                 If ObjRK.GetValue("MasterDeviceType") <> 0 And ObjRK.GetValue("SlaveDeviceType") <> 0 Then
@@ -198,8 +198,8 @@ Partial Module MyCls
 
             End Try
         End Function
-        Private blnNone2 As Boolean
-        Private Function blnIDE2() As Boolean
+        Private Shared blnNone2 As Boolean
+        Private Shared Function blnIDE2() As Boolean
             Try
                 ObjRK = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Class\{4D36E96A-E325-11CE-BFC1-08002BE10318}\0002")
                 ' Same rule as blnIDE1, applied to controller instance 0002, with its flag in
@@ -391,6 +391,330 @@ Partial Module MyCls
                 End If
             End Set
         End Property
+        ''' <summary>
+        ''' 不开启索引服务(cisvc);011 OptimizationWizard 也经 Shared 成员调用
+        ''' </summary>
+        Public Shared Property CloseIndexingService() As Boolean
+            Get
+                Try
+                    Return New ServiceControllerExtended.ServiceControllerEx("cisvc").StartupType = "Disabled"
+                Catch ex As Exception
+                End Try
+            End Get
+            Set(ByVal Value As Boolean)
+                Try
+                    Dim mService As New ServiceControllerExtended.ServiceControllerEx("cisvc")
+                    If Value = True Then
+                        mService.StartupType = "Disabled"
+                    Else
+                        mService.StartupType = "Manual"
+                    End If
+                Catch ex As Exception
+                End Try
+            End Set
+        End Property
+        ''' <summary>
+        ''' 关闭WinXP的Zip文件夹功能:注销/注册 zipfldr.dll,状态记在配置值 CloseZIPFolder 中
+        ''' </summary>
+        Public Shared Property CloseZipFloder() As Boolean
+            Get
+                Return CStr(MyClsOther.MyClsRegConfig.ReadRegConfig("CloseZIPFolder")) = "True"
+            End Get
+            Set(ByVal Value As Boolean)
+                Try
+                    If Value = True Then
+                        Process.Start("regsvr32", "/u /s zipfldr.dll")
+                    Else
+                        Process.Start("regsvr32", "/s zipfldr.dll")
+                    End If
+                Catch
+                End Try
+                MyClsOther.MyClsRegConfig.WriteRegConfig("CloseZIPFolder", Value.ToString)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 自动结束没有响应的任务
+        ''' </summary>
+        Public Property AutoEndTasks() As Boolean
+            Get
+                MainRK = Registry.CurrentUser
+                Return MyClsBlnREG_SZ.RegIsSeted("Control Panel\Desktop", "AutoEndTasks", "1")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.CurrentUser
+                MyClsREG_SZ.SetRegValue("Control Panel\Desktop", "AutoEndTasks", IIf(Value, "1", "0"))
+            End Set
+        End Property
+        ''' <summary>
+        ''' 禁止华生医生(Dr.Watson)自动调试:AeDebug 的 Auto 为 "0"
+        ''' </summary>
+        Public Property DrWatsonNoAuto() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_SZ.RegIsSeted("SOFTWARE\Microsoft\Windows NT\CurrentVersion\AeDebug", "Auto", "0")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsREG_SZ.SetRegValue("SOFTWARE\Microsoft\Windows NT\CurrentVersion\AeDebug", "Auto", IIf(Value, "0", "1"))
+            End Set
+        End Property
+        ''' <summary>
+        ''' 强制系统文件保留在物理内存中
+        ''' </summary>
+        Public Property DisablePagingExecutive() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_DWORD.RegIsSeted("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "DisablePagingExecutive")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_DWORD.SetRegValue("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "DisablePagingExecutive", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 禁止系统使用页面文件:PagingFiles 为空;取消时恢复由系统管理大小的 C:\pagefile.sys
+        ''' </summary>
+        Public Property NoPagingFiles() As Boolean
+            Get
+                Try
+                    ObjRK = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management")
+                    Return String.Join("", CType(ObjRK.GetValue("PagingFiles"), String())) = ""
+                Catch ex As Exception
+                End Try
+            End Get
+            Set(ByVal Value As Boolean)
+                Try
+                    ObjRK = Registry.LocalMachine.CreateSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management")
+                    If Value = True Then
+                        ObjRK.SetValue("PagingFiles", New String() {""}, RegistryValueKind.MultiString)
+                    Else
+                        ObjRK.SetValue("PagingFiles", New String() {"C:\pagefile.sys 0 0"}, RegistryValueKind.MultiString)
+                    End If
+                Catch ex As Exception
+                End Try
+            End Set
+        End Property
+        ''' <summary>
+        ''' 禁止刷新NTFS最后访问时间
+        ''' </summary>
+        Public Property NtfsDisableLastAccessUpdate() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_DWORD.RegIsSeted("SYSTEM\CurrentControlSet\Control\FileSystem", "NtfsDisableLastAccessUpdate")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_DWORD.SetRegValue("SYSTEM\CurrentControlSet\Control\FileSystem", "NtfsDisableLastAccessUpdate", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 系统崩溃时自动重新启动
+        ''' </summary>
+        Public Property AutoReboot() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_DWORD.RegIsSeted("SYSTEM\ControlSet001\Control\CrashControl", "AutoReboot")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_DWORD.SetRegValue("SYSTEM\ControlSet001\Control\CrashControl", "AutoReboot", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 资源管理器崩溃时自动重启资源管理器
+        ''' </summary>
+        Public Property AutoRestartShell() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_DWORD.RegIsSeted("SOFTWARE\Microsoft\Windows NT\CurrentVersion\Winlogon", "AutoRestartShell")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_DWORD.SetRegValue("SOFTWARE\Microsoft\Windows NT\CurrentVersion\Winlogon", "AutoRestartShell", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 启动自动最优化磁盘功能:Enable 为 "Y"/"N"
+        ''' </summary>
+        Public Property EnableBootoptimizefunction() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_SZ.RegIsSeted("SOFTWARE\Microsoft\Dfrg\BootOptimizeFunction", "Enable", "Y")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsREG_SZ.SetRegValue("SOFTWARE\Microsoft\Dfrg\BootOptimizeFunction", "Enable", IIf(Value, "Y", "N"))
+            End Set
+        End Property
+        ''' <summary>
+        ''' 总是从内存中卸载无用的动态链接:AlwaysUnloadDLL 键的默认值为 "1"
+        ''' </summary>
+        Public Property AlwaysUnloadDll() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_SZ.RegIsSeted("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\AlwaysUnloadDLL", "", "1")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_SZ.SetRegValue("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\AlwaysUnloadDLL", "", "1", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 关闭服务等待的时间(毫秒)
+        ''' </summary>
+        Public Property WaitToKillServiceTimeout() As Integer
+            Get
+                MainRK = Registry.LocalMachine
+                Return CInt(MyClsREG_SZ.GetRegValue("SYSTEM\CurrentControlSet\Control", "WaitToKillServiceTimeout"))
+            End Get
+            Set(ByVal Value As Integer)
+                MainRK = Registry.LocalMachine
+                MyClsREG_SZ.SetRegValue("SYSTEM\CurrentControlSet\Control", "WaitToKillServiceTimeout", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 关闭程序等待的时间(毫秒)
+        ''' </summary>
+        Public Property WaitToKillAppTimeout() As Integer
+            Get
+                MainRK = Registry.CurrentUser
+                Return CInt(MyClsREG_SZ.GetRegValue("Control Panel\Desktop", "WaitToKillAppTimeout"))
+            End Get
+            Set(ByVal Value As Integer)
+                MainRK = Registry.CurrentUser
+                MyClsREG_SZ.SetRegValue("Control Panel\Desktop", "WaitToKillAppTimeout", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 关闭出错程序等待的时间(毫秒)
+        ''' </summary>
+        Public Property HungAppTimeout() As Integer
+            Get
+                MainRK = Registry.CurrentUser
+                Return CInt(MyClsREG_SZ.GetRegValue("Control Panel\Desktop", "HungAppTimeout"))
+            End Get
+            Set(ByVal Value As Integer)
+                MainRK = Registry.CurrentUser
+                MyClsREG_SZ.SetRegValue("Control Panel\Desktop", "HungAppTimeout", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' NVIDIA显卡的驱动帮助服务:读取得到其服务名(没有时为 ""),写入服务名则禁用该服务
+        ''' </summary>
+        Public Property findNVIDIA() As String
+            Get
+                If Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Services\NVSvc") IsNot Nothing Then Return "NVSvc"
+                Return ""
+            End Get
+            Set(ByVal Value As String)
+                Try
+                    Dim mService As New ServiceControllerExtended.ServiceControllerEx(Value)
+                    mService.StartupType = "Disabled"
+                Catch ex As Exception
+                End Try
+            End Set
+        End Property
+        ''' <summary>
+        ''' 取消开机时的磁盘扫描:BootExecute 中没有 autocheck autochk *
+        ''' </summary>
+        Public Property BootExecute() As Boolean
+            Get
+                Try
+                    ObjRK = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager")
+                    Return Array.IndexOf(CType(ObjRK.GetValue("BootExecute"), String()), "autocheck autochk *") < 0
+                Catch ex As Exception
+                End Try
+            End Get
+            Set(ByVal Value As Boolean)
+                Try
+                    ObjRK = Registry.LocalMachine.CreateSubKey("SYSTEM\CurrentControlSet\Control\Session Manager")
+                    If Value = True Then
+                        ObjRK.SetValue("BootExecute", New String() {""}, RegistryValueKind.MultiString)
+                    Else
+                        ObjRK.SetValue("BootExecute", New String() {"autocheck autochk *"}, RegistryValueKind.MultiString)
+                    End If
+                Catch ex As Exception
+                End Try
+            End Set
+        End Property
+        ''' <summary>
+        ''' I/O页面锁定限制(字节)
+        ''' </summary>
+        Public Property IoPageLockLimit() As Integer
+            Get
+                MainRK = Registry.LocalMachine
+                Return CInt(MyClsREG_DWORD.GetRegValue("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "IoPageLockLimit"))
+            End Get
+            Set(ByVal Value As Integer)
+                MainRK = Registry.LocalMachine
+                MyClsREG_DWORD.SetRegValue("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "IoPageLockLimit", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' CPU二级缓存(KB)
+        ''' </summary>
+        Public Property SecondLevelDataCache() As Integer
+            Get
+                MainRK = Registry.LocalMachine
+                Return CInt(MyClsREG_DWORD.GetRegValue("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "SecondLevelDataCache"))
+            End Get
+            Set(ByVal Value As Integer)
+                MainRK = Registry.LocalMachine
+                MyClsREG_DWORD.SetRegValue("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "SecondLevelDataCache", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 服务列表:推荐禁用的服务,及按用户情况可禁用的服务(文字, 服务名)
+        ''' </summary>
+        Private Shared ReadOnly RecommendServices As String(,) = { _
+            {"Alerter", "Alerter"}, {"ClipBook", "ClipSrv"}, {"Messenger", "Messenger"}, _
+            {"Remote Registry", "RemoteRegistry"}, {"Telnet", "TlntSvr"}, _
+            {"NetMeeting Remote Desktop Sharing", "mnmsrvc"}, {"Error Reporting Service", "ERSvc"}}
+        Private Shared ReadOnly CustomServices As String(,) = { _
+            {"I am a single user with one internet connection", "lanmanserver"}, _
+            {"I do not use a printer", "Spooler"}, {"I do not use System Restore", "srservice"}, _
+            {"I do not use Windows XP themes", "Themes"}, {"I do not search files with the Indexing Service", "cisvc"}}
+        ''' <summary>
+        ''' 列出已安装的服务:文字、启动类型、状态、服务名;已禁用的打勾
+        ''' </summary>
+        Public Sub GetService(ByVal livRecommend As ListView, ByVal livCustom As ListView)
+            AddServices(livRecommend, RecommendServices)
+            AddServices(livCustom, CustomServices)
+        End Sub
+        Private Sub AddServices(ByVal liv As ListView, ByVal services As String(,))
+            For i As Integer = 0 To services.GetUpperBound(0)
+                Dim mService As New ServiceControllerExtended.ServiceControllerEx(services(i, 1))
+                Dim strStartup As String = mService.StartupType
+                If strStartup <> "" Then
+                    ObjLVI = New ListViewItem(New String() {services(i, 0), strStartup, mService.Status.ToString, services(i, 1)})
+                    ObjLVI.Checked = (strStartup = "Disabled")
+                    liv.Items.Add(ObjLVI)
+                End If
+            Next
+        End Sub
+        ''' <summary>
+        ''' 设置服务的启动类型;服务可按服务名或显示名给出
+        ''' </summary>
+        Public Sub SetService(ByVal strService As String, ByVal strStartup As String)
+            Try
+                ObjRK = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Services")
+                If ObjRK.OpenSubKey(strService) Is Nothing Then
+                    For Each strName As String In ObjRK.GetSubKeyNames
+                        If CStr(ObjRK.OpenSubKey(strName).GetValue("DisplayName", "")) = strService Then strService = strName : Exit For
+                    Next
+                End If
+                Dim mService As New ServiceControllerExtended.ServiceControllerEx(strService)
+                mService.StartupType = strStartup
+            Catch ex As Exception
+            End Try
+        End Sub
+        ''' <summary>
+        ''' 服务的描述
+        ''' </summary>
+        Public Function ServiceDescription(ByVal strService As String) As String
+            MainRK = Registry.LocalMachine
+            Return MyClsREG_SZ.GetRegValue("SYSTEM\CurrentControlSet\Services\" & strService, "Description")
+        End Function
     End Class
 #End Region
 #Region "个人设定"

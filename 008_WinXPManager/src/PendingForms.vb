@@ -1,7 +1,5 @@
 ' 占位窗体:这些窗体由其它 issue 完成(文件暂由 WinXPManager.vbproj 的 Compile Remove 排除,或尚无文件)。
 ' 某窗体完成时删除它在这里的一行及 vbproj 中它的 Compile Remove 行。
-Public Class frmSysSpeed : Inherits Form : End Class ' issue 24
-Public Class frmMultimedia : Inherits Form : End Class ' issue 24
 Public Class frmSysPerSet : Inherits Form : End Class ' issue 25
 Public Class frmSysSecurity : Inherits Form : End Class ' issue 26
 Public Class frmSecDrvFile : Inherits Form : End Class ' issue 26

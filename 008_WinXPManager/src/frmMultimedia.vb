@@ -212,13 +212,27 @@ Public Class frmMultimedia
             chkPreventCodecDownload.Checked = .PreventCodecDownload
             chkDisableAutoUpdate.Checked = .DisableAutoUpdate
             chkEnableDVDUI.Checked = .EnableDVDUI
-            chkVCD.Checked = .FileType("VCD", "*.dat", "VCD 影碟文件")
+            chkVCD.Checked = .MPKnowOtherFileType("VCD", "*.dat", "VCD 影碟文件")
             ' Several extensions are passed as one semicolon-separated pattern.
-            chkRM.Checked = .FileType("Real", "*.rm;*.rmvb", "Real视频文件")
+            chkRM.Checked = .MPKnowOtherFileType("Real", "*.rm;*.rmvb", "Real视频文件")
             txtMPOpenDir.Text = .MediaPlayerOpenDir
             chkMP3Encoding.Checked = .MediaPlayerMP3Encoding
             txtTitleBar.Text = .MediaPlayerTitleBar
         End With
+    End Sub
+
+    Private Sub BtnAVSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        With ObjMyClsMultimedia
+            .PreventCodecDownload = chkPreventCodecDownload.Checked
+            .DisableAutoUpdate = chkDisableAutoUpdate.Checked
+            .EnableDVDUI = chkEnableDVDUI.Checked
+            .MPKnowOtherFileType("VCD", "*.dat", "VCD 影碟文件") = chkVCD.Checked
+            .MPKnowOtherFileType("Real", "*.rm;*.rmvb", "Real视频文件") = chkRM.Checked
+            If chkMPOpenDir.Checked Then .MediaPlayerOpenDir = txtMPOpenDir.Text
+            .MediaPlayerMP3Encoding = chkMP3Encoding.Checked
+            If chkTitleBar.Checked Then .MediaPlayerTitleBar = txtTitleBar.Text
+        End With
+        SaveAsk()
     End Sub
 
     Private Sub btnDefaultMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDefaultMP.Click

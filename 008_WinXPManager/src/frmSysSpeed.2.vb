@@ -434,13 +434,13 @@ Partial Public Class frmSysSpeed
     Private Sub InitCache()
         Try
             Dim intTemp As Integer = ObjMyClsSysSpeed.IoPageLockLimit
-            If intTemp = 128 Then
+            If intTemp = 16384 Then
                 rad128.Checked = True
-            ElseIf intTemp = 256 Then
+            ElseIf intTemp = 65536 Then
                 rad256.Checked = True
-            ElseIf intTemp = 512 Then
+            ElseIf intTemp = 256 * 1024 Then
                 rad512.Checked = True
-            ElseIf intTemp = 1000 Then
+            ElseIf intTemp = 384 * 1024 Then
                 rad512Up.Checked = True
             End If
         Catch ex As Exception
@@ -552,6 +552,47 @@ Partial Public Class frmSysSpeed
             tbUserPreferencesMask.Value = CType(Me.GetDesign(True), Integer)
         Catch ex As Exception
         End Try
+    End Sub
+
+    '性能与外观的5个级别(1 = 性能最好 … 5 = 外观最好)各自的 UserPreferencesMask
+    Private ReadOnly DesignMask As Byte()() = { _
+        New Byte() {&H90, &H12, &H1, &H80, &H10, 0, 0, 0}, _
+        New Byte() {&H90, &H12, &H3, &H80, &H10, 0, 0, 0}, _
+        New Byte() {&H9E, &H12, &H3, &H80, &H10, 0, 0, 0}, _
+        New Byte() {&H9E, &H1E, &H3, &H80, &H10, 0, 0, 0}, _
+        New Byte() {&H9E, &H3E, &H7, &H80, &H12, 0, 0, 0}}
+    Private ReadOnly DesignText As String() = {"性能最好", "偏重性能", "性能与外观平衡", "偏重外观", "外观最好"}
+
+    ''' <summary>
+    ''' 当前的视觉效果级别(1-5),与哪级都不符时为 0
+    ''' </summary>
+    Private Function GetDesign(ByVal b As Boolean) As Integer
+        Dim Mask As Byte() = ObjMyClsSysSpeed.UserPreferencesMask
+        For i As Integer = 0 To 4
+            If Mask IsNot Nothing AndAlso Mask.SequenceEqual(DesignMask(i)) Then Return i + 1
+        Next
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' 按级别写入视觉效果:级别越高打开的效果越多
+    ''' </summary>
+    Private Sub SetDesign(ByVal b As Boolean, ByVal Level As Byte)
+        With ObjMyClsSysSpeed
+            .UserPreferencesMask = DesignMask(Level - 1)
+            .FontSmoothing = Level >= 2
+            .DragFullWindows = Level >= 2
+            .ListviewAlphaSelect = Level >= 3
+            .ThemesServiceEnabled = Level >= 3
+            .ListviewShadow = Level >= 4
+            .MinAnimate = Level >= 4
+            .TaskbarAnimations = Level >= 4
+            .ListviewWatermark = Level >= 5
+        End With
+    End Sub
+
+    Private Sub tbUserPreferencesMask_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbUserPreferencesMask.ValueChanged
+        ToolTip1.SetToolTip(tbUserPreferencesMask, DesignText(tbUserPreferencesMask.Value - 1))
     End Sub
 
     Private Sub btnSaveVisual_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSaveVisual.Click
