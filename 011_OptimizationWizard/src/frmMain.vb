@@ -83,7 +83,8 @@ Public Class frmMain
     Private Sub runPrograms(ByVal ProgramName As String, ByVal labelName As Label)
         Try
             Dim p As New Process
-            p.StartInfo.FileName = ProgramName
+            ' Mono: the "\" joined to StartupPath is no separator there; Windows gets the path unchanged.
+            p.StartInfo.FileName = ProgramName.Replace("\"c, IO.Path.DirectorySeparatorChar)
             p.Start()
             flashLabel = labelName
             Me.Timer1.Enabled = True
