@@ -1,0 +1,60 @@
+Imports Xunit
+
+Public Class ProcessManagerTests
+    Private WithEvents tmrAnswer As New Timer With {.Interval = 100}
+
+    ' Answers a message box with Yes.
+    Private Sub tmrAnswer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrAnswer.Tick
+        For Each frm As Form In Application.OpenForms
+            If frm.GetType.Name.Contains("MessageBox") Then
+                For Each ctl As Control In frm.Controls
+                    If TypeOf ctl Is Button AndAlso ctl.Text.Replace("&", "") = "Yes" Then
+                        CType(ctl, Button).PerformClick()
+                        Exit Sub
+                    End If
+                Next
+            End If
+        Next
+    End Sub
+
+    ' Shows the main window and lets its start-up timer fill the list.
+    Private Shared Function ShowLoaded() As ProcessManager.frmMain
+        Dim frm As New ProcessManager.frmMain
+        frm.Show()
+        Dim dtEnd As Date = Now.AddSeconds(20)
+        Do While frm.livProcess.Items.Count = 0 AndAlso Now < dtEnd
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Return frm
+    End Function
+
+    Private Shared Function RowOf(ByVal frm As ProcessManager.frmMain, ByVal intPid As Integer) As ListViewItem
+        Return frm.livProcess.Items.Cast(Of ListViewItem).FirstOrDefault(Function(i) i.SubItems(4).Text = intPid.ToString)
+    End Function
+
+    <Fact>
+    Public Sub ARunningProcessIsListedAndTerminateEndsIt()
+        Dim oSleep As Process = Process.Start(New ProcessStartInfo("sleep", "1000") With {.UseShellExecute = False})
+        Try
+            Dim frm As ProcessManager.frmMain = ShowLoaded()
+            Dim itm As ListViewItem = RowOf(frm, oSleep.Id)
+            Assert.NotNull(itm)
+            Assert.Equal("sleep", itm.Text)
+            Assert.Equal(oSleep.MainModule.FileName, itm.SubItems(1).Text)
+            Assert.Equal("No", itm.SubItems(5).Text)
+            Assert.Equal(frm.livProcess.Items.Count & " Processes", frm.lblTotal.Text)
+
+            frm.livProcess.SelectedItems.Clear()
+            itm.Selected = True
+            tmrAnswer.Start()
+            frm.menuTerminate.PerformClick()
+            tmrAnswer.Stop()
+            Assert.True(oSleep.WaitForExit(5000))
+            Assert.Null(RowOf(frm, oSleep.Id))
+            frm.Dispose()
+        Finally
+            If Not oSleep.HasExited Then oSleep.Kill()
+        End Try
+    End Sub
+End Class
