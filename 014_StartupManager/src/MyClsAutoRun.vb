@@ -119,11 +119,14 @@ Public Class MyClsAutoRun
 
     ''' <summary>
     ''' Mono gives "" for the Start menu and Startup folders; they are then taken where Windows keeps
-    ''' them, under the user's application data.
+    ''' them, under the user's application data, made as a fresh Windows has them.
     ''' </summary>
     Private Function StartMenuFolder(ByVal folder As Environment.SpecialFolder) As String
         Dim strPath As String = Environment.GetFolderPath(folder)
-        If strPath = "" Then strPath = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Microsoft\Windows\Start Menu" & If(folder = Environment.SpecialFolder.Startup, "\Programs\Startup", "")
+        If strPath = "" Then
+            strPath = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Microsoft\Windows\Start Menu" & If(folder = Environment.SpecialFolder.Startup, "\Programs\Startup", "")
+            Directory.CreateDirectory(strPath)
+        End If
         Return strPath
     End Function
 
