@@ -6,10 +6,3 @@ Public Class frmSysPerSet : Inherits Form : End Class ' issue 25
 Public Class frmSysSecurity : Inherits Form : End Class ' issue 26
 Public Class frmSecDrvFile : Inherits Form : End Class ' issue 26
 Public Class frmFileFolderSec : Inherits Form : Public Shared ObjfrmMain As frmMain : End Class ' issue 26
-Public Class frmIME : Inherits Form : End Class ' issue 27
-Public Class frmBackupData : Inherits Form : Public Shared ObjfrmMain As frmMain : End Class ' issue 27
-Public Class frmSoftwareSet : Inherits Form : Public Shared ObjfrmMain As frmMain : End Class ' issue 27
-Public Class frmMouseRight : Inherits Form : End Class ' issue 27
-Public Class frmNet : Inherits Form : Public Shared ObjfrmMain As frmMain : End Class ' issue 27
-Public Class frmWelcome : Inherits Form : End Class ' issue 27
-Public Class frmAbout : Inherits Form : End Class ' issue 27

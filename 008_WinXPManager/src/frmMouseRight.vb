@@ -136,7 +136,7 @@ Public Class frmMouseRight
             ' Duplicates are found by command, comparing target column 3 with source column 2, not
             ' by name.
             If AddedKeyIsExist(StrKeyPath, ToListViewName) = True Then
-                MessageBox.Show("The entry existed!", "Information", 0, 64)
+                MessageBox.Show("The entry existed!", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             End If
 
@@ -200,7 +200,7 @@ Public Class frmMouseRight
         End If
         Application.DoEvents()
         ListViewName.SelectedItems(0).Remove()
-        MessageBox.Show("The selected entry has been deleted and taken effect!", "Finish", 0, 64)
+        MessageBox.Show("The selected entry has been deleted and taken effect!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
 #End Region
@@ -240,7 +240,7 @@ Public Class frmMouseRight
         ObjMyClsMouseRight.RestoreMRFileSys()
         Application.DoEvents()
         InitFileMR()
-        MessageBox.Show("The default Context Menu of Right-Clicking 'file' has restored and taken effect!", "Finish", 0, 64)
+        MessageBox.Show("The default Context Menu of Right-Clicking 'file' has restored and taken effect!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
 
@@ -249,7 +249,7 @@ Public Class frmMouseRight
         ' This matches the command stored in column 3 by the row below. A Notepad entry under
         ' another name with the same command also counts as existing.
         If AddedKeyIsExist("notepad %1", livMRFile) = True Then
-            MessageBox.Show("The entry existed!", "Infomation", 0, 64)
+            MessageBox.Show("The entry existed!", "Infomation", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
 
@@ -263,7 +263,7 @@ Public Class frmMouseRight
         ArrTemp(3) = "notepad %1"
         Dim LVI As New ListViewItem(ArrTemp)
         livMRFile.Items.Add(LVI)
-        MessageBox.Show("Settings has taken effect!", "Finish", 0, 64)
+        MessageBox.Show("Settings has taken effect!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
     Private Sub livMRFile_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles livMRFile.SelectedIndexChanged
@@ -274,7 +274,7 @@ Public Class frmMouseRight
 
     Private Sub BtnCustomAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCustomAdd.Click
         If AddedKeyIsExist(txtCustomPath.Text, livMRFile) = True Then
-            MessageBox.Show("The entry existed!", "Information", 0, 64)
+            MessageBox.Show("The entry existed!", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
 
@@ -340,7 +340,7 @@ Public Class frmMouseRight
         ' section InitFolderMR reads.
         FromLivAddShellToLiv(livAddedFolderItem, livMRFolder, "Folder")
         Application.DoEvents()
-        MessageBox.Show("Settings has taken effect!", "Finish", 0, 64)
+        MessageBox.Show("Settings has taken effect!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
         BtnFolderAdd.Enabled = False
     End Sub
 
@@ -414,7 +414,7 @@ Public Class frmMouseRight
 
         Application.DoEvents()
         InitDirMR()
-        MessageBox.Show("The default Context Menu of Right-Clicking 'Directory' has restored and taken effect!", "Finish", 0, 64)
+        MessageBox.Show("The default Context Menu of Right-Clicking 'Directory' has restored and taken effect!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
 #End Region
@@ -451,7 +451,7 @@ Public Class frmMouseRight
 
         FromLivAddShellToLiv(livAddedDriveItem, livMRDrive, "Drive")
         Application.DoEvents()
-        MessageBox.Show("Settings has taken effect!", "Finish", 0, 64)
+        MessageBox.Show("Settings has taken effect!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
         BtnDriveAdd.Enabled = False
 
     End Sub
@@ -481,7 +481,7 @@ Public Class frmMouseRight
         ObjMyClsMouseRight.RestoreMRDriveSys()
         Application.DoEvents()
         InitDriverMR()
-        MessageBox.Show("The default Context Menu of Right-Clicking 'Drive' has restored and taken effect!", "Finish", 0, 64)
+        MessageBox.Show("The default Context Menu of Right-Clicking 'Drive' has restored and taken effect!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
 #End Region
@@ -504,7 +504,7 @@ Public Class frmMouseRight
         ObjMyClsMouseRight.DelMRIE(livIE.SelectedItems(0).Text)
         livIE.Items.Clear()
         InitIEMR()
-        MessageBox.Show("Restart IE to take effect!", "Finish", 0, 64)
+        MessageBox.Show("Restart IE to take effect!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
         BtnDelIE.Enabled = False
 
     End Sub
@@ -546,7 +546,7 @@ Public Class frmMouseRight
         ObjMyClsMouseRight.DelKeyShellNew(livShellNew.SelectedItems(0).SubItems(1).Text)
         Application.DoEvents()
         livShellNew.SelectedItems(0).Remove()
-        MessageBox.Show("Settings has taken effect!", "Finish", 0, 64)
+        MessageBox.Show("Settings has taken effect!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
         BtnDelShellNew.Enabled = False
     End Sub
 
@@ -580,7 +580,7 @@ Public Class frmMouseRight
         ObjMyClsMouseRight.DelFileSendTo(livFileSendTo.SelectedItems(0).SubItems(1).Text)
         Application.DoEvents()
         livFileSendTo.SelectedItems(0).Remove()
-        MessageBox.Show("Settings has taken effect!", "Finish", 0, 64)
+        MessageBox.Show("Settings has taken effect!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
         BtnDelSendTo.Enabled = False
         ' After a deletion there is something to restore, so the Restore button is enabled here.
         BtnRecoverSendTo.Enabled = True
@@ -590,7 +590,7 @@ Public Class frmMouseRight
 
     Private Sub BtnRecoverSendTo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRecoverSendTo.Click
         ObjMyClsMouseRight.CreatSendToAllFiles(livFileSendTo)
-        MessageBox.Show("Settings has taken effect!", "Finish", 0, 64)
+        MessageBox.Show("Settings has taken effect!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
         BtnRecoverSendTo.Enabled = False
 
     End Sub
@@ -610,7 +610,7 @@ Public Class frmMouseRight
             ObjMyClsMouseRight.CopyTo(False, True)
             btnCopyTo.Text = "Add  'Copy To Folder'"
         End If
-        MessageBox.Show("Settings has taken effect!", "Finish", 0, 64)
+        MessageBox.Show("Settings has taken effect!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub btnMoveTo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMoveTo.Click
@@ -623,7 +623,7 @@ Public Class frmMouseRight
             ObjMyClsMouseRight.MoveTo(False, True)
             btnMoveTo.Text = "Add  'Move To Folder'"
         End If
-        MessageBox.Show("Settings has taken effect!", "Finish", 0, 64)
+        MessageBox.Show("Settings has taken effect!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
 #End Region
