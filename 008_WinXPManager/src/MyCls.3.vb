@@ -541,6 +541,8 @@ Partial Module MyCls
 			Dim arrItem(3) As String
 			ILSCR.ColorDepth = ColorDepth.Depth32Bit
 			listviewName.SmallImageList = ILSCR
+			' Mono gives no system folder: no screen savers to list.
+			If Environment.SystemDirectory = "" Then Exit Sub
 			Dim strSCRFile() As String = Directory.GetFiles(Environment.SystemDirectory, "*.scr")
 			Dim ObjFI As FileInfo
 			For Each EachItem In strSCRFile

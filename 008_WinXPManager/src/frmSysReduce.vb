@@ -11,7 +11,8 @@ Public Class frmSysReduce
     ''' Parent of the system folder, which is the Windows directory. For example,
     ''' C:\WINDOWS\system32 gives C:\WINDOWS.
     ''' </summary>
-    Private strWinPath As String = IO.Directory.GetParent(Environment.GetFolderPath(Environment.SpecialFolder.System)).ToString
+    ' Mono gives no system folder: the path is then "".
+    Private strWinPath As String = If(Environment.SystemDirectory = "", "", IO.Directory.GetParent(Environment.GetFolderPath(Environment.SpecialFolder.System)).ToString)
     '---- 分组声明 ----
     Private fs As IO.FileStream
     ''' <summary>
