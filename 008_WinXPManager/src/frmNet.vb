@@ -56,12 +56,13 @@ Public Class frmNet
         btnSave.Text = "保存"
         btnSave.SetBounds(443, 385, 80, 28)
         Me.BackColor = System.Drawing.SystemColors.Window
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.ClientSize = New System.Drawing.Size(535, 428)
         Me.Controls.Add(grbNet)
         Me.Controls.Add(btnHotmail)
         Me.Controls.Add(btnSave)
         Me.Font = New System.Drawing.Font("宋体", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(134, Byte))
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "frmNet"
         Me.Text = "网络设置与应用"
         Me.ResumeLayout(False)

@@ -12,9 +12,10 @@ Public Class frmWelcome
         lblWelcome.Dock = DockStyle.Fill
         Me.Controls.Add(lblWelcome)
         Me.BackColor = System.Drawing.SystemColors.Window
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.ClientSize = New System.Drawing.Size(535, 428)
         Me.Font = New System.Drawing.Font("宋体", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(134, Byte))
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "frmWelcome"
     End Sub
 End Class
