@@ -565,6 +565,25 @@ Partial Module MyCls
                 MyClsBlnREG_SZ.SetRegValue("SOFTWARE\Microsoft\Ole", "EnableRemoteConnect", "Y", Value)
             End Set
         End Property
+        ' Messenger 服务:Start = 4 为禁用,2 为自动
+        Public ReadOnly Property MessangerIsClose() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return CStr(MyClsREG_DWORD.GetRegValue("SYSTEM\CurrentControlSet\Services\Messenger", "Start")) = "4"
+            End Get
+        End Property
+        Public Sub CloseMessanger()
+            MainRK = Registry.LocalMachine
+            MyClsREG_DWORD.SetRegValue("SYSTEM\CurrentControlSet\Services\Messenger", "Start", 4)
+        End Sub
+        Public Sub EnableMessanger()
+            MainRK = Registry.LocalMachine
+            MyClsREG_DWORD.SetRegValue("SYSTEM\CurrentControlSet\Services\Messenger", "Start", 2)
+        End Sub
+        ' 局域网中的一台计算机:本机
+        Public Function GetBrowseNetworkWorkstation() As String
+            Return Environment.MachineName
+        End Function
         Public Property NoNetCrawling() As Boolean
             Get
                 MainRK = Registry.CurrentUser

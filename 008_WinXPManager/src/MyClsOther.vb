@@ -548,4 +548,8 @@ Module MyClsOther
             Return ""
         End Function
     End Class
+    '按所点的列排序(LORVARA 中的排序)
+    Public Sub sortListView(ByVal ListViewName As ListView, ByVal e As ColumnClickEventArgs)
+        LORVARA.clsListViewItemSorter.sortListView(ListViewName, e)
+    End Sub
 End Module

@@ -88,7 +88,7 @@ Module ScanDirAndFile
                 ' without stopping the walk. An error on the start folder itself reaches the
                 ' caller.
                 Try
-                    ObjfrmMain.txtStatus.Text = "Searching invalid folder: " & EachItem
+                    ObjfrmMain.BIStatus.Text = "Searching invalid folder: " & EachItem
                     Application.DoEvents()
                     Call ScanUnlessChildDir(EachItem)
                 Catch
@@ -106,7 +106,7 @@ Module ScanDirAndFile
                     ' A match on these names, in any case, skips the folder and its whole subtree.
                     If IO.Path.GetFileName(EachItem).ToLower <> "windows" And IO.Path.GetFileName(EachItem).ToLower <> "common files" And IO.Path.GetFileName(EachItem).ToLower <> "microsoft office" Then
                         If MyClsOther.MyClsGetFileInfo.IsHiddenDir(EachItem) = False And MyClsOther.MyClsGetFileInfo.IsSysDir(EachItem) = False Then
-                            ObjfrmMain.txtStatus.Text = "Searching empty folder: " & EachItem
+                            ObjfrmMain.BIStatus.Text = "Searching empty folder: " & EachItem
                             Application.DoEvents()
                             ' The folder is tested before its children, and subfolders count as
                             ' entries, so a folder holding only empty folders is not listed
@@ -185,7 +185,7 @@ Module ScanDirAndFile
                                                                      ByVal ScanInvalidShortcut As Boolean, ByVal Scan0Byte As Boolean)
             Dim blnCondition As Boolean = False
             For Each EachItem In IO.Directory.GetFiles(strCurrentDirName, "*.*")
-                ObjfrmMain.txtStatus.Text = "Searching " & EachItem
+                ObjfrmMain.BIStatus.Text = "Searching " & EachItem
                 Application.DoEvents()
                 If AllowScan(EachItem) = True Then
                     eachFileNameWithoutExtension = System.IO.Path.GetFileNameWithoutExtension(EachItem).ToLower
@@ -349,7 +349,7 @@ Module ScanDirAndFile
         ''' <param name="strFileFilter"></param> 
         ''' <remarks></remarks>
         Public Sub StartScanFile(ByVal strScanedDirName As String, ByVal strFileFilter() As String)
-            ObjfrmMain.txtStatus.Text = "Searching " & strScanedDirName
+            ObjfrmMain.BIStatus.Text = "Searching " & strScanedDirName
             Application.DoEvents()
             Call ScanCurrentDirFile(strScanedDirName, strFileFilter)
             Call ScanChildDir(strScanedDirName, strFileFilter)
@@ -369,7 +369,7 @@ Module ScanDirAndFile
                 ' The flag is reset for each file. True means the file's extension matched a
                 ' filter entry.
                 blnDoubleScan = False
-                ObjfrmMain.txtStatus.Text = "Searching " & EachItem
+                ObjfrmMain.BIStatus.Text = "Searching " & EachItem
                 Application.DoEvents()
                 Try
                     If strFileFilter IsNot Nothing Then

@@ -105,10 +105,10 @@ Public Class frmAutoOptimize
             Exit Sub
         End If
         Try
-            ObjfrmMain.MainPB.Maximum = 100
-            ObjfrmMain.MainPB.Visible = True
+            ObjfrmMain.ProgressBarItem1.Maximum = 100
+            ObjfrmMain.ProgressBarItem1.Visible = True
             With ObjfrmMain
-                .txtStatus.Text = "Optimizing Network..."
+                .BIStatus.Text = "Optimizing Network..."
                 ' DoEvents lets the status text paint before Sleep blocks the UI thread.
                 Application.DoEvents()
                 System.Threading.Thread.Sleep(1000)
@@ -152,10 +152,10 @@ Public Class frmAutoOptimize
         AutoOptimizeLog &= "~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~" & Environment.NewLine
         AutoOptimizeLog &= Environment.NewLine
         ' Progress values are fixed per step. A skipped step still moves the bar to its mark.
-        ObjfrmMain.MainPB.Value = 20
+        ObjfrmMain.ProgressBarItem1.Value = 20
         Application.DoEvents()
 
-        ObjfrmMain.txtStatus.Text = "Accelerating system..."
+        ObjfrmMain.BIStatus.Text = "Accelerating system..."
         Application.DoEvents()
         System.Threading.Thread.Sleep(1000)
         Dim speed As MyCls.MyClsSysSpeed
@@ -190,10 +190,10 @@ Public Class frmAutoOptimize
                 AutoOptimizeLog &= "~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~" & Environment.NewLine
                 AutoOptimizeLog &= Environment.NewLine
             End Try
-            ObjfrmMain.MainPB.Value = 40
+            ObjfrmMain.ProgressBarItem1.Value = 40
             Application.DoEvents()
             'disk cache
-            ObjfrmMain.txtStatus.Text = "Optimizing Disk Cache..."
+            ObjfrmMain.BIStatus.Text = "Optimizing Disk Cache..."
             Application.DoEvents()
             System.Threading.Thread.Sleep(1000)
             Try
@@ -218,9 +218,9 @@ Public Class frmAutoOptimize
             AutoOptimizeLog &= "~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~" & Environment.NewLine
             AutoOptimizeLog &= Environment.NewLine
             'cpu l2 cache
-            ObjfrmMain.MainPB.Value = 60
+            ObjfrmMain.ProgressBarItem1.Value = 60
             Application.DoEvents()
-            ObjfrmMain.txtStatus.Text = "Optimizing CPU Level2 Cache..."
+            ObjfrmMain.BIStatus.Text = "Optimizing CPU Level2 Cache..."
             Application.DoEvents()
             System.Threading.Thread.Sleep(1000)
             Try
@@ -248,11 +248,11 @@ Public Class frmAutoOptimize
         End With
 
         '光驱cache
-        ObjfrmMain.MainPB.Value = 80
+        ObjfrmMain.ProgressBarItem1.Value = 80
         Application.DoEvents()
         ' The CD-ROM cache step runs only when the box is ticked.
         If chkVRCD.Checked = True Then
-            ObjfrmMain.txtStatus.Text = "Optimizing CD-ROM Cache..."
+            ObjfrmMain.BIStatus.Text = "Optimizing CD-ROM Cache..."
             Application.DoEvents()
             System.Threading.Thread.Sleep(1000)
             Dim CDOptimize As MyCls.MyClsCDRom
@@ -266,7 +266,7 @@ Public Class frmAutoOptimize
             AutoOptimizeLog &= "~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~" & Environment.NewLine
             AutoOptimizeLog &= Environment.NewLine
         End If
-        ObjfrmMain.MainPB.Value = 90
+        ObjfrmMain.ProgressBarItem1.Value = 90
         Application.DoEvents()
         If rbCRT.Checked = True Then
             'CRT refresh rate
@@ -287,7 +287,7 @@ Public Class frmAutoOptimize
                     Dim DevM As MyClsOther.DEVMODE
                     Dim n As String
                     With ObjfrmMain
-                        .txtStatus.Text = "Optimizing Display RefreshRate..."
+                        .BIStatus.Text = "Optimizing Display RefreshRate..."
                         Application.DoEvents()
                         System.Threading.Thread.Sleep(1000)
                     End With
@@ -341,11 +341,11 @@ Public Class frmAutoOptimize
                 AutoOptimizeLog &= "~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~" & Environment.NewLine
             End If
         End If
-        ObjfrmMain.MainPB.Value = 100
+        ObjfrmMain.ProgressBarItem1.Value = 100
         Application.DoEvents()
-        ObjfrmMain.txtStatus.Text = "Optimiztion Completed."
-        ObjfrmMain.MainPB.Visible = False
-        ObjfrmMain.MainPB.Value = 0
+        ObjfrmMain.BIStatus.Text = "Optimiztion Completed."
+        ObjfrmMain.ProgressBarItem1.Visible = False
+        ObjfrmMain.ProgressBarItem1.Value = 0
         Me.Cursor = Cursors.Default
         ObjDR = MessageBox.Show("Optimization Completed. Do you want to view optimization log?", "Finish", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         ' The log is cleared only when the user declines to view it. Otherwise it is kept, and a

@@ -74,4 +74,19 @@ Partial Public Class frmAutoRun
         MyClsOther.sortListView(livAutoRun, e)
     End Sub
 
+    ' Save: 去掉未勾选的项,与删除同样按启动位置处理
+    Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        For Each Item As ListViewItem In livAutoRun.Items
+            If Item.Checked Then Continue For
+            If Item.SubItems(1).Text = "Windows Registry" Then
+                ObjMyClsAutoRun.DelRunValue(Item.SubItems(2).Text, Item.SubItems(4).Text, Item.Text)
+            ElseIf Item.SubItems(1).Text = "Registry Load" Then
+                ObjMyClsAutoRun.delLoadItem(Item.SubItems(2).Text, Item.SubItems(3).Text)
+            Else
+                ObjMyClsAutoRun.DelStartupItem(Item.SubItems(2).Text)
+            End If
+        Next
+        livAutoRun.Items.Clear()
+        InitAutoRun()
+    End Sub
 End Class

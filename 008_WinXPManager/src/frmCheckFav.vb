@@ -45,7 +45,7 @@ Public Class frmCheckFav
         Dim ObjMyClsCheckFavorites As New MyCls.MyClsCheckFavorites
         ObjMyClsCheckFavorites.GetURLFile(Me.livCheckFav, ILFavIE, "*.url")
 
-        ObjfrmMain.txtStatus.Text = "Total " & livCheckFav.Items.Count & " favorite entries."
+        ObjfrmMain.BIStatus.Text = "Total " & livCheckFav.Items.Count & " favorite entries."
     End Sub
 
     Private Sub btnCheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCheck.Click
@@ -68,9 +68,9 @@ Public Class frmCheckFav
                 btnCheck.Text = "Stop Check"
                 btnIPtoDisk.Enabled = True
 
-                ObjfrmMain.MainPB.Maximum = livCheckFav.Items.Count
-                ObjfrmMain.MainPB.Visible = True
-                ObjfrmMain.txtStatus.Text = "Checking the URls in Favorites...."
+                ObjfrmMain.ProgressBarItem1.Maximum = livCheckFav.Items.Count
+                ObjfrmMain.ProgressBarItem1.Visible = True
+                ObjfrmMain.BIStatus.Text = "Checking the URls in Favorites...."
                 Application.DoEvents()
 
                 CheckFavThread = New Thread(AddressOf StartCheck)
@@ -87,9 +87,9 @@ Public Class frmCheckFav
             Loop
 
             btnCheck.Text = "Start Check"
-            ObjfrmMain.MainPB.Value() = 0
-            ObjfrmMain.MainPB.Visible = False
-            ObjfrmMain.txtStatus.Text = "Checking Aborted."
+            ObjfrmMain.ProgressBarItem1.Value() = 0
+            ObjfrmMain.ProgressBarItem1.Visible = False
+            ObjfrmMain.BIStatus.Text = "Checking Aborted."
             Application.DoEvents()
         End If
     End Sub
@@ -142,16 +142,16 @@ Public Class frmCheckFav
 
                 ' Only tested rows advance the bar. On a rerun it stops short of the Maximum,
                 ' which was set to the full item count.
-                ObjfrmMain.MainPB.Value() += 1
+                ObjfrmMain.ProgressBarItem1.Value() += 1
                 objfile.Selected = False
                 Application.DoEvents()
             End If
         Next
 
         btnCheck.Text = "Start Check"
-        ObjfrmMain.MainPB.Value() = 0
-        ObjfrmMain.MainPB.Visible = False
-        ObjfrmMain.txtStatus.Text = "The URls in Favorites have been checked."
+        ObjfrmMain.ProgressBarItem1.Value() = 0
+        ObjfrmMain.ProgressBarItem1.Visible = False
+        ObjfrmMain.BIStatus.Text = "The URls in Favorites have been checked."
         Application.DoEvents()
     End Sub
 

@@ -11,7 +11,7 @@ Public Class frmClearFile
     ''' </summary>
     Dim ObjfrmSetClearFile As New frmClearFileSet
     ''' <summary>
-    ''' The form writes to ObjfrmMain.txtStatus when scanning and deleting, so this shared field
+    ''' The form writes to ObjfrmMain.BIStatus when scanning and deleting, so this shared field
     ''' must be set before either runs.
     ''' </summary>
     Public Shared ObjfrmMain As frmMain
@@ -132,7 +132,7 @@ Public Class frmClearFile
 
         BtnStartStop.Text = "Start Search"
         BtnChangeSet.Enabled = True
-        ObjfrmMain.txtStatus.Text = "Searching completed! " & CalResultShow()
+        ObjfrmMain.BIStatus.Text = "Searching completed! " & CalResultShow()
         Me.LivDrv.Enabled = True
         picSearchFile.Visible = False
         MyClsListViewSet.EnDisButton(livScanFile, BtnSelectAll, BtnUnSelectAll, BtnDel)
@@ -171,7 +171,7 @@ Public Class frmClearFile
             picSearchFile.Visible = False
             MyClsListViewSet.EnDisButton(livScanFile, BtnSelectAll, BtnUnSelectAll, BtnDel)
 
-            ObjfrmMain.txtStatus.Text = "Searching has been stoped! " & CalResultShow()
+            ObjfrmMain.BIStatus.Text = "Searching has been stoped! " & CalResultShow()
         End If
     End Sub
 
@@ -197,7 +197,7 @@ Public Class frmClearFile
 
     Private Sub BtnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDel.Click
         Cursor = Cursors.WaitCursor
-        ObjfrmMain.txtStatus.Text = "Deleting files..."
+        ObjfrmMain.BIStatus.Text = "Deleting files..."
 
         Dim count, RetValue As Short
         Dim deletesize As Double
@@ -228,7 +228,7 @@ Public Class frmClearFile
                         ' Fix file use by other application can't delete bug '2003-12-4
                     End Try
                     Application.DoEvents()
-                    ObjfrmMain.txtStatus.Text = "Deleting files... , " & count & " files deleted."
+                    ObjfrmMain.BIStatus.Text = "Deleting files... , " & count & " files deleted."
                 Next
             End If
         ElseIf action = "Recycle" Then
@@ -250,7 +250,7 @@ Public Class frmClearFile
                         ' Fix file use by other application can't delete bug '2003-12-4
                     End Try
                     Application.DoEvents()
-                    ObjfrmMain.txtStatus.Text = "Deleting files... , " & count & " files deleted."
+                    ObjfrmMain.BIStatus.Text = "Deleting files... , " & count & " files deleted."
                 Next
             End If
         Else
@@ -272,12 +272,12 @@ Public Class frmClearFile
                         Application.DoEvents()
                     End Try
                     Application.DoEvents()
-                    ObjfrmMain.txtStatus.Text = "Deleting files... , " & count & " files deleted."
+                    ObjfrmMain.BIStatus.Text = "Deleting files... , " & count & " files deleted."
                 Next
             End If
         End If
 
-        ObjfrmMain.txtStatus.Text = "Completed, " & count & " files deleted."
+        ObjfrmMain.BIStatus.Text = "Completed, " & count & " files deleted."
         count = 0
         ' deletesize is summed from the KB column, so dividing by 1024 passes MB. For example,
         ' 3072 KB gives 3.

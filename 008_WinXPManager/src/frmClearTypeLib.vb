@@ -31,7 +31,7 @@ Public Class frmClearTypeLib
         Me.btnAnalyze.Enabled = True
         Me.Cursor = Cursors.Default
         ' ObjfrmMain must be assigned before Analyze is clicked.
-        ObjfrmMain.txtStatus.Text = "Analyzing OLE completed!"
+        ObjfrmMain.BIStatus.Text = "Analyzing OLE completed!"
         MessageBox.Show("Analyzing OLE completed!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
     Private Sub btnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDel.Click

@@ -97,8 +97,7 @@ Public Class frmMsgSender
 
     '查找在LAN中存在的电脑
     Private Sub picFindLAN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picFindLAN.Click
-        ' This local variable hides the ObjMyClsNet field and has a different type.
-        Dim ObjMyClsNet As New MyCls.MyClsMessenger
+        Dim ObjMyClsNet As New MyCls.MyClsNet
         cboNameOrIP.Text = ObjMyClsNet.GetBrowseNetworkWorkstation
     End Sub
 
@@ -311,7 +310,7 @@ Public Class frmMsgSender
         ' controls are restored and the stop flag is cleared.
         intChecking -= CType(1, Short)
         currentID += CType(1, Short)
-        ObjfrmMain.MainPB.Value = currentID
+        ObjfrmMain.ProgressBarItem1.Value = currentID
 
         Application.DoEvents()
 
@@ -324,13 +323,13 @@ Public Class frmMsgSender
 
     Private Sub btnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSend.Click
         If Not FillIsRight() Then Exit Sub
-        ObjfrmMain.txtStatus.Text = "Sending Messages..."
+        ObjfrmMain.BIStatus.Text = "Sending Messages..."
         If rbIP.Checked = True Then
             ' With an empty list nothing is disabled, so the form stays idle.
             If livReceiver.Items.Count = 0 Then
                 btnSend.Text = "Send Message"
                 MessageBox.Show("No Receivers", "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                ObjfrmMain.txtStatus.Text = "No Receivers!"
+                ObjfrmMain.BIStatus.Text = "No Receivers!"
                 Exit Sub
             End If
 
@@ -364,7 +363,7 @@ Public Class frmMsgSender
                 MyClsOther.MyClsRegConfig.WriteRegConfig("MuiMessUser", ArrTemp)
             End If
             btnSend.Text = "Send Message"
-            ObjfrmMain.txtStatus.Text = "Sending Message Completed!"
+            ObjfrmMain.BIStatus.Text = "Sending Message Completed!"
             MessageBox.Show(result, "Result", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
@@ -374,7 +373,7 @@ Public Class frmMsgSender
             ObjMsgSend = New MyCls.MsgSend(txtProxyServe.Text, "255.255.255.255", txtSender.Text, txtMessage.Text)
             Dim result As String = CStr(ObjMsgSend.sendMsg())
             btnSend.Text = "Send Message"
-            ObjfrmMain.txtStatus.Text = "Sending Message Completed!"
+            ObjfrmMain.BIStatus.Text = "Sending Message Completed!"
             MessageBox.Show(result, "Result", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
@@ -396,9 +395,9 @@ Public Class frmMsgSender
         currentID = 0
         intChecking = 0
         btnSend.Text = "Stop"
-        ObjfrmMain.ListBar1.Enabled = False
-        ObjfrmMain.MainPB.Visible = True
-        ObjfrmMain.MainPB.Maximum = TotalItemCount
+        ObjfrmMain.SideBar1.Enabled = False
+        ObjfrmMain.ProgressBarItem1.Visible = True
+        ObjfrmMain.ProgressBarItem1.Maximum = TotalItemCount
     End Sub
 
     Private Sub enableControls()
@@ -411,10 +410,10 @@ Public Class frmMsgSender
         btnSend.Text = "Send Message"
         cBlnStarted = False
         cBlnStop = False
-        ObjfrmMain.ListBar1.Enabled = True
-        ObjfrmMain.MainPB.Value = 0
-        ObjfrmMain.MainPB.Visible = False
-        ObjfrmMain.txtStatus.Text = "Sending Message Completed."
+        ObjfrmMain.SideBar1.Enabled = True
+        ObjfrmMain.ProgressBarItem1.Value = 0
+        ObjfrmMain.ProgressBarItem1.Visible = False
+        ObjfrmMain.BIStatus.Text = "Sending Message Completed."
         System.Windows.Forms.Application.DoEvents()
     End Sub
 
@@ -453,5 +452,32 @@ Public Class frmMsgSender
             ObjMyClsNet.EnableMessanger()
             MessageBox.Show("Messenger Service enabled! Restart to take effect.", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
+    End Sub
+    ' 每个接收者发送 nudTimes 次,最多 ThreadNum 个线程同时发送,结果经 writeListView 显示;cBlnStop 时不再开始新的发送
+    Private Sub RunSendMsg()
+        Dim Sends As New Queue(Of Int16)
+        For t As Integer = 1 To CInt(nudTimes.Value)
+            For i As Int16 = 0 To CType(livReceiver.Items.Count - 1, Int16)
+                Sends.Enqueue(i)
+            Next
+        Next
+        Dim strProxy As String = txtProxyServe.Text, strSender As String = txtSender.Text, strMessage As String = txtMessage.Text
+        For n As Integer = 1 To ThreadNum
+            Dim SendThread As New Threading.Thread(Sub()
+                Do
+                    Dim i As Int16
+                    SyncLock Sends
+                        If Sends.Count = 0 Then Exit Do
+                        i = Sends.Dequeue()
+                    End SyncLock
+                    Dim strTo As String = CStr(Me.Invoke(New Func(Of String)(Function() livReceiver.Items(i).Text)))
+                    Dim result As String = "Stopped"
+                    If Not cBlnStop Then result = New MyCls.MsgSend(strProxy, strTo, strSender, strMessage).sendMsg()
+                    Me.Invoke(New Action(Sub() writeListView(i, result)))
+                Loop
+            End Sub)
+            SendThread.IsBackground = True
+            SendThread.Start()
+        Next
     End Sub
 End Class

@@ -163,10 +163,10 @@ Public Class frmScanReg
         End If
 
         Me.Cursor = Cursors.WaitCursor
-        ObjfrmMain.txtStatus.Text = "Deleting, please wait..."
+        ObjfrmMain.BIStatus.Text = "Deleting, please wait..."
         ObjMyClsScanReg.DelListViewItem(livScanResult)
         Application.DoEvents()
-        ObjfrmMain.txtStatus.Text = "The select entries have been deleted!"
+        ObjfrmMain.BIStatus.Text = "The select entries have been deleted!"
         ' Recomputes the button states for the rows that remain after deletion.
         proButton()
         Me.Cursor = Cursors.Default
@@ -218,11 +218,11 @@ Public Class frmScanReg
             btnRestore.Enabled = True
             blnStart = True
             proButton()
-            ObjfrmMain.txtStatus.Text = "Searching Stoped, " & ScanResuslt()
+            ObjfrmMain.BIStatus.Text = "Searching Stoped, " & ScanResuslt()
         End If
         If blnCompleted Then
             BtnStartStop.Text = "Start Search"
-            ObjfrmMain.txtStatus.Text = "Searching completed, " & ScanResuslt()
+            ObjfrmMain.BIStatus.Text = "Searching completed, " & ScanResuslt()
             proButton()
             blnCompleted = False
         End If
@@ -266,7 +266,7 @@ Public Class frmScanReg
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Dim strBackupFile As String = .FileName
                 .Dispose()
-                ObjfrmMain.txtStatus.Text = "Backing up Registry, please wait..."
+                ObjfrmMain.BIStatus.Text = "Backing up Registry, please wait..."
                 Application.DoEvents()
                 Me.Cursor = Cursors.WaitCursor
                 Try
@@ -286,7 +286,7 @@ Public Class frmScanReg
                     MyClsOther.MyClsRegConfig.WriteRegConfig("BackupRegPath", IO.Path.GetDirectoryName(strBackupFile))
                     ' Once this is set, Delete no longer asks for a backup.
                     blnRegBackuped = True
-                    ObjfrmMain.txtStatus.Text = "Backing up Registry successfully!"
+                    ObjfrmMain.BIStatus.Text = "Backing up Registry successfully!"
                     Dim drResult As DialogResult
                     drResult = MessageBox.Show("Backing up Registry successfully, do you want to view the backup file?", "Finish", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
                     If drResult = Windows.Forms.DialogResult.Yes Then Process.Start(IO.Path.GetDirectoryName(strBackupFile))
@@ -313,7 +313,7 @@ Public Class frmScanReg
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Dim strResFile As String = .FileName
                 .Dispose()
-                ObjfrmMain.txtStatus.Text = "Restoring Registry, please wait..."
+                ObjfrmMain.BIStatus.Text = "Restoring Registry, please wait..."
                 Application.DoEvents()
                 Me.Cursor = Cursors.WaitCursor
                 Try
@@ -321,7 +321,7 @@ Public Class frmScanReg
                     ' Shell leads to the failure message.
                     Shell(MyCls.MyClsSysInfo.GetWinPath & "\regedit.exe /s """ & strResFile & """", AppWinStyle.NormalFocus, True)
                     MessageBox.Show("Registry has been restored!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    ObjfrmMain.txtStatus.Text = "Registry has been restored!"
+                    ObjfrmMain.BIStatus.Text = "Registry has been restored!"
                 Catch
                     MessageBox.Show("Cannot restore Registry!", "Fail", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
