@@ -769,6 +769,596 @@ Partial Module MyCls
                 MyClsBlnREG_DWORD.SetRegValue("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "PersistBrowsers", Value)
             End Set
         End Property
+#Region "资源管理器"
+        Private Const EXP As String = "Software\Microsoft\Windows\CurrentVersion\Explorer"
+        Private Const ADV As String = EXP & "\Advanced"
+        Private Const POL As String = "Software\Microsoft\Windows\CurrentVersion\Policies\Explorer"
+        ''' <summary>
+        ''' NTFS 压缩(AltColor)或加密(AltEncryptionColor)文件的显示颜色(REG_BINARY R,G,B,0);未设置时为系统默认的蓝色/绿色
+        ''' </summary>
+        Default Public Property Item(ByVal ColorName As String) As Color
+            Get
+                Try
+                    Dim b() As Byte = Registry.CurrentUser.OpenSubKey(EXP).GetValue(ColorName)
+                    Return Color.FromArgb(b(0), b(1), b(2))
+                Catch
+                    If ColorName = "AltColor" Then Return Color.Blue Else Return Color.Green
+                End Try
+            End Get
+            Set(ByVal Value As Color)
+                Registry.CurrentUser.CreateSubKey(EXP).SetValue(ColorName, New Byte() {Value.R, Value.G, Value.B, 0}, RegistryValueKind.Binary)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 单击模式下文件或文件夹的链接颜色("R G B");未设置时为系统默认的深蓝
+        ''' </summary>
+        Public Property HotTracking() As Color
+            Get
+                MainRK = Registry.CurrentUser
+                Dim s() As String = MyClsREG_SZ.GetRegValue("Control Panel\Colors", "HotTrackingColor").Split(" "c)
+                If s.Length < 3 Then Return Color.FromArgb(0, 0, 128)
+                Return Color.FromArgb(CInt(s(0)), CInt(s(1)), CInt(s(2)))
+            End Get
+            Set(ByVal Value As Color)
+                MainRK = Registry.CurrentUser
+                MyClsREG_SZ.SetRegValue("Control Panel\Colors", "HotTrackingColor", Value.R & " " & Value.G & " " & Value.B)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 记住 1000 个(默认 400 个)文件夹的视图设置
+        ''' </summary>
+        Public Property ShellNoRoam() As Boolean
+            Get
+                MainRK = Registry.CurrentUser
+                Return CStr(MyClsREG_DWORD.GetRegValue("Software\Microsoft\Windows\ShellNoRoam", "BagMRU Size")) = "1000"
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.CurrentUser
+                MyClsREG_DWORD.SetRegValue("Software\Microsoft\Windows\ShellNoRoam", "BagMRU Size", IIf(Value, 1000, 400))
+            End Set
+        End Property
+        ''' <summary>
+        ''' 浏览器自动文本完成
+        ''' </summary>
+        Public Property AppendCompletion() As Boolean
+            Get
+                MainRK = Registry.CurrentUser
+                Return MyClsBlnREG_SZ.RegIsSeted(EXP & "\AutoComplete", "Append Completion", "yes")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.CurrentUser
+                MyClsBlnREG_SZ.SetRegValue(EXP & "\AutoComplete", "Append Completion", "yes", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 驱动器盘符的位置:0 默认,1 网络驱动器盘符在前,4 所有盘符在前,2 不显示
+        ''' </summary>
+        Public Property ShowDriveLettersFirst() As Integer
+            Get
+                MainRK = Registry.CurrentUser
+                Return CInt(MyClsREG_DWORD.GetRegValue(EXP, "ShowDriveLettersFirst"))
+            End Get
+            Set(ByVal Value As Integer)
+                MainRK = Registry.CurrentUser
+                MyClsREG_DWORD.SetRegValue(EXP, "ShowDriveLettersFirst", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 缩略图尺寸(像素)
+        ''' </summary>
+        Public Property ThumbnailSize() As Integer
+            Get
+                MainRK = Registry.CurrentUser
+                Return CInt(MyClsREG_DWORD.GetRegValue(EXP, "ThumbnailSize"))
+            End Get
+            Set(ByVal Value As Integer)
+                MainRK = Registry.CurrentUser
+                MyClsREG_DWORD.SetRegValue(EXP, "ThumbnailSize", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 缩略图质量(百分比)
+        ''' </summary>
+        Public Property ThumbnailQuality() As Integer
+            Get
+                MainRK = Registry.CurrentUser
+                Return CInt(MyClsREG_DWORD.GetRegValue(EXP, "ThumbnailQuality"))
+            End Get
+            Set(ByVal Value As Integer)
+                MainRK = Registry.CurrentUser
+                MyClsREG_DWORD.SetRegValue(EXP, "ThumbnailQuality", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 不生成 Thumbs.db
+        ''' </summary>
+        Public Property DisableThumbnailCache() As Boolean
+            Get
+                MainRK = Registry.CurrentUser
+                Return MyClsBlnREG_DWORD.RegIsSeted(ADV, "DisableThumbnailCache")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.CurrentUser
+                MyClsBlnREG_DWORD.SetRegValue(ADV, "DisableThumbnailCache", Value)
+            End Set
+        End Property
+#End Region
+#Region "开始菜单"
+        ''' <summary>
+        ''' 菜单显示延迟(毫秒)
+        ''' </summary>
+        Public Property MenuShowDelay() As String
+            Get
+                MainRK = Registry.CurrentUser
+                Return MyClsREG_SZ.GetRegValue("Control Panel\Desktop", "MenuShowDelay")
+            End Get
+            Set(ByVal Value As String)
+                MainRK = Registry.CurrentUser
+                MyClsREG_SZ.SetRegValue("Control Panel\Desktop", "MenuShowDelay", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 开始菜单项目是否显示(Explorer\Advanced 下的 DWORD,0 为不显示,显示时写入 ShowValue)
+        ''' </summary>
+        Public Property ShowSMItems(ByVal ValueName As String, ByVal ShowValue As Integer) As Boolean
+            Get
+                MainRK = Registry.CurrentUser
+                Dim obj As Object = MyClsREG_DWORD.GetRegValue(ADV, ValueName)
+                Return obj IsNot Nothing AndAlso CInt(obj) <> 0
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.CurrentUser
+                MyClsREG_DWORD.SetRegValue(ADV, ValueName, IIf(Value, ShowValue, 0))
+            End Set
+        End Property
+        ''' <summary>
+        ''' 开始菜单的"No…"类策略(所有程序、注销、关机)
+        ''' </summary>
+        Public Property ShowSMOtherItems(ByVal ValueName As String) As Boolean
+            Get
+                MainRK = Registry.CurrentUser
+                Return MyClsBlnREG_DWORD.RegIsSeted(POL, ValueName)
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.CurrentUser
+                MyClsBlnREG_DWORD.SetRegValue(POL, ValueName, Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 开始菜单顶部不显示用户名
+        ''' </summary>
+        Public Property NoUserNameInStartMenu() As Boolean
+            Get
+                Return ShowSMOtherItems("NoUserNameInStartMenu")
+            End Get
+            Set(ByVal Value As Boolean)
+                ShowSMOtherItems("NoUserNameInStartMenu") = Value
+            End Set
+        End Property
+        ''' <summary>
+        ''' 不显示常用程序列表
+        ''' </summary>
+        Public Property NoStartMenuMFUprogramsList() As Boolean
+            Get
+                Return ShowSMOtherItems("NoStartMenuMFUprogramsList")
+            End Get
+            Set(ByVal Value As Boolean)
+                ShowSMOtherItems("NoStartMenuMFUprogramsList") = Value
+            End Set
+        End Property
+        ''' <summary>
+        ''' 禁止在开始菜单中拖拽及右击
+        ''' </summary>
+        Public Property NoChangeStartMenu() As Boolean
+            Get
+                Return ShowSMOtherItems("NoChangeStartMenu")
+            End Get
+            Set(ByVal Value As Boolean)
+                ShowSMOtherItems("NoChangeStartMenu") = Value
+            End Set
+        End Property
+        ''' <summary>
+        ''' 单列(滚动)显示所有程序
+        ''' </summary>
+        Public Property Start_ScrollPrograms() As Boolean
+            Get
+                MainRK = Registry.CurrentUser
+                Return MyClsBlnREG_DWORD.RegIsSeted(ADV, "Start_ScrollPrograms")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.CurrentUser
+                MyClsBlnREG_DWORD.SetRegValue(ADV, "Start_ScrollPrograms", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 禁止更改"我的文档"的位置
+        ''' </summary>
+        Public Property DisablePersonalDirChange() As Boolean
+            Get
+                Return ShowSMOtherItems("DisablePersonalDirChange")
+            End Get
+            Set(ByVal Value As Boolean)
+                ShowSMOtherItems("DisablePersonalDirChange") = Value
+            End Set
+        End Property
+        ''' <summary>
+        ''' 菜单平滑卷动
+        ''' </summary>
+        Public Property SmoothScroll() As Boolean
+            Get
+                MainRK = Registry.CurrentUser
+                Return MyClsBlnREG_DWORD.RegIsSeted("Control Panel\Desktop", "SmoothScroll")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.CurrentUser
+                MyClsBlnREG_DWORD.SetRegValue("Control Panel\Desktop", "SmoothScroll", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 关闭菜单动画(UserPreferencesMask 第 1 位清零);与 MyClsSysSpeed.MinAnimate(窗口动画)不同
+        ''' </summary>
+        Public Property MinAnimate() As Boolean
+            Get
+                Try
+                    Dim b() As Byte = Registry.CurrentUser.OpenSubKey("Control Panel\Desktop").GetValue("UserPreferencesMask")
+                    Return (b(0) And 2) = 0
+                Catch
+                    Return False
+                End Try
+            End Get
+            Set(ByVal Value As Boolean)
+                Dim rk As RegistryKey = Registry.CurrentUser.CreateSubKey("Control Panel\Desktop")
+                ' 未设置时取 Windows 的默认掩码 0x80003E9E
+                Dim b() As Byte = rk.GetValue("UserPreferencesMask", New Byte() {&H9E, &H3E, 0, &H80})
+                If Value Then b(0) = b(0) And Not CByte(2) Else b(0) = b(0) Or CByte(2)
+                rk.SetValue("UserPreferencesMask", b, RegistryValueKind.Binary)
+            End Set
+        End Property
+        ''' <summary>
+        ''' "我最近的文档"保存的项目数(0 为未设置,系统默认 15)
+        ''' </summary>
+        Public Property MaxRecentDocs() As Byte
+            Get
+                MainRK = Registry.CurrentUser
+                Return CType(MyClsREG_DWORD.GetRegValue(POL, "MaxRecentDocs"), Byte)
+            End Get
+            Set(ByVal Value As Byte)
+                MainRK = Registry.CurrentUser
+                MyClsREG_DWORD.SetRegValue(POL, "MaxRecentDocs", Value)
+            End Set
+        End Property
+#End Region
+#Region "桌面"
+        ''' <summary>
+        ''' 桌面右下角显示版本号
+        ''' </summary>
+        Public Property PaintDesktopVersion() As Boolean
+            Get
+                MainRK = Registry.CurrentUser
+                Return MyClsBlnREG_DWORD.RegIsSeted("Control Panel\Desktop", "PaintDesktopVersion")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.CurrentUser
+                MyClsBlnREG_DWORD.SetRegValue("Control Panel\Desktop", "PaintDesktopVersion", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 去掉快捷方式的小箭头(删除 HKCR\lnkfile 的 IsShortcut)
+        ''' </summary>
+        Public Property NoIsShortcut() As Boolean
+            Get
+                Try
+                    Return Registry.ClassesRoot.OpenSubKey("lnkfile").GetValue("IsShortcut") Is Nothing
+                Catch
+                End Try
+            End Get
+            Set(ByVal Value As Boolean)
+                Try
+                    If Value Then
+                        Registry.ClassesRoot.OpenSubKey("lnkfile", True).DeleteValue("IsShortcut", False)
+                    Else
+                        Registry.ClassesRoot.OpenSubKey("lnkfile", True).SetValue("IsShortcut", "")
+                    End If
+                Catch
+                End Try
+            End Set
+        End Property
+        ''' <summary>
+        ''' 新建快捷方式不加"快捷方式"字样(Explorer 的 link = 00 00 00 00)
+        ''' </summary>
+        Public Property Link() As Boolean
+            Get
+                Try
+                    Dim b() As Byte = Registry.CurrentUser.OpenSubKey(EXP).GetValue("link")
+                    Return b(0) = 0
+                Catch
+                    Return False
+                End Try
+            End Get
+            Set(ByVal Value As Boolean)
+                If Value Then
+                    Registry.CurrentUser.CreateSubKey(EXP).SetValue("link", New Byte() {0, 0, 0, 0}, RegistryValueKind.Binary)
+                Else
+                    Registry.CurrentUser.CreateSubKey(EXP).DeleteValue("link", False)
+                End If
+            End Set
+        End Property
+        ''' <summary>
+        ''' 禁止快捷方式显示提示(ShowInfoTip = 0)
+        ''' </summary>
+        Public Property ShowInfoTip() As Boolean
+            Get
+                MainRK = Registry.CurrentUser
+                Return MyClsBlnREG_DWORD.RegIsSeted(True, ADV, "ShowInfoTip")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.CurrentUser
+                MyClsBlnREG_DWORD.SetRegValue(True, ADV, "ShowInfoTip", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 禁止更改墙纸
+        ''' </summary>
+        Public Property NoChangingWallPaper() As Boolean
+            Get
+                MainRK = Registry.CurrentUser
+                Return MyClsBlnREG_DWORD.RegIsSeted("Software\Microsoft\Windows\CurrentVersion\Policies\ActiveDesktop", "NoChangingWallPaper")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.CurrentUser
+                MyClsBlnREG_DWORD.SetRegValue("Software\Microsoft\Windows\CurrentVersion\Policies\ActiveDesktop", "NoChangingWallPaper", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 隐藏桌面图标
+        ''' </summary>
+        Public Property NoDesktop() As Boolean
+            Get
+                Return ShowSMOtherItems("NoDesktop")
+            End Get
+            Set(ByVal Value As Boolean)
+                ShowSMOtherItems("NoDesktop") = Value
+            End Set
+        End Property
+        ''' <summary>
+        ''' 屏蔽桌面清理向导
+        ''' </summary>
+        Public Property NoDesktopCleanupWizard() As Boolean
+            Get
+                Return ShowSMOtherItems("NoDesktopCleanupWizard")
+            End Get
+            Set(ByVal Value As Boolean)
+                ShowSMOtherItems("NoDesktopCleanupWizard") = Value
+            End Set
+        End Property
+        ''' <summary>
+        ''' 禁用"显示"控制面板
+        ''' </summary>
+        Public Property NoDispCPL() As Boolean
+            Get
+                MainRK = Registry.CurrentUser
+                Return MyClsBlnREG_DWORD.RegIsSeted("Software\Microsoft\Windows\CurrentVersion\Policies\System", "NoDispCPL")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.CurrentUser
+                MyClsBlnREG_DWORD.SetRegValue("Software\Microsoft\Windows\CurrentVersion\Policies\System", "NoDispCPL", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 退出时不保存桌面设置
+        ''' </summary>
+        Public Property NoSaveSettings() As Boolean
+            Get
+                Return ShowSMOtherItems("NoSaveSettings")
+            End Get
+            Set(ByVal Value As Boolean)
+                ShowSMOtherItems("NoSaveSettings") = Value
+            End Set
+        End Property
+        ''' <summary>
+        ''' 桌面与资源管理器使用独立进程
+        ''' </summary>
+        Public Property DesktopProcess() As Boolean
+            Get
+                MainRK = Registry.CurrentUser
+                Return MyClsBlnREG_DWORD.RegIsSeted(EXP, "DesktopProcess")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.CurrentUser
+                MyClsBlnREG_DWORD.SetRegValue(EXP, "DesktopProcess", Value)
+            End Set
+        End Property
+#End Region
+#Region "任务栏和通知区域"
+        ''' <summary>
+        ''' 缩小任务栏按钮(WindowMetrics 的 MinWidth)
+        ''' </summary>
+        Public Property MinWidth() As Boolean
+            Get
+                MainRK = Registry.CurrentUser
+                Return MyClsBlnREG_SZ.RegIsSeted("Control Panel\Desktop\WindowMetrics", "MinWidth", "-255")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.CurrentUser
+                MyClsBlnREG_SZ.SetRegValue("Control Panel\Desktop\WindowMetrics", "MinWidth", "-255", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 禁用"分组相似任务栏按钮"(TaskbarGlomming = 0)
+        ''' </summary>
+        Public Property TaskbarGlomming() As Boolean
+            Get
+                MainRK = Registry.CurrentUser
+                Return MyClsBlnREG_DWORD.RegIsSeted(True, ADV, "TaskbarGlomming")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.CurrentUser
+                MyClsBlnREG_DWORD.SetRegValue(True, ADV, "TaskbarGlomming", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 显示通知区域的所有图标
+        ''' </summary>
+        Public Property NoAutoTrayNotify() As Boolean
+            Get
+                Return ShowSMOtherItems("NoAutoTrayNotify")
+            End Get
+            Set(ByVal Value As Boolean)
+                ShowSMOtherItems("NoAutoTrayNotify") = Value
+            End Set
+        End Property
+        ''' <summary>
+        ''' 禁用"锁定任务栏"
+        ''' </summary>
+        Public Property LockTaskbar() As Boolean
+            Get
+                Return ShowSMOtherItems("LockTaskbar")
+            End Get
+            Set(ByVal Value As Boolean)
+                ShowSMOtherItems("LockTaskbar") = Value
+            End Set
+        End Property
+        ''' <summary>
+        ''' 取消气球提示
+        ''' </summary>
+        Public Property NoSMBalloonTip() As Boolean
+            Get
+                Return ShowSMOtherItems("NoSMBalloonTip")
+            End Get
+            Set(ByVal Value As Boolean)
+                ShowSMOtherItems("NoSMBalloonTip") = Value
+            End Set
+        End Property
+        ''' <summary>
+        ''' 隐藏时钟
+        ''' </summary>
+        Public Property HideClock() As Boolean
+            Get
+                Return ShowSMOtherItems("HideClock")
+            End Get
+            Set(ByVal Value As Boolean)
+                ShowSMOtherItems("HideClock") = Value
+            End Set
+        End Property
+        ''' <summary>
+        ''' 隐藏通知区域的所有图标
+        ''' </summary>
+        Public Property NoTrayItemsDisplay() As Boolean
+            Get
+                Return ShowSMOtherItems("NoTrayItemsDisplay")
+            End Get
+            Set(ByVal Value As Boolean)
+                ShowSMOtherItems("NoTrayItemsDisplay") = Value
+            End Set
+        End Property
+        ''' <summary>
+        ''' 任务栏不显示工具栏
+        ''' </summary>
+        Public Property NoToolbarsOnTaskbar() As Boolean
+            Get
+                Return ShowSMOtherItems("NoToolbarsOnTaskbar")
+            End Get
+            Set(ByVal Value As Boolean)
+                ShowSMOtherItems("NoToolbarsOnTaskbar") = Value
+            End Set
+        End Property
+        ''' <summary>
+        ''' 开始分组所需的窗口数
+        ''' </summary>
+        Public Property TaskbarGroupSize() As Integer
+            Get
+                MainRK = Registry.CurrentUser
+                Return CInt(MyClsREG_DWORD.GetRegValue(ADV, "TaskbarGroupSize"))
+            End Get
+            Set(ByVal Value As Integer)
+                MainRK = Registry.CurrentUser
+                MyClsREG_DWORD.SetRegValue(ADV, "TaskbarGroupSize", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 屏蔽任务栏及开始按钮的右键菜单
+        ''' </summary>
+        Public Property NoTrayContextMenu() As Boolean
+            Get
+                Return ShowSMOtherItems("NoTrayContextMenu")
+            End Get
+            Set(ByVal Value As Boolean)
+                ShowSMOtherItems("NoTrayContextMenu") = Value
+            End Set
+        End Property
+        ''' <summary>
+        ''' 不在通知区域显示音量图标(HideSCAVolume)
+        ''' </summary>
+        Public Property ShowVolumeIcon() As Boolean
+            Get
+                Return ShowSMOtherItems("HideSCAVolume")
+            End Get
+            Set(ByVal Value As Boolean)
+                ShowSMOtherItems("HideSCAVolume") = Value
+            End Set
+        End Property
+        ''' <summary>
+        ''' ALT+TAB 窗口的行数
+        ''' </summary>
+        Public Property CoolSwitchRows() As String
+            Get
+                MainRK = Registry.CurrentUser
+                Return MyClsREG_SZ.GetRegValue("Control Panel\Desktop", "CoolSwitchRows")
+            End Get
+            Set(ByVal Value As String)
+                MainRK = Registry.CurrentUser
+                MyClsREG_SZ.SetRegValue("Control Panel\Desktop", "CoolSwitchRows", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' ALT+TAB 窗口的列数
+        ''' </summary>
+        Public Property CoolSwitchColumns() As String
+            Get
+                MainRK = Registry.CurrentUser
+                Return MyClsREG_SZ.GetRegValue("Control Panel\Desktop", "CoolSwitchColumns")
+            End Get
+            Set(ByVal Value As String)
+                MainRK = Registry.CurrentUser
+                MyClsREG_SZ.SetRegValue("Control Panel\Desktop", "CoolSwitchColumns", Value)
+            End Set
+        End Property
+        ''' <summary>
+        ''' 把时间格式(International 的 sTimeFormat)分成引号中的文字说明及时间格式
+        ''' </summary>
+        Public Sub GetsTimeFormat(ByVal txtText As TextBox, ByVal cboFormat As ComboBox)
+            MainRK = Registry.CurrentUser
+            Dim s As String = MyClsREG_SZ.GetRegValue("Control Panel\International", "sTimeFormat")
+            If s.StartsWith("'") AndAlso s.IndexOf("'", 1) > 0 Then
+                txtText.Text = s.Substring(1, s.IndexOf("'", 1) - 1)
+                s = s.Substring(s.IndexOf("'", 1) + 1).Trim
+            Else
+                txtText.Text = ""
+            End If
+            cboFormat.Text = s
+        End Sub
+        ''' <summary>
+        ''' 文字说明(加引号)+ 时间格式写入 sTimeFormat
+        ''' </summary>
+        Public Sub SetsTimeFormat(ByVal strText As String, ByVal strFormat As String)
+            MainRK = Registry.CurrentUser
+            If strText <> "" Then strFormat = "'" & strText & "' " & strFormat
+            MyClsREG_SZ.SetRegValue("Control Panel\International", "sTimeFormat", strFormat)
+        End Sub
+#End Region
+        ''' <summary>
+        ''' 登录画面的背景图(.DEFAULT 用户的墙纸)
+        ''' </summary>
+        Public Property WinlogonWallpaper() As String
+            Get
+                MainRK = Registry.Users
+                Return MyClsREG_SZ.GetRegValue(".DEFAULT\Control Panel\Desktop", "Wallpaper")
+            End Get
+            Set(ByVal Value As String)
+                MainRK = Registry.Users
+                MyClsREG_SZ.SetRegValue(".DEFAULT\Control Panel\Desktop", "Wallpaper", Value)
+            End Set
+        End Property
     End Class
 #End Region
 

@@ -98,7 +98,7 @@ Partial Public Class frmSysPerSet
 #End Region
 #Region "个性化设定-事件"
 #Region "设定-事件"
-    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         With ObjMyClsPersonalSet
             '系统信息-----------------------------------------------------
             If chkCaretWidth.Checked Then .CaretWidth = CByte(nudCaretWidth.Value)
@@ -128,7 +128,7 @@ Partial Public Class frmSysPerSet
         SaveAsk()
     End Sub
 
-    Private Sub btnRePerSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRePerSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRePerSet.Click
         Dim iRet As Integer
         ' MessageBox.Show returns a DialogResult, and its Yes and No values equal the MsgBoxResult
         ' ones. Only No leaves. Closing the box without answering is not possible with YesNo
@@ -157,7 +157,7 @@ Partial Public Class frmSysPerSet
         btnSave_Click(sender, e)
     End Sub
 
-    Private Sub picOpenSetupPath_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub picOpenSetupPath_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picOpenSetupPath.Click
         FolderBrowserDialog1.ShowNewFolderButton = False
         FolderBrowserDialog1.Description = "请选择安装文件夹"
         If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
@@ -165,16 +165,16 @@ Partial Public Class frmSysPerSet
         End If
     End Sub
 
-    Private Sub chkCaretWidth_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkCaretWidth_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCaretWidth.CheckedChanged
         nudCaretWidth.Enabled = chkCaretWidth.Checked
     End Sub
 
-    Private Sub nudCaretWidth_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub nudCaretWidth_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudCaretWidth.ValueChanged
         ' The picture width previews the caret width in pixels.
         picCaretWidth.Width = CInt(nudCaretWidth.Value)
     End Sub
 
-    Private Sub chkWheelScrollLines_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkWheelScrollLines_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkWheelScrollLines.CheckedChanged
         cboWheelScrollLines.Enabled = chkWheelScrollLines.Checked
         nudWheelScrollLines.Enabled = chkWheelScrollLines.Checked
     End Sub
@@ -183,7 +183,7 @@ Partial Public Class frmSysPerSet
     ''' This handler and nudWheelScrollLines_ValueChanged set each other. The loop ends because
     ''' assigning an unchanged value raises no further event.
     ''' </summary>
-    Private Sub cboWheelScrollLines_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboWheelScrollLines_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboWheelScrollLines.TextChanged
         Select Case cboWheelScrollLines.Text
             Case "禁止"
                 nudWheelScrollLines.Value = 0
@@ -196,7 +196,7 @@ Partial Public Class frmSysPerSet
         End Select
     End Sub
 
-    Private Sub nudWheelScrollLines_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub nudWheelScrollLines_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudWheelScrollLines.ValueChanged
         Select Case nudWheelScrollLines.Value
             Case 0
                 cboWheelScrollLines.Text = "禁止"
@@ -296,6 +296,28 @@ Partial Public Class frmSysPerSet
         btnSaveExplore_Click(sender, e)
     End Sub
 
+    Private Sub btnSaveExplore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveExplore.Click
+        With ObjMyClsPersonalSet
+            .AutoRefurbishWindow = chkAutoRefurbishWindow.Checked
+            .ShellNoRoam = chkShellNoRoam.Checked
+            .AppendCompletion = chkAppendCompletion.Checked
+            .PersistBrowsers = chkPersistBrowsers.Checked
+            ' InitExplore 的反向:组合框序号 0/1/2/3 存为 0/1/4/2,未勾选存 0
+            If chkShowDriveLettersFirst.Checked AndAlso cbShowDriveLettersFirst.SelectedIndex >= 0 Then
+                .ShowDriveLettersFirst = New Integer() {0, 1, 4, 2}(cbShowDriveLettersFirst.SelectedIndex)
+            Else
+                .ShowDriveLettersFirst = 0
+            End If
+            If chkThumbnailSize.Checked Then .ThumbnailSize = CInt(nudThumbnailSize.Value)
+            If chkThumbnailQuality.Checked Then .ThumbnailQuality = CInt(nudThumbnailQuality.Value)
+            .DisableThumbnailCache = chkDisableThumbnailCache.Checked
+            !AltColor = btnCompressCol.BackColor
+            !AltEncryptionColor = btnEncryptCol.BackColor
+            .HotTracking = btnHotTracking.BackColor
+        End With
+        SaveAsk()
+    End Sub
+
     Private Sub btnCompressCol_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompressCol.Click, btnEncryptCol.Click, _
         btnHotTracking.Click
         Try
@@ -386,7 +408,7 @@ Partial Public Class frmSysPerSet
             End If
         End With
     End Sub
-    Private Sub BtnSaveDM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnSaveDM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveDM.Click
         With ObjMyClsPersonalSet
             ' This is the reverse of the load scaling: trackbar position 10 is stored as "400".
             .MenuShowDelay = CStr(trkbarMenuShowTime.Value * 40)
@@ -437,7 +459,7 @@ Partial Public Class frmSysPerSet
             .DisablePersonalDirChange = chkDisablePersonalDirChange.Checked
             .SmoothScroll = chkSmoothScroll.Checked
             .MinAnimate = chkMinAnimate.Checked
-            If chkMaxRecentDocs.Enabled Then .MaxRecentDocs = CByte(nudMaxRecentDocs.Value)
+            If chkMaxRecentDocs.Checked Then .MaxRecentDocs = CByte(nudMaxRecentDocs.Value)
         End With
         SaveAsk()
     End Sub

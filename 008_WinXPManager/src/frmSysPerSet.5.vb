@@ -39,7 +39,7 @@ Partial Public Class frmSysPerSet
     Friend WithEvents chkNoTaskGrouping As System.Windows.Forms.CheckBox
 
 #Region "恢复默认"
-    Private Sub btnRestoreDM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRestoreDM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRestoreDM.Click
         If MessageBox.Show("真的要恢复系统默认的设置吗?", "提示", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
             Exit Sub
         End If
@@ -171,7 +171,7 @@ Partial Public Class frmSysPerSet
         End With
     End Sub
 
-    Private Sub BtnNotifySave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnNotifySave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNotifySave.Click
         With ObjMyClsPersonalSet
             .MinWidth = Me.chkMinWidth.Checked
             .TaskbarGlomming = Me.chkNoTaskGrouping.Checked
@@ -191,7 +191,7 @@ Partial Public Class frmSysPerSet
         SaveAsk
     End Sub
 
-    Private Sub btnRecNotifySave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRecNotifySave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRecNotifySave.Click
         If MessageBox.Show("真的要恢复系统默认的设置吗?", "提示", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
             Exit Sub
         End If
@@ -232,12 +232,12 @@ Partial Public Class frmSysPerSet
     ''' Group size and no-grouping exclude each other: checking either one clears the other. This
     ''' does not loop, because each handler acts only when its own box becomes checked.
     ''' </summary>
-    Private Sub chkTaskbarGroupSize_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkTaskbarGroupSize_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkTaskbarGroupSize.CheckedChanged
         Me.nudTaskbarGroupSize.Enabled = Me.chkTaskbarGroupSize.Checked
         If Me.chkTaskbarGroupSize.Checked = True Then Me.chkNoTaskGrouping.Checked = False
     End Sub
 
-    Private Sub chkNoTaskGrouping_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkNoTaskGrouping_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkNoTaskGrouping.CheckedChanged
         If Me.chkNoTaskGrouping.Checked Then Me.chkTaskbarGroupSize.Checked = False
     End Sub
 #End Region
@@ -258,7 +258,7 @@ Partial Public Class frmSysPerSet
         initOEM()
     End Sub
 
-    Private Sub picOpenLogonWP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picOpenLogonWP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picOpenLogonWP.Click
         OpenFileDialog1.Filter = "位图文件(*.bmp)|*.bmp"
         Dim dr As DialogResult = OpenFileDialog1.ShowDialog
         If dr = DialogResult.OK Then
@@ -276,12 +276,12 @@ Partial Public Class frmSysPerSet
     ''' The stored value is whatever the text box holds, whether it was picked in the dialog or
     ''' typed by hand.
     ''' </summary>
-    Private Sub btnSaveLgWp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSaveLgWp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveLgWp.Click
         Me.ObjMyClsPersonalSet.WinlogonWallpaper = Me.txtLogonWallpaperPath.Text
         MessageBox.Show("设置完成,重新启动机器后设置才能生效!", "结果", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
-    Private Sub btnBgDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnBgDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBgDefault.Click
         If MessageBox.Show("真的要恢复系统默认的设置吗?", "提示", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
             Exit Sub
         End If
@@ -302,7 +302,7 @@ Partial Public Class frmSysPerSet
     ''' This runs on every change, so a path typed by hand fails and is ignored until it is
     ''' complete.
     ''' </summary>
-    Private Sub txtLogonWallpaperPath_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtLogonWallpaperPath_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLogonWallpaperPath.TextChanged
         Try
             Me.picLogonWallpaper.Image = Image.FromFile(Me.txtLogonWallpaperPath.Text)
         Catch
@@ -314,7 +314,7 @@ Partial Public Class frmSysPerSet
         Try
             ' If Oemlogo.bmp is missing from the system folder, this throws and the picture box is
             ' left as it was. The text fields below are filled either way.
-            fs = New FileStream(Environment.SystemDirectory & "\Oemlogo.bmp", FileMode.Open, FileAccess.Read)
+            fs = New FileStream(MyCls.MyClsSysInfo.GetSysDirectory & "\Oemlogo.bmp", FileMode.Open, FileAccess.Read)
             Me.picOEM.Image = Image.FromStream(fs)
             ''关闭文件，释放所有资源
             fs.Close()
@@ -336,7 +336,7 @@ Partial Public Class frmSysPerSet
     End Sub
 
 
-    Private Sub btnFindOEMPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnFindOEMPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFindOEMPic.Click
         OFDOEM.Filter = "位图文件(*.bmp)|*.bmp"
         ' The dialog result is not checked. After Cancel, FileName keeps its earlier value or is
         ' empty. An empty path makes FileStream throw, and the Catch leaves picOEM and picFileName

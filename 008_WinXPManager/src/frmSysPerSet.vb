@@ -7,6 +7,75 @@ Partial Public Class frmSysPerSet
 
 #Region " Windows ·þÎñ´úÂë "
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+        ObjMyClsPersonalSet = New MyCls.MyClsPersonalSet
+        ObjMyClsOEM = New MyCls.MyClsOEM
+        initfrm()
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents BtnNotifySave As System.Windows.Forms.Button
+    Friend WithEvents BtnSaveDM As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents btnBgDefault As System.Windows.Forms.Button
+    Friend WithEvents btnFindOEMPic As System.Windows.Forms.Button
+    Friend WithEvents btnRePerSet As System.Windows.Forms.Button
+    Friend WithEvents btnRecNotifySave As System.Windows.Forms.Button
+    Friend WithEvents btnRestoreDM As System.Windows.Forms.Button
+    Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents btnSaveLgWp As System.Windows.Forms.Button
+    Friend WithEvents cboWheelScrollLines As System.Windows.Forms.ComboBox
+    Friend WithEvents chkBeep As System.Windows.Forms.CheckBox
+    Friend WithEvents chkCaretWidth As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEventLog As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMinAnimate As System.Windows.Forms.CheckBox
+    Friend WithEvents chkNoLowDiskSpaceChecks As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSFCDisable As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSmoothScroll As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWheelScrollLines As System.Windows.Forms.CheckBox
+    Friend WithEvents gbPerSet As System.Windows.Forms.GroupBox
+    Friend WithEvents ilTab As System.Windows.Forms.ImageList
+    Friend WithEvents nudCaretWidth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudWheelScrollLines As System.Windows.Forms.NumericUpDown
+    Friend WithEvents picCaretWidth As System.Windows.Forms.PictureBox
+    Friend WithEvents picMyXP1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picOpenSetupPath As System.Windows.Forms.PictureBox
+    Friend WithEvents txtComputerName As System.Windows.Forms.TextBox
+    Friend WithEvents txtOSBuildNumber As System.Windows.Forms.TextBox
+    Friend WithEvents txtOSVer As System.Windows.Forms.TextBox
+    Friend WithEvents txtProductId As System.Windows.Forms.TextBox
+    Friend WithEvents txtRegisteredOrganization As System.Windows.Forms.TextBox
+    Friend WithEvents txtRegisteredOwner As System.Windows.Forms.TextBox
+    Friend WithEvents txtSourcePath As System.Windows.Forms.TextBox
+
     ''' <summary>
     ''' Each control field is WithEvents, so any Handles clause binds to whatever instance the field
     ''' currently holds. Assigning a new control to one of these fields moves its handlers to the
