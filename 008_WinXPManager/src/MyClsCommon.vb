@@ -85,10 +85,14 @@ Partial Module MyCls
     ''' Windows 目录及系统目录
     ''' </summary>
     Public Class MyClsSysInfo
+        ' Mono 下两者皆为 "":此时取环境变量 WINDIR 所指的文件夹(其下 system32)
         Public Shared Function GetWinPath() As String
-            Return Environment.GetFolderPath(Environment.SpecialFolder.Windows)
+            Dim s As String = Environment.GetFolderPath(Environment.SpecialFolder.Windows)
+            If s = "" Then s = Environment.GetEnvironmentVariable("WINDIR") & ""
+            Return s
         End Function
         Public Shared Function GetSysDirectory() As String
+            If Environment.SystemDirectory = "" AndAlso GetWinPath() <> "" Then Return GetWinPath() & "\system32"
             Return Environment.SystemDirectory
         End Function
     End Class
