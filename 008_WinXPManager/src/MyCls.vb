@@ -898,13 +898,12 @@ Partial Module MyCls
             End Set
         End Property
         ''' <summary>
-        ''' 开始菜单项目是否显示(Explorer\Advanced 下的 DWORD,0 为不显示,显示时写入 ShowValue)
+        ''' 开始菜单项目是否显示(Explorer\Advanced 下的 DWORD,0 为不显示,未设置为系统默认的显示;显示时写入 ShowValue)
         ''' </summary>
         Public Property ShowSMItems(ByVal ValueName As String, ByVal ShowValue As Integer) As Boolean
             Get
                 MainRK = Registry.CurrentUser
-                Dim obj As Object = MyClsREG_DWORD.GetRegValue(ADV, ValueName)
-                Return obj IsNot Nothing AndAlso CInt(obj) <> 0
+                Return CStr(MyClsREG_DWORD.GetRegValue(ADV, ValueName)) <> "0"
             End Get
             Set(ByVal Value As Boolean)
                 MainRK = Registry.CurrentUser
