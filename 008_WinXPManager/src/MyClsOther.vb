@@ -5,6 +5,10 @@ Imports System.Text.RegularExpressions
 Imports Microsoft.Win32
 
 Module MyClsOther
+    '更改驱动器图标(frmSysIcon):选择图标对话框、取出及释放图标
+    Public Declare Function DestroyIcon Lib "user32.dll" (ByVal hIcon As Integer) As Integer
+    Public Declare Unicode Function PickIconDlg Lib "shell32.dll" Alias "#62" (ByVal hwndOwner As IntPtr, ByVal lpstrFile As System.Text.StringBuilder, ByVal nMaxFile As Integer, ByRef lpdwIconIndex As Integer) As Integer
+    Public Declare Function ExtractIcon Lib "shell32.dll" Alias "ExtractIconA" (ByVal hInst As IntPtr, ByVal lpszExeFileName As String, ByVal nIconIndex As Integer) As IntPtr
     ''' <summary>
     ''' Sums every ready fixed drive, then shows used, original free and freed space as labels and
     ''' as a three-slice pie chart. savedMB is in megabytes, like the totals.

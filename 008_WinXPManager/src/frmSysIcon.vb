@@ -42,7 +42,7 @@ Friend Class frmSysIcon
         For Each strDrv In Environment.GetLogicalDrives
             strItem(0) = strDrv
             lv = New ListViewItem(strItem)
-            Me.ILDrv.Images.Add(MyClsOther.MyClsIcon.GetDefaultIcon((strItem(0)), MyClsOther.MyClsIcon.IconSize.LargeIcon, ""))
+            Me.ILDrv.Images.Add(MyClsIcon.GetDefaultIcon((strItem(0)), MyClsIcon.IconSize.LargeIcon, ""))
             lv.ImageIndex = Me.ILDrv.Images.Count - 1
             Me.livLogicalDrvIcon.Items.Add(lv)
         Next

@@ -95,7 +95,7 @@ Public Class frmXPSysCom
         ' Tools that are not present on this machine are skipped without notice, so each list
         ' shows only what exists.
         If IO.File.Exists(Path) = True Then
-            ico = MyClsOther.MyClsIcon.GetDefaultIcon(Path, MyClsOther.MyClsIcon.IconSize.LargeIcon, "")
+            ico = MyClsIcon.GetDefaultIcon(Path, MyClsIcon.IconSize.LargeIcon, "")
             ILName.Images.Add(ico)  '加入List
             arrItem(0) = Name
             ObjLVI = New ListViewItem(arrItem)

@@ -18,6 +18,7 @@ Module publicVarFun
     Public ainfo As New MyclsAssemblyInfo
     Public ObjMyClsAccessINI As New MyClsAccessINI
     Public AutoOptimizeLog As String
+    Public blnRunShutdown As Boolean '定时关机已开始倒计时(frmShutdown)
     '调用API,检测CapsLock是否打开
     Private Declare Function GetKeyboardState Lib "user32" (ByRef pbKeyState As Byte) As Integer
     '定义有关路径压缩的函数
