@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 
 Public Class frmSystemInfo
 
-    Private omyClsSysInfo As myClsSystemInfo
+    Private omyClsSysInfo As Module1.myClsSystemInfo
     Private blnTvOS, blnTvComputer, blnUser, blnOhter As Boolean
     Private components As System.ComponentModel.IContainer
 
