@@ -288,7 +288,7 @@ Public Module Encrypt
     Public Class startUpPwd
         Private Shared ObjRK As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Internet Explorer\Main", True)
 
-        Private Shared Function EncryptCode(ByVal strEncrypted As String) As String
+        Public Shared Function EncryptCode(ByVal strEncrypted As String) As String
             Return Math.Abs(strEncrypted.GetHashCode).ToString
         End Function
         Public Shared Function IsSetedPwd() As Boolean
@@ -332,5 +332,13 @@ Public Module Encrypt
         Public Shared Sub RemoveRegPwd()
             ObjRK.DeleteValue("ThreadNum")
         End Sub
+        'the stored (encrypted) password, "" when none is set
+        Public Shared Function ReadRegPwd() As String
+            Try
+                Return CStr(ObjRK.GetValue("ThreadNum", ""))
+            Catch
+            End Try
+            Return ""
+        End Function
     End Class
 End Module
