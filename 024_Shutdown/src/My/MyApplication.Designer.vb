@@ -10,7 +10,8 @@ Namespace My
         Public Sub New()
             MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
             Me.IsSingleInstance = false
-            Me.EnableVisualStyles = true
+            ' Under Mono visual styles leave the FlatStyle.System buttons without their captions.
+            Me.EnableVisualStyles = Type.GetType("Mono.Runtime") Is Nothing
             Me.SaveMySettingsOnExit = true
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
         End Sub
