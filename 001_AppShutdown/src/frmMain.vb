@@ -154,8 +154,9 @@ Public Class frmMain
         Timer1.Enabled = False
         Try
             '设置计数器属性
-            ' Mono names Process instances by process id, Windows by process name.
-            objPC.InstanceName = If(Type.GetType("Mono.Runtime") Is Nothing, objProcess.ProcessName, CStr(objProcess.Id))
+            ' Mono names Process instances by process id, Windows by process name. Mono's counter reads 0
+            ' for a process gone where Windows' throws; GetProcessById throws for it instead.
+            objPC.InstanceName = If(Type.GetType("Mono.Runtime") Is Nothing, objProcess.ProcessName, CStr(Process.GetProcessById(objProcess.Id).Id))
             '获取进程当前CPU使用率
             perCount = objPC.NextValue()
             lblCpuTip.Text = "当前进程的CPU使用率： " & perCount & "%"

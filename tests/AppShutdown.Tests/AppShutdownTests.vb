@@ -32,10 +32,28 @@ Public Class AppShutdownTests
             Assert.InRange(StopTime(frm), 2S, 5S)   ' one per idle second
             Watch(frm, busy, 3)
             Assert.Equal(0S, StopTime(frm))        ' a busy reading clears the count
+            ' A watched program that is gone shows the message (closed here) and stops watching.
+            Dim blnMessage As Boolean = False
+            Dim tmr As New Timer With {.Interval = 300}
+            AddHandler tmr.Tick, Sub()
+                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                         If f IsNot frm Then
+                                             blnMessage = True
+                                             f.Close()
+                                         End If
+                                     Next
+                                 End Sub
+            tmr.Start()
+            busy.Kill()
+            busy.WaitForExit()
+            Watch(frm, busy, 3)
+            tmr.Stop()
+            Assert.True(blnMessage)
+            Assert.Equal("监视", frm.btnOK.Text)
             frm.Close()
         Finally
             idle.Kill()
-            busy.Kill()
+            If Not busy.HasExited Then busy.Kill()
         End Try
     End Sub
 End Class
