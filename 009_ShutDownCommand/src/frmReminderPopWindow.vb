@@ -15,6 +15,8 @@ Public Class frmReminderPopWindow
         Me.Location = New Point(myRectangle.Right - Me.Width, myRectangle.Bottom - Me.Height)
         Me.AlertAnimation = DevComponents.DotNetBar.eAlertAnimation.BottomToTop
         Me.TopMost = True
+        ' Mono draws a LinkLabel's text whole only when it is aligned top left.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then llOK.TextAlign = ContentAlignment.TopLeft
         ' A failure reading Config.ini or playing the sound is swallowed; the balloon still shows,
         ' maybe blank and silent.
         Try

@@ -17,6 +17,8 @@ Public Class frmShutdownPopWindow
         Me.Location = New Point(myRectangle.Right - Me.Width, myRectangle.Bottom - Me.Height)
         Me.AlertAnimation = DevComponents.DotNetBar.eAlertAnimation.BottomToTop
         Me.TopMost = True
+        ' Mono draws a LinkLabel's text whole only when it is aligned top left.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then llCancel.TextAlign = ContentAlignment.TopLeft : llOK.TextAlign = ContentAlignment.TopLeft
         lblTip.Text = "Will " & STType & ", please save your works..."
         lblRemainSec.Text = CStr(intRemainSec)
         Timer1.Enabled = True

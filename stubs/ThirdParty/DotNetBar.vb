@@ -1001,6 +1001,20 @@ Namespace DevComponents.DotNetBar
         Public Property Style As eBallonStyle = eBallonStyle.Balloon
         Public Property AlertAnimation As eAlertAnimation = eAlertAnimation.None
 
+        ' The caller places the window by its designed size; Mono then rescales it for its own fonts
+        ' (DejaVu for Tahoma) between handle creation and Load: keep the right and bottom edges.
+        Private m_PlacedSize As Size
+
+        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            m_PlacedSize = Size
+        End Sub
+
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            MyBase.OnLoad(e)
+            Location = New Point(Left + m_PlacedSize.Width - Width, Top + m_PlacedSize.Height - Height)
+        End Sub
+
         Protected Overrides Sub OnPaintBackground(ByVal e As PaintEventArgs)
             Dim g As Graphics = e.Graphics
             Dim c2 As Color = If(BackColor2.IsEmpty, BackColor, BackColor2)
