@@ -528,6 +528,84 @@ Partial Module MyCls
         End Property
 #End Region
 
+#Region "驱动器及程序"
+        '隐藏的驱动器:按位表示,A: 为第 0 位
+        Public Property NoDrives() As Integer
+            Get
+                MainRK = Registry.CurrentUser
+                Return CInt(MyClsREG_DWORD.GetRegValue(PolExplorer, "NoDrives"))
+            End Get
+            Set(ByVal Value As Integer)
+                MainRK = Registry.CurrentUser
+                MyClsREG_DWORD.SetRegValue(PolExplorer, "NoDrives", Value)
+            End Set
+        End Property
+        '禁止运行的程序(DisallowRun 为 1 时,其子键下 "1"、"2"… 各值为一个程序文件名)
+        Public Property DisallowRun() As String()
+            Get
+                MainRK = Registry.CurrentUser
+                Try
+                    If Not MyClsBlnREG_DWORD.RegIsSeted(PolExplorer, "DisallowRun") Then Return New String() {}
+                    ObjRK = Registry.CurrentUser.OpenSubKey(PolExplorer & "\DisallowRun")
+                    Dim arrProgram As New ArrayList
+                    For Each strName As String In ObjRK.GetValueNames
+                        arrProgram.Add(CStr(ObjRK.GetValue(strName)))
+                    Next
+                    Return CType(arrProgram.ToArray(GetType(String)), String())
+                Catch
+                    Return New String() {}
+                End Try
+            End Get
+            Set(ByVal Value As String())
+                MainRK = Registry.CurrentUser
+                Try
+                    MainRK.DeleteSubKeyTree(PolExplorer & "\DisallowRun")
+                Catch
+                End Try
+                For i As Integer = 0 To Value.Length - 1
+                    MyClsREG_SZ.SetRegValue(PolExplorer & "\DisallowRun", CStr(i + 1), Value(i))
+                Next
+                MyClsBlnREG_DWORD.SetRegValue(PolExplorer, "DisallowRun", Value.Length > 0)
+            End Set
+        End Property
+#End Region
+
+#Region "文件及文件夹"
+        '在右键菜单中加入"加密"及"解密"
+        Public Property EncryptionContextMenu() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_DWORD.RegIsSeted("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "EncryptionContextMenu")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_DWORD.SetRegValue("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "EncryptionContextMenu", Value)
+            End Set
+        End Property
+        '禁止用 EFS 加密文件及文件夹
+        Public Property EfsConfiguration() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_DWORD.RegIsSeted("SOFTWARE\Microsoft\Windows NT\CurrentVersion\EFS", "EfsConfiguration")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_DWORD.SetRegValue("SOFTWARE\Microsoft\Windows NT\CurrentVersion\EFS", "EfsConfiguration", Value)
+            End Set
+        End Property
+        '关闭简单文件共享,可设置文件及文件夹的访问权限(forceguest 为 0)
+        Public Property ForceGuest() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_DWORD.RegIsSeted(True, "SYSTEM\CurrentControlSet\Control\Lsa", "forceguest")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_DWORD.SetRegValue(True, "SYSTEM\CurrentControlSet\Control\Lsa", "forceguest", Value)
+            End Set
+        End Property
+#End Region
+
 #Region "隐私保护"
         '不保留最近打开的文档记录
         Public Property NoRecentDocsHistory() As Boolean

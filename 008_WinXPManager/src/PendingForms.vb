@@ -3,8 +3,6 @@
 Public Class frmSysSpeed : Inherits Form : End Class ' issue 24
 Public Class frmMultimedia : Inherits Form : End Class ' issue 24
 Public Class frmSysPerSet : Inherits Form : End Class ' issue 25
-Public Class frmSecDrvFile : Inherits Form : End Class ' issue 26
-Public Class frmFileFolderSec : Inherits Form : Public Shared ObjfrmMain As frmMain : End Class ' issue 26
 Public Class frmIME : Inherits Form : End Class ' issue 27
 Public Class frmBackupData : Inherits Form : Public Shared ObjfrmMain As frmMain : End Class ' issue 27
 Public Class frmSoftwareSet : Inherits Form : Public Shared ObjfrmMain As frmMain : End Class ' issue 27

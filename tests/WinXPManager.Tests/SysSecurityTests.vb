@@ -101,4 +101,50 @@ Public Class SysSecurityTests
         Assert.True(g.livHideUser.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "bob").Checked)
         g.Dispose()
     End Sub
+    <Fact>
+    Public Sub SecDrvFileSaveShowsAgainOnReopen()
+        Dim f As New frmSecDrvFile
+        f.clbDrives.SetItemChecked(3, True)
+        f.txtProgram.Text = "notepad.exe"
+        Handler(f, "btnAddProgram_Click")
+        f.txtProgram.Text = "regedit.exe"
+        Handler(f, "btnAddProgram_Click")
+        Using New MsgAnswer("No")
+            Handler(f, "BtnSaveSecDrvFile_Click")
+        End Using
+        f.Dispose()
+        Dim rk = Registry.CurrentUser.OpenSubKey(PolExplorer)
+        Assert.Equal(8, rk.GetValue("NoDrives"))
+        Assert.Equal(1, rk.GetValue("DisallowRun"))
+        Assert.Equal("regedit.exe", rk.OpenSubKey("DisallowRun").GetValue("2"))
+
+        Dim g As New frmSecDrvFile
+        Assert.Equal({3}, g.clbDrives.CheckedIndices.Cast(Of Integer).ToArray)
+        Assert.Equal({"notepad.exe", "regedit.exe"}, g.lstDisallowRun.Items.Cast(Of String).OrderBy(Function(x) x).ToArray)
+        ' 清空列表后保存:不再限制程序
+        g.lstDisallowRun.Items.Clear()
+        Using New MsgAnswer("No")
+            Handler(g, "BtnSaveSecDrvFile_Click")
+        End Using
+        g.Dispose()
+        Assert.Equal(0, Registry.CurrentUser.OpenSubKey(PolExplorer).GetValue("DisallowRun"))
+        Assert.Empty(New MyCls.MyClsSysSecurity().DisallowRun)
+    End Sub
+
+    <Fact>
+    Public Sub FileFolderSecSaveShowsAgainOnReopen()
+        Dim f As New frmFileFolderSec
+        f.chkEncryptionContextMenu.Checked = True
+        f.chkForceGuest.Checked = True
+        Using New MsgAnswer("No")
+            Handler(f, "BtnSaveFileFolderSec_Click")
+        End Using
+        f.Dispose()
+        Assert.Equal(0, Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Lsa").GetValue("forceguest"))
+        Dim g As New frmFileFolderSec
+        Assert.True(g.chkEncryptionContextMenu.Checked)
+        Assert.False(g.chkEfsConfiguration.Checked)
+        Assert.True(g.chkForceGuest.Checked)
+        g.Dispose()
+    End Sub
 End Class
