@@ -18,6 +18,8 @@ Partial Public Class frmMain
         frmNet.ObjfrmMain = Me
         frmOE.ObjfrmMain = Me
         frmSoftwareSet.ObjfrmMain = Me
+        frmSysRepair.ObjfrmMain = Me
+        frmPrivacyProtector.ObjfrmMain = Me
 
         '初始化一些窗体
         Call InitForm()
@@ -109,11 +111,13 @@ Partial Public Class frmMain
                         MessageBox.Show(ex.Message)
                     End Try
                 Case "修理中心"
-                    Try
-                        System.Diagnostics.Process.Start("RepairCenter.exe")
-                    Catch ex As Exception
-                        MessageBox.Show(ex.Message)
-                    End Try
+                    If ObjfrmSysRepair Is Nothing Then
+                        ObjfrmSysRepair = New frmSysRepair
+                        ObjfrmSysRepair.MdiParent = Me
+                        ObjfrmSysRepair.Show()
+                    Else
+                        ObjfrmSysRepair.Activate()
+                    End If
                 Case "系统提速"
                     ' Single instance per tool window. While the stored reference is set, the
                     ' existing window is brought forward instead of a second copy being created.
@@ -126,11 +130,13 @@ Partial Public Class frmMain
                     End If
                     BIStatus.Text = "优化系统速度."
                 Case "服务管理器"
-                    Try
-                        System.Diagnostics.Process.Start("ServiceManager.exe")
-                    Catch ex As Exception
-                        MessageBox.Show(ex.Message)
-                    End Try
+                    If ObjfrmService Is Nothing Then
+                        ObjfrmService = New frmService
+                        ObjfrmService.MdiParent = Me
+                        ObjfrmService.Show()
+                    Else
+                        ObjfrmService.Activate()
+                    End If
                 Case "多媒体"
                     If ObjfrmMultimedia Is Nothing Then
                         ObjfrmMultimedia = New frmMultimedia
@@ -271,11 +277,13 @@ Partial Public Class frmMain
                     End If
                     BIStatus.Text = "提高文件及文件夹的安全性."
                 Case "隐私保护"
-                    Try
-                        System.Diagnostics.Process.Start("PrivacyProtector.exe")
-                    Catch ex As Exception
-                        MessageBox.Show(ex.Message)
-                    End Try
+                    If ObjfrmPrivacyProtector Is Nothing Then
+                        ObjfrmPrivacyProtector = New frmPrivacyProtector
+                        ObjfrmPrivacyProtector.MdiParent = Me
+                        ObjfrmPrivacyProtector.Show()
+                    Else
+                        ObjfrmPrivacyProtector.Activate()
+                    End If
                     BIStatus.Text = "清除本机用户的操作记录以保护个人隐私."
                 Case "数据备份"
                     If ObjfrmBackupData Is Nothing Then
@@ -296,11 +304,13 @@ Partial Public Class frmMain
                     End If
                     BIStatus.Text = "系统网络优化."
                 Case "IE管理器"
-                    Try
-                        System.Diagnostics.Process.Start("IEManager.exe")
-                    Catch ex As Exception
-                        MessageBox.Show(ex.Message)
-                    End Try
+                    If ObjfrmIE Is Nothing Then
+                        ObjfrmIE = New frmIE
+                        ObjfrmIE.MdiParent = Me
+                        ObjfrmIE.Show()
+                    Else
+                        ObjfrmIE.Activate()
+                    End If
                     BIStatus.Text = "设置Internet Explorer浏览器."
                 Case "OE电子邮件"
                     If ObjfrmOE Is Nothing Then

@@ -1280,6 +1280,10 @@ Partial Public Class frmMain
     Private ObjfrmOE As System.Windows.Forms.Form
     Private ObjfrmProductKey As System.Windows.Forms.Form
     Private ObjLogonTime As System.Windows.Forms.Form
+    Private ObjfrmSysRepair As System.Windows.Forms.Form
+    Private ObjfrmService As System.Windows.Forms.Form
+    Private ObjfrmPrivacyProtector As System.Windows.Forms.Form
+    Private ObjfrmIE As System.Windows.Forms.Form
     Private CheckedButtonItem As DevComponents.DotNetBar.ButtonItem
     Private minEnter, minNormal, closeEnter, closeNormal, update1, update2, about1, about2 As Image
     Private Declare Function ReleaseCapture Lib "user32" () As Integer

@@ -136,7 +136,7 @@ Public Class frmPrivacyProtector
                 For Each eachSubNode In eachTreeNode.Nodes
                     If eachSubNode.Checked Then
 
-                        ObjfrmMain.txtStatus.Text = "Finishing to " & eachSubNode.Text
+                        ObjfrmMain.BIStatus.Text = "Finishing to " & eachSubNode.Text
                         Application.DoEvents()
 
                         ' A True result is treated as a cancel. Num is sent before it is
@@ -144,7 +144,7 @@ Public Class frmPrivacyProtector
                         ' disposed without showing 3/3.
                         If objPD.UpdateProgress(CDec(Num), CDec(DoneNum), "Doing to " & eachSubNode.Text) Then
                             objPD.Dispose()
-                            ObjfrmMain.txtStatus.Text = "Cleanning privacy canceled!"
+                            ObjfrmMain.BIStatus.Text = "Cleanning privacy canceled!"
                             Application.DoEvents()
                             Exit Sub
                         End If
@@ -222,7 +222,7 @@ Public Class frmPrivacyProtector
         objPD.Dispose()
         Application.DoEvents()
 
-        ObjfrmMain.txtStatus.Text = "Cleanning privacy completed!"
+        ObjfrmMain.BIStatus.Text = "Cleanning privacy completed!"
         SaveAsk()
     End Sub
 

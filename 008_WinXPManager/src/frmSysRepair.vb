@@ -249,9 +249,8 @@ Partial Public Class frmSysRepair
         AddListView("TXT", "txtfile", "%SystemRoot%\system32\NOTEPAD.EXE %1", "%SystemRoot%\system32\shell32.dll,-152")
         AddListView("INI", "inifile", "%SystemRoot%\system32\NOTEPAD.EXE %1", "%SystemRoot%\System32\shell32.dll,-151")
         AddListView("INF", "inffile", "%SystemRoot%\system32\NOTEPAD.EXE %1", "%SystemRoot%\System32\shell32.dll,-151")
-        ' The Windows folder is taken as the parent of the system directory, so
-        ' C:\Windows\System32 gives C:\Windows\hh.exe.
-        AddListView("CHM", "chm.file", """" & Directory.GetParent(Environment.SystemDirectory).ToString() & "\hh.exe"" %1", Directory.GetParent(System.Environment.SystemDirectory).ToString() & "\hh.exe,0")
+        ' The Windows folder (C:\Windows) gives C:\Windows\hh.exe.
+        AddListView("CHM", "chm.file", """" & MyCls.MyClsSysInfo.GetWinPath() & "\hh.exe"" %1", MyCls.MyClsSysInfo.GetWinPath() & "\hh.exe,0")
         AddListView("HLP", "hlpfile", "%SystemRoot%\System32\winhlp32.exe %1", "%SystemRoot%\System32\shell32.dll,23")
         AddListView("LNK", "lnkfile", "", "")
         AddListView("HTML", "htmlfile", """" & Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles).ToString() & "\Internet Explorer\Iexplore.exe"" -nohome", """%1""")
@@ -440,6 +439,19 @@ Partial Public Class frmSysRepair
             End Try
         End Set
     End Property
+
+    'Fix the checked file types, then check them all again
+    Private Sub btnFix_Click(ByVal sender As Object, ByVal e As EventArgs)
+        For Each lvItem As ListViewItem In livFileAssociation.CheckedItems
+            If lvItem.Text = "LNK" Then
+                LNKValid = True
+            Else
+                FileAssociationIsValid(lvItem.Text, lvItem.SubItems(3).Text, lvItem.SubItems(4).Text, lvItem.SubItems(5).Text) = True
+            End If
+        Next
+        livFileAssociation.Items.Clear()
+        GetFileType()
+    End Sub
 
     Private Property LNKValid() As Boolean
         Get
