@@ -11,4 +11,3 @@ Public Class frmNet : Inherits Form : Public Shared ObjfrmMain As frmMain : End 
 Public Class frmWelcome : Inherits Form : End Class ' issue 27
 Public Class frmAbout : Inherits Form : End Class ' issue 27
 Public Class frmService : Inherits Form : End Class ' issue 28
-Public Class frmIE : Inherits Form : End Class ' issue 28
