@@ -85,4 +85,28 @@ Public Class OlderSideBarTests
         Assert.Equal("Cleanning privacy completed!", frmPrivacyProtector.ObjfrmMain.BIStatus.Text)
         f.Dispose()
     End Sub
+    <Fact>
+    Public Sub IESettingsAndRestrictionsShowAgainOnReopen()
+        Dim f As New frmIE
+        f.txtIEStartPage.Text = "http://a/"
+        f.chkPersistent.Checked = True
+        Dim mail = f.livInternetItem.Items.Cast(Of ListViewItem).Single(Function(i) i.Text.Contains("E-mail; Newsgroups"))
+        mail.Checked = True
+        Using New MsgAnswer("OK")
+            Handler(f, "BtnSaveIE1_Click")
+            Handler(f, "BtnSaveIE2_Click")
+            Handler(f, "BtnSaveDisInternetItem_Click")
+        End Using
+        f.Dispose()
+        Assert.Equal("http://a/", Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\Main").GetValue("Start Page"))
+        Assert.Equal(1, Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Control Panel").GetValue("Messaging"))
+        Assert.Equal(0, Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Control Panel").GetValue("CalendarContact"))
+        Assert.Equal(0, Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Internet Settings\Cache").GetValue("Persistent"))
+
+        Dim g As New frmIE
+        Assert.Equal("http://a/", g.txtIEStartPage.Text)
+        Assert.True(g.chkPersistent.Checked)
+        Assert.Equal({"...Disable Internet programs/E-mail; Newsgroups; Internet call"}, g.livInternetItem.CheckedItems.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray)
+        g.Dispose()
+    End Sub
 End Class
