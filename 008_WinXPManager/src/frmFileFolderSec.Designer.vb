@@ -67,6 +67,7 @@ Partial Class frmFileFolderSec
         '
         'BtnSaveFileFolderSec
         '
+        Me.BtnSaveFileFolderSec.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.BtnSaveFileFolderSec.Location = New System.Drawing.Point(423, 367)
         Me.BtnSaveFileFolderSec.Name = "BtnSaveFileFolderSec"
         Me.BtnSaveFileFolderSec.Size = New System.Drawing.Size(87, 23)
@@ -75,7 +76,7 @@ Partial Class frmFileFolderSec
         '
         'frmFileFolderSec
         '
-        Me.BackColor = System.Drawing.SystemColors.Window
+        Me.AutoScaleBaseSize = New System.Drawing.Size(6, 14)
         Me.ClientSize = New System.Drawing.Size(535, 428)
         Me.Controls.Add(Me.gbFileFolder)
         Me.Controls.Add(Me.BtnSaveFileFolderSec)

@@ -82,6 +82,7 @@ Partial Class frmSecDrvFile
         '
         'btnAddProgram
         '
+        Me.btnAddProgram.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.btnAddProgram.Location = New System.Drawing.Point(315, 21)
         Me.btnAddProgram.Name = "btnAddProgram"
         Me.btnAddProgram.Size = New System.Drawing.Size(84, 23)
@@ -90,6 +91,7 @@ Partial Class frmSecDrvFile
         '
         'btnDelProgram
         '
+        Me.btnDelProgram.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.btnDelProgram.Location = New System.Drawing.Point(405, 21)
         Me.btnDelProgram.Name = "btnDelProgram"
         Me.btnDelProgram.Size = New System.Drawing.Size(84, 23)
@@ -98,6 +100,7 @@ Partial Class frmSecDrvFile
         '
         'BtnSaveSecDrvFile
         '
+        Me.BtnSaveSecDrvFile.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.BtnSaveSecDrvFile.Location = New System.Drawing.Point(423, 367)
         Me.BtnSaveSecDrvFile.Name = "BtnSaveSecDrvFile"
         Me.BtnSaveSecDrvFile.Size = New System.Drawing.Size(87, 23)
@@ -106,7 +109,7 @@ Partial Class frmSecDrvFile
         '
         'frmSecDrvFile
         '
-        Me.BackColor = System.Drawing.SystemColors.Window
+        Me.AutoScaleBaseSize = New System.Drawing.Size(6, 14)
         Me.ClientSize = New System.Drawing.Size(535, 428)
         Me.Controls.Add(Me.gbDrives)
         Me.Controls.Add(Me.gbDisallowRun)
