@@ -391,6 +391,58 @@ Partial Module MyCls
                 End If
             End Set
         End Property
+        ''' <summary>
+        ''' 服务列表:推荐禁用的服务,及按用户情况可禁用的服务(文字, 服务名)
+        ''' </summary>
+        Private Shared ReadOnly RecommendServices As String(,) = { _
+            {"Alerter", "Alerter"}, {"ClipBook", "ClipSrv"}, {"Messenger", "Messenger"}, _
+            {"Remote Registry", "RemoteRegistry"}, {"Telnet", "TlntSvr"}, _
+            {"NetMeeting Remote Desktop Sharing", "mnmsrvc"}, {"Error Reporting Service", "ERSvc"}}
+        Private Shared ReadOnly CustomServices As String(,) = { _
+            {"I am a single user with one internet connection", "lanmanserver"}, _
+            {"I do not use a printer", "Spooler"}, {"I do not use System Restore", "srservice"}, _
+            {"I do not use Windows XP themes", "Themes"}, {"I do not search files with the Indexing Service", "cisvc"}}
+        ''' <summary>
+        ''' 列出已安装的服务:文字、启动类型、状态、服务名;已禁用的打勾
+        ''' </summary>
+        Public Sub GetService(ByVal livRecommend As ListView, ByVal livCustom As ListView)
+            AddServices(livRecommend, RecommendServices)
+            AddServices(livCustom, CustomServices)
+        End Sub
+        Private Sub AddServices(ByVal liv As ListView, ByVal services As String(,))
+            For i As Integer = 0 To services.GetUpperBound(0)
+                Dim mService As New ServiceControllerExtended.ServiceControllerEx(services(i, 1))
+                Dim strStartup As String = mService.StartupType
+                If strStartup <> "" Then
+                    ObjLVI = New ListViewItem(New String() {services(i, 0), strStartup, mService.Status.ToString, services(i, 1)})
+                    ObjLVI.Checked = (strStartup = "Disabled")
+                    liv.Items.Add(ObjLVI)
+                End If
+            Next
+        End Sub
+        ''' <summary>
+        ''' 设置服务的启动类型;服务可按服务名或显示名给出
+        ''' </summary>
+        Public Sub SetService(ByVal strService As String, ByVal strStartup As String)
+            Try
+                ObjRK = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Services")
+                If ObjRK.OpenSubKey(strService) Is Nothing Then
+                    For Each strName As String In ObjRK.GetSubKeyNames
+                        If CStr(ObjRK.OpenSubKey(strName).GetValue("DisplayName", "")) = strService Then strService = strName : Exit For
+                    Next
+                End If
+                Dim mService As New ServiceControllerExtended.ServiceControllerEx(strService)
+                mService.StartupType = strStartup
+            Catch ex As Exception
+            End Try
+        End Sub
+        ''' <summary>
+        ''' 服务的描述
+        ''' </summary>
+        Public Function ServiceDescription(ByVal strService As String) As String
+            MainRK = Registry.LocalMachine
+            Return MyClsREG_SZ.GetRegValue("SYSTEM\CurrentControlSet\Services\" & strService, "Description")
+        End Function
     End Class
 #End Region
 #Region "个人设定"

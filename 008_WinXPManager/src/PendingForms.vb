@@ -10,4 +10,3 @@ Public Class frmMouseRight : Inherits Form : End Class ' issue 27
 Public Class frmNet : Inherits Form : Public Shared ObjfrmMain As frmMain : End Class ' issue 27
 Public Class frmWelcome : Inherits Form : End Class ' issue 27
 Public Class frmAbout : Inherits Form : End Class ' issue 27
-Public Class frmService : Inherits Form : End Class ' issue 28

@@ -106,7 +106,7 @@ Public Class frmService
         If livRecommend.Items(e.Index).Checked = False Then
             livRecommend.Items(e.Index).SubItems(1).Text = "Disabled"
         Else
-            livRecommend.Items(e.Index).SubItems(1).Text = "Auto"
+            livRecommend.Items(e.Index).SubItems(1).Text = "Automatic"
         End If
     End Sub
 
@@ -116,7 +116,7 @@ Public Class frmService
         If livCustom.Items(e.Index).Checked = False Then
             livCustom.Items(e.Index).SubItems(1).Text = "Disabled"
         Else
-            livCustom.Items(e.Index).SubItems(1).Text = "Auto"
+            livCustom.Items(e.Index).SubItems(1).Text = "Automatic"
         End If
     End Sub
 

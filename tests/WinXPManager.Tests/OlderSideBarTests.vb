@@ -20,7 +20,9 @@ Public Class OlderSideBarTests
         t.GetField("CheckedButtonItem", flags).SetValue(f, f.BIWelcome)
         frmPrivacyProtector.ObjfrmMain = f
         For Each c In {New With {.Button = f.BIRepairCenter, .Field = "ObjfrmSysRepair", .Type = GetType(frmSysRepair)},
-                       New With {.Button = FindButton(f, "隐私保护"), .Field = "ObjfrmPrivacyProtector", .Type = GetType(frmPrivacyProtector)}}
+                       New With {.Button = FindButton(f, "隐私保护"), .Field = "ObjfrmPrivacyProtector", .Type = GetType(frmPrivacyProtector)},
+                       New With {.Button = FindButton(f, "服务管理器"), .Field = "ObjfrmService", .Type = GetType(frmService)},
+                       New With {.Button = FindButton(f, "IE管理器"), .Field = "ObjfrmIE", .Type = GetType(frmIE)}}
             t.GetMethod("SideBar1_ItemClick", flags).Invoke(f, New Object() {c.Button, EventArgs.Empty})
             Dim child = CType(t.GetField(c.Field, flags).GetValue(f), Form)
             Assert.IsType(c.Type, child)
@@ -108,5 +110,26 @@ Public Class OlderSideBarTests
         Assert.True(g.chkPersistent.Checked)
         Assert.Equal({"...Disable Internet programs/E-mail; Newsgroups; Internet call"}, g.livInternetItem.CheckedItems.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray)
         g.Dispose()
+    End Sub
+    <Fact>
+    Public Sub ServiceStartTypeChangesOnApply()
+        Dim svc = Registry.LocalMachine.CreateSubKey("SYSTEM\CurrentControlSet\Services\Alerter")
+        svc.SetValue("Start", 2)
+        svc.SetValue("DisplayName", "Alerter")
+        Dim f As New frmService
+        Dim item As ListViewItem = Row(f.livRecommend, "Alerter")
+        Assert.Equal("Automatic", item.SubItems(1).Text)
+        Dim check = GetType(frmService).GetMethod("livRecommend_ItemCheck", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        ' 勾选:禁用;再取消勾选:自动(与恢复所传的同一词)
+        For Each c In {New With {.NewState = CheckState.Checked, .Start = 4}, New With {.NewState = CheckState.Unchecked, .Start = 2}}
+            item = Row(f.livRecommend, "Alerter")
+            check.Invoke(f, New Object() {f.livRecommend, New ItemCheckEventArgs(item.Index, c.NewState, If(item.Checked, CheckState.Checked, CheckState.Unchecked))})
+            item.Checked = (c.NewState = CheckState.Checked)
+            Using New MsgAnswer("OK")
+                Handler(f, "BtnSaveService_Click")
+            End Using
+            Assert.Equal(c.Start, Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Services\Alerter").GetValue("Start"))
+        Next
+        f.Dispose()
     End Sub
 End Class
