@@ -472,6 +472,19 @@ Partial Module MyCls
             End Set
         End Property
         ''' <summary>
+        ''' 加大系统缓存
+        ''' </summary>
+        Public Property LargeSystemCache() As Boolean
+            Get
+                MainRK = Registry.LocalMachine
+                Return MyClsBlnREG_DWORD.RegIsSeted("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "LargeSystemCache")
+            End Get
+            Set(ByVal Value As Boolean)
+                MainRK = Registry.LocalMachine
+                MyClsBlnREG_DWORD.SetRegValue("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "LargeSystemCache", Value)
+            End Set
+        End Property
+        ''' <summary>
         ''' 禁止系统使用页面文件:PagingFiles 为空;取消时恢复由系统管理大小的 C:\pagefile.sys
         ''' </summary>
         Public Property NoPagingFiles() As Boolean

@@ -5,7 +5,7 @@ Public Class frmAutoOptimize
     ''' Must be set before Optimize is clicked. The progress bar and status text are used outside
     ''' any Try from the first step on.
     ''' </summary>
-    Public Shared ObjfrmMain As frmMain
+    Public Shared ObjFrmProgressBar As frmProgressBar
     Dim search As ManagementObjectSearcher
     Dim oitem As ManagementObject
     Dim ObjDR As DialogResult
@@ -105,10 +105,10 @@ Public Class frmAutoOptimize
             Exit Sub
         End If
         Try
-            ObjfrmMain.ProgressBarItem1.Maximum = 100
-            ObjfrmMain.ProgressBarItem1.Visible = True
-            With ObjfrmMain
-                .BIStatus.Text = "Optimizing Network..."
+            ObjFrmProgressBar.pbAutoOP.Maximum = 100
+            ObjFrmProgressBar.pbAutoOP.Visible = True
+            With ObjFrmProgressBar
+                .lblTip.Text = "Optimizing Network..."
                 ' DoEvents lets the status text paint before Sleep blocks the UI thread.
                 Application.DoEvents()
                 System.Threading.Thread.Sleep(1000)
@@ -152,10 +152,10 @@ Public Class frmAutoOptimize
         AutoOptimizeLog &= "~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~" & Environment.NewLine
         AutoOptimizeLog &= Environment.NewLine
         ' Progress values are fixed per step. A skipped step still moves the bar to its mark.
-        ObjfrmMain.ProgressBarItem1.Value = 20
+        ObjFrmProgressBar.pbAutoOP.Value = 20
         Application.DoEvents()
 
-        ObjfrmMain.BIStatus.Text = "Accelerating system..."
+        ObjFrmProgressBar.lblTip.Text = "Accelerating system..."
         Application.DoEvents()
         System.Threading.Thread.Sleep(1000)
         Dim speed As MyCls.MyClsSysSpeed
@@ -163,7 +163,7 @@ Public Class frmAutoOptimize
         With speed
             Try
                 .AlwaysUnloadDll = True
-                .AutoEndTask = True
+                .AutoEndTasks = True
                 .AutoReboot = True
                 .AutoRestartShell = True
                 .DrWatsonNoAuto = True
@@ -190,10 +190,10 @@ Public Class frmAutoOptimize
                 AutoOptimizeLog &= "~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~" & Environment.NewLine
                 AutoOptimizeLog &= Environment.NewLine
             End Try
-            ObjfrmMain.ProgressBarItem1.Value = 40
+            ObjFrmProgressBar.pbAutoOP.Value = 40
             Application.DoEvents()
             'disk cache
-            ObjfrmMain.BIStatus.Text = "Optimizing Disk Cache..."
+            ObjFrmProgressBar.lblTip.Text = "Optimizing Disk Cache..."
             Application.DoEvents()
             System.Threading.Thread.Sleep(1000)
             Try
@@ -218,9 +218,9 @@ Public Class frmAutoOptimize
             AutoOptimizeLog &= "~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~" & Environment.NewLine
             AutoOptimizeLog &= Environment.NewLine
             'cpu l2 cache
-            ObjfrmMain.ProgressBarItem1.Value = 60
+            ObjFrmProgressBar.pbAutoOP.Value = 60
             Application.DoEvents()
-            ObjfrmMain.BIStatus.Text = "Optimizing CPU Level2 Cache..."
+            ObjFrmProgressBar.lblTip.Text = "Optimizing CPU Level2 Cache..."
             Application.DoEvents()
             System.Threading.Thread.Sleep(1000)
             Try
@@ -248,11 +248,11 @@ Public Class frmAutoOptimize
         End With
 
         '光驱cache
-        ObjfrmMain.ProgressBarItem1.Value = 80
+        ObjFrmProgressBar.pbAutoOP.Value = 80
         Application.DoEvents()
         ' The CD-ROM cache step runs only when the box is ticked.
         If chkVRCD.Checked = True Then
-            ObjfrmMain.BIStatus.Text = "Optimizing CD-ROM Cache..."
+            ObjFrmProgressBar.lblTip.Text = "Optimizing CD-ROM Cache..."
             Application.DoEvents()
             System.Threading.Thread.Sleep(1000)
             Dim CDOptimize As MyCls.MyClsCDRom
@@ -266,7 +266,7 @@ Public Class frmAutoOptimize
             AutoOptimizeLog &= "~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~" & Environment.NewLine
             AutoOptimizeLog &= Environment.NewLine
         End If
-        ObjfrmMain.ProgressBarItem1.Value = 90
+        ObjFrmProgressBar.pbAutoOP.Value = 90
         Application.DoEvents()
         If rbCRT.Checked = True Then
             'CRT refresh rate
@@ -286,8 +286,8 @@ Public Class frmAutoOptimize
                     Dim ret As Integer
                     Dim DevM As MyClsOther.DEVMODE
                     Dim n As String
-                    With ObjfrmMain
-                        .BIStatus.Text = "Optimizing Display RefreshRate..."
+                    With ObjFrmProgressBar
+                        .lblTip.Text = "Optimizing Display RefreshRate..."
                         Application.DoEvents()
                         System.Threading.Thread.Sleep(1000)
                     End With
@@ -341,11 +341,11 @@ Public Class frmAutoOptimize
                 AutoOptimizeLog &= "~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~" & Environment.NewLine
             End If
         End If
-        ObjfrmMain.ProgressBarItem1.Value = 100
+        ObjFrmProgressBar.pbAutoOP.Value = 100
         Application.DoEvents()
-        ObjfrmMain.BIStatus.Text = "Optimiztion Completed."
-        ObjfrmMain.ProgressBarItem1.Visible = False
-        ObjfrmMain.ProgressBarItem1.Value = 0
+        ObjFrmProgressBar.lblTip.Text = "Optimiztion Completed."
+        ObjFrmProgressBar.pbAutoOP.Visible = False
+        ObjFrmProgressBar.pbAutoOP.Value = 0
         Me.Cursor = Cursors.Default
         ObjDR = MessageBox.Show("Optimization Completed. Do you want to view optimization log?", "Finish", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         ' The log is cleared only when the user declines to view it. Otherwise it is kept, and a
