@@ -1,10 +1,10 @@
-Imports MyCls.MyClsSysInfo
+Imports WinXP_Manager.MyCls.MyClsSysInfo
 Imports MyClsOther
 Imports System.IO.Path
 
 Public Class frmBackupReg
 
-    Public Shared ObjfrmScanReg As New frmScanReg
+    Public Shared ObjfrmScanReg As frmScanReg ' the frmScanReg the user sees (set by its constructor)
 
     Public Sub New()
         InitializeComponent()

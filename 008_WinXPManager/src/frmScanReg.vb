@@ -36,6 +36,7 @@ Public Class frmScanReg
         SetStyle(ControlStyles.SupportsTransparentBackColor, True)
         Panel1.BackColor = Color.Transparent
         blnRegBackuped = False
+        frmBackupReg.ObjfrmScanReg = Me
         With clbSelectedItem
             .SetItemChecked(0, True)
             .SetItemChecked(1, True)

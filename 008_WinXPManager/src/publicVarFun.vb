@@ -19,6 +19,7 @@ Module publicVarFun
     Public ObjMyClsAccessINI As New MyClsAccessINI
     Public AutoOptimizeLog As String
     Public blnRunShutdown As Boolean '定时关机已开始倒计时(frmShutdown)
+    Public g As Graphics, StatusBarWidth As Short '002 的注册表扫描(ScanReg.vb)显示进度所用的绘图对象与状态栏宽度
     '调用API,检测CapsLock是否打开
     Private Declare Function GetKeyboardState Lib "user32" (ByRef pbKeyState As Byte) As Integer
     '定义有关路径压缩的函数
@@ -129,7 +130,11 @@ Module publicVarFun
 
         hDC = Destination.GetHdc
         '进行路径压缩
-        Success = PathCompactPath(hDC, Path, MaxWidth)
+        Try
+            Success = PathCompactPath(hDC, Path, MaxWidth)
+        Catch ex As DllNotFoundException
+            ' Mono 没有 shlwapi:路径原样显示
+        End Try
         Destination.ReleaseHdc(hDC)
 
         If Success Then
