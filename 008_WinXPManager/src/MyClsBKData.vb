@@ -8,7 +8,7 @@ Partial Module MyCls
     Public Class MyClsBKData
 
         '当前用户的文件夹;系统未给出时(如 Mono)取用户目录下 Windows XP 的同名位置
-        Private Function UserFolder(ByVal Folder As Environment.SpecialFolder, ByVal XPPath As String) As String
+        Friend Shared Function UserFolder(ByVal Folder As Environment.SpecialFolder, ByVal XPPath As String) As String
             Dim strPath As String = Environment.GetFolderPath(Folder)
             If strPath = "" Then strPath = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile) & "\" & XPPath
             Return strPath

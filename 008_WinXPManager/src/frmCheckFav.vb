@@ -259,9 +259,7 @@ Public Class frmCheckFav
     End Function
 
     Private Function URLToHostName(ByVal URl As String) As String
-        Dim strTemp As String
-        strTemp = URl.Remove(0, 7)
-        Return strTemp.Substring(0, strTemp.IndexOf("/"))
+        Return New Uri(URl).Host
     End Function
 
     Private Sub btnManual_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnManual.Click
