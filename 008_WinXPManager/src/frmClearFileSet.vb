@@ -59,7 +59,11 @@ Public Class frmClearFileSet
             livFileType.Items.Add(item)
             ' Index i matches the item just added only because the list starts empty. The check
             ' state is read with the full "type:description" key.
-            livFileType.Items(i).Checked = ObjMyClsAccessINI.INIRead(Application.StartupPath & "\Config.ini", "FileType", aryWebAddress(i))
+            Try
+                livFileType.Items(i).Checked = ObjMyClsAccessINI.INIRead(Application.StartupPath & "\Config.ini", "FileType", aryWebAddress(i))
+            Catch
+                ' 不是 True/False 的值:不勾选
+            End Try
         Next
     End Sub
 
@@ -176,7 +180,11 @@ Public Class frmClearFileSet
         aryWebAddress = OtherSet.Split(Chr(0))
         For i = 0 To aryWebAddress.Length - 2
             IsChecked = ObjMyClsAccessINI.INIRead(Application.StartupPath & "\Config.ini", "OtherSet", aryWebAddress(i))
-            clbOtherSet.Items.Add(aryWebAddress(i), CBool(IsChecked))
+            Try
+                clbOtherSet.Items.Add(aryWebAddress(i), CBool(IsChecked))
+            Catch
+                clbOtherSet.Items.Add(aryWebAddress(i), False)
+            End Try
         Next
     End Sub
 
