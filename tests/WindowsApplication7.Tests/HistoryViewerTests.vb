@@ -51,6 +51,7 @@ Public Class HistoryViewerTests
         Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\TypedURLs")
         key.SetValue("url1", "http://a.example/")
         key.SetValue("url2", "http://b.example/")
+        key.SetValue("url3", "http://c.example/")
         key.Close()
         Dim frm As New WindowsApplication7.frmHistoryViewer
         frm.Show()
@@ -65,7 +66,9 @@ Public Class HistoryViewerTests
         Assert.Equal(New String() {"Visited: user@http://b.example/"}, WinINet.UrlCache.GetUrlCacheEntries().Select(Function(e) e.lpszSourceUrlName).ToArray())
 
         frm.TabControl1.SelectedTab = frm.tpTypedURLs
-        frm.livTypedURLs.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "url1").Checked = True
+        For Each lvi As ListViewItem In frm.livTypedURLs.Items
+            lvi.Checked = (lvi.Text <> "url2")
+        Next
         frm.btnDelete.PerformClick()
         tmrAnswer.Stop()
         Assert.Equal(New String() {"url2"}, Rows(frm.livTypedURLs))
