@@ -21,6 +21,15 @@ Public Class TrialTests
 
     <Fact>
     Public Sub TrialDaysFreshCountingDownExpiredAndClockSetBack()
+        Try
+            TrialDays()
+        Finally
+            ' The other tests, and the other parts' tests in this registry, begin on a fresh trial.
+            RemainAfterStart(Nothing)
+        End Try
+    End Sub
+
+    Private Sub TrialDays()
         Assert.Equal("15", RemainAfterStart(Nothing))
         Assert.False(publicVarFun.IsRegistered)
         Assert.NotEqual("", CStr(Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion\Windows").GetValue("Ksrq", "")))
