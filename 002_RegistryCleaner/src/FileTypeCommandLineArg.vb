@@ -137,7 +137,8 @@ Module Module2
         ''' </summary>
         Private Function isValidPath(ByVal FullPath As String) As Boolean
             '判断是否是路径,包括带盘符的路径,及不带盘符的文件
-            If Char.IsLetter(FullPath.Chars(0)) AndAlso FullPath.Chars(1) = ":" AndAlso FullPath.Chars(2) = "\" Then
+            ' Under Mono a full path starts at "/" instead of a drive.
+            If (Char.IsLetter(FullPath.Chars(0)) AndAlso FullPath.Chars(1) = ":" AndAlso FullPath.Chars(2) = "\") OrElse (Path.DirectorySeparatorChar = "/"c AndAlso FullPath.StartsWith("/")) Then
                 '如果开头是带盘符的,则再处理,如D:\dll.dll,15,则要先作处理再判断
                 If FullPath.Chars(FullPath.Length - 3) = "." OrElse FullPath.Chars(FullPath.Length - 4) = "." OrElse _
                     FullPath.Chars(FullPath.Length - 5) = "." Then
