@@ -400,7 +400,10 @@ NextVersion:
                     If itmDelete.SubItems(2).Text = "" Then
                         root.DeleteSubKeyTree(itmDelete.SubItems(1).Text)
                     Else
-                        root.OpenSubKey(itmDelete.SubItems(1).Text, True).DeleteValue(itmDelete.SubItems(2).Text, False)
+                        With root.OpenSubKey(itmDelete.SubItems(1).Text, True)
+                            .DeleteValue(itmDelete.SubItems(2).Text, False)
+                            .Close()
+                        End With
                     End If
                 Catch
                 End Try

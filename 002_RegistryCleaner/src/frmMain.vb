@@ -295,8 +295,10 @@ Public Class frmMain
                             ClassesRoot.DeleteSubKeyTree(strMainKey)
                         Else
                             With ClassesRoot.OpenSubKey(strMainKey, True)
-                                ' Passing False means a value that is already gone does not throw.
+                                ' Passing False means a value that is already gone does not throw. Closing
+                                ' the key lets Mono write it at once and read it afresh after a restore.
                                 .DeleteValue(strSubKey, False)
+                                .Close()
                             End With
                         End If
                     Catch
@@ -308,6 +310,7 @@ Public Class frmMain
                         Else
                             With CurrentUser.OpenSubKey(strMainKey, True)
                                 .DeleteValue(strSubKey, False)
+                                .Close()
                             End With
                         End If
                     Catch
@@ -319,6 +322,7 @@ Public Class frmMain
                         Else
                             With LocalMachine.OpenSubKey(strMainKey, True)
                                 .DeleteValue(strSubKey, False)
+                                .Close()
                             End With
                         End If
                     Catch

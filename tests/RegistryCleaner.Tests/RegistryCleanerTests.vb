@@ -191,4 +191,60 @@ Public Class RegistryCleanerTests
             Registry.CurrentUser.DeleteSubKeyTree("Software\SvJob", False)
         End Try
     End Sub
+
+    ' The job: Backup Reg exports the registry through regedit (the host stand-in on PATH), Restore Reg
+    ' imports the file again, which brings back a key deleted in between. The dialogs are answered
+    ' by clicking their buttons: Save and No for the backup, Open and OK for the restore; an error box
+    ' gets OK, so that a failing job fails the test instead of waiting.
+    <Fact>
+    Public Sub BackupThenRestoreBringsADeletedKeyBack()
+        Dim frm As New RegistryCleaner.frmMain
+        Dim strCurrent As String = Environment.CurrentDirectory
+        Dim queAnswers As New Queue(Of String)({"Save", "No"})
+        Dim tmrAnswer As New Timer With {.Interval = 300}
+        AddHandler tmrAnswer.Tick, Sub()
+                                       For Each frmDialog As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                           Dim btn As Button = FindButton(frmDialog, If(queAnswers.Count > 0, queAnswers.Peek(), ""))
+                                           If frmDialog IsNot frm AndAlso btn IsNot Nothing Then
+                                               queAnswers.Dequeue()
+                                               btn.PerformClick()
+                                               Exit For
+                                           ElseIf frmDialog IsNot frm AndAlso FindButton(frmDialog, "OK") IsNot Nothing Then
+                                               FindButton(frmDialog, "OK").PerformClick()
+                                           End If
+                                       Next
+                                   End Sub
+        Try
+            With Registry.CurrentUser.CreateSubKey("Software\SvBackup")
+                .SetValue("App", "kept")
+                .Close()    ' Mono writes the value out on Close (else up to 3 s later), before regedit reads it
+            End With
+            Environment.CurrentDirectory = strDir
+            frm.Show()
+            tmrAnswer.Start()
+            GetType(RegistryCleaner.frmMain).GetMethod("ToolBar1_ButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {frm.ToolBar1, New ToolBarButtonClickEventArgs(frm.TBBBackupRegistry)})
+            Dim strBackup As String = Path.Combine(strDir, "BackupRegistry(" & Format(Now, "yyyyMMdd") & ").reg")
+            Assert.True(File.Exists(strBackup))
+
+            Registry.CurrentUser.DeleteSubKeyTree("Software\SvBackup")
+            frm.ofdResRegistry.FileName = strBackup
+            queAnswers = New Queue(Of String)({"Open", "OK"})
+            GetType(RegistryCleaner.frmMain).GetMethod("ToolBar1_ButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {frm.ToolBar1, New ToolBarButtonClickEventArgs(frm.TBBRestoreRegistry)})
+            Assert.Equal("kept", Registry.CurrentUser.OpenSubKey("Software\SvBackup").GetValue("App"))
+        Finally
+            tmrAnswer.Dispose()
+            Environment.CurrentDirectory = strCurrent
+            frm.Close()
+            Registry.CurrentUser.DeleteSubKeyTree("Software\SvBackup", False)
+        End Try
+    End Sub
+
+    Private Shared Function FindButton(ByVal ctlParent As Control, ByVal strText As String) As Button
+        For Each ctl As Control In ctlParent.Controls
+            If TypeOf ctl Is Button AndAlso ctl.Text.Replace("&", "") = strText Then Return CType(ctl, Button)
+            Dim btn As Button = FindButton(ctl, strText)
+            If btn IsNot Nothing Then Return btn
+        Next
+        Return Nothing
+    End Function
 End Class
