@@ -70,6 +70,7 @@ Public Class RegistryCleanerTests
             With hkcu.CreateSubKey("Software\SvTest")
                 .SetValue("App", "C:\nope\app.exe")
                 .SetValue("Here", strFile)
+                .SetValue("HereWithArgs", strFile & " /S")
                 .SetValue("Note", "hello")
             End With
             Dim rows() As String = Scan(Sub(s) s.StartScanErrorMessage(hkcu, "Software\SvTest"))
