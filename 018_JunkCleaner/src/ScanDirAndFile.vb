@@ -76,8 +76,7 @@ Module ScanDirAndFile
                                 ' 4 last write; index 5 is never set.
                                 objLVI = New ListViewItem(arrItem)
                                 objLVI.ImageIndex = 0
-                                JunkListView.Items.Add(objLVI)
-                                objLVI.EnsureVisible()
+                                RunOnOwner(JunkListView, AddressOf ShowItem)
                                 Application.DoEvents()
                             End If
                             blnAdding = False
@@ -97,7 +96,7 @@ Module ScanDirAndFile
                     ' is reloaded from the local array by index on every pass.
                     EachItem = strChildDirs(ec)
                     Try
-                        JunkStatusBar.Text = CompactPath("Analyzing invalid folder: " & EachItem, g, StatusBarWidth)
+                        RunOnOwner(JunkStatusBar, Sub() JunkStatusBar.Text = CompactPath("Analyzing invalid folder: " & EachItem, g, StatusBarWidth))
                         Application.DoEvents()
                         ' The recursion ignores the skip list, so folders inside a skipped folder
                         ' are still checked. The skip list only keeps the skipped folder itself
@@ -137,7 +136,7 @@ Module ScanDirAndFile
                         If Path.GetFileName(EachItem).ToLower <> "windows" And Path.GetFileName(EachItem).ToLower <> "common files" And Path.GetFileName(EachItem).ToLower <> "microsoft office" Then
                             'This is not the system dir 
                             If MyClsGetFileDirInfo.IsHiddenDir(EachItem) = False And MyClsGetFileDirInfo.IsSysDir(EachItem) = False Then 'If NOT a hidden or sys file then
-                                JunkStatusBar.Text = CompactPath("Analyzing empty folder: " & EachItem, g, StatusBarWidth)
+                                RunOnOwner(JunkStatusBar, Sub() JunkStatusBar.Text = CompactPath("Analyzing empty folder: " & EachItem, g, StatusBarWidth))
                                 Application.DoEvents()
                                 ' The folder is checked before its children, and
                                 ' GetFileSystemEntries counts subfolders too, so a folder holding
@@ -167,8 +166,7 @@ Module ScanDirAndFile
                     arrItem(4) = MyClsGetFileDirInfo.GetDirLastWriteTime(strCurrentDirName)
                     objLVI = New ListViewItem(arrItem)
                     objLVI.ImageIndex = 0
-                    JunkListView.Items.Add(objLVI)
-                    objLVI.EnsureVisible()
+                    RunOnOwner(JunkListView, AddressOf ShowItem)
                     blnAdding = False
                     Application.DoEvents()
                 End If
@@ -231,7 +229,7 @@ Module ScanDirAndFile
             Dim blnNeedScan As Boolean = False
             For Each EachItem In Directory.GetFiles(strCurrentDirName, "*.*")
                 'Update the status bar
-                JunkStatusBar.Text = CompactPath("Analyzing: " & EachItem, g, StatusBarWidth)
+                RunOnOwner(JunkStatusBar, Sub() JunkStatusBar.Text = CompactPath("Analyzing: " & EachItem, g, StatusBarWidth))
                 Application.DoEvents()
 
                 If AllowScan(EachItem) = True Then
@@ -294,8 +292,7 @@ Module ScanDirAndFile
                                     ' index, so the image list grows by one per file row. Folder
                                     ' rows use image 0 and add none.
                                     objLVI.ImageIndex = JunkImageList.Images.Count - 1
-                                    JunkListView.Items.Add(objLVI)
-                                    objLVI.EnsureVisible()
+                                    RunOnOwner(JunkListView, AddressOf ShowItem)
                                     blnAdding = False
                                     Application.DoEvents()
                                 End If
@@ -331,8 +328,7 @@ Module ScanDirAndFile
                                             objLVI = New ListViewItem(arrItem)
                                             JunkImageList.Images.Add(MyClsIcon.GetDefaultIcon(EachItem, MyClsIcon.IconSize.SmallIcon, ""))
                                             objLVI.ImageIndex = JunkImageList.Images.Count - 1
-                                            JunkListView.Items.Add(objLVI)
-                                            objLVI.EnsureVisible()
+                                            RunOnOwner(JunkListView, AddressOf ShowItem)
                                             blnAdding = False
                                             Application.DoEvents()
                                         End If
@@ -359,8 +355,7 @@ Module ScanDirAndFile
                                 objLVI = New ListViewItem(arrItem)
                                 JunkImageList.Images.Add(MyClsIcon.GetDefaultIcon(EachItem, MyClsIcon.IconSize.SmallIcon, ""))
                                 objLVI.ImageIndex = JunkImageList.Images.Count - 1
-                                JunkListView.Items.Add(objLVI)
-                                objLVI.EnsureVisible()
+                                RunOnOwner(JunkListView, AddressOf ShowItem)
                                 blnAdding = False
                                 Application.DoEvents()
                             End If
@@ -396,7 +391,7 @@ Module ScanDirAndFile
         ''' </summary>
         Public Sub StartScanFile(ByVal strScanedDirName As String, ByVal strFileFilter() As String)
             'Scan the current folder first...
-            JunkStatusBar.Text = CompactPath("Analyzing: " & strScanedDirName, g, StatusBarWidth)
+            RunOnOwner(JunkStatusBar, Sub() JunkStatusBar.Text = CompactPath("Analyzing: " & strScanedDirName, g, StatusBarWidth))
             Application.DoEvents()
             ScanCurrentDirFile(strScanedDirName, strFileFilter)
 
@@ -409,7 +404,7 @@ Module ScanDirAndFile
             ' the caller's Try; for the root, the error reaches the caller.
             For Each EachItem In Directory.GetFiles(strCurrentDirName)
                 blnDoubleScan = False
-                JunkStatusBar.Text = CompactPath("Analyzing: " & EachItem, g, StatusBarWidth)
+                RunOnOwner(JunkStatusBar, Sub() JunkStatusBar.Text = CompactPath("Analyzing: " & EachItem, g, StatusBarWidth))
                 Application.DoEvents()
                 Try
                     If strFileFilter Is Nothing = False Then
@@ -433,8 +428,7 @@ Module ScanDirAndFile
                         objLVI = New ListViewItem(arrItem)
                         JunkImageList.Images.Add(MyClsIcon.GetDefaultIcon(EachItem, MyClsIcon.IconSize.SmallIcon, ""))
                         objLVI.ImageIndex = JunkImageList.Images.Count - 1
-                        JunkListView.Items.Add(objLVI)
-                        objLVI.EnsureVisible()
+                        RunOnOwner(JunkListView, AddressOf ShowItem)
                         blnAdding = False
                         Application.DoEvents()
                     End If
@@ -458,6 +452,11 @@ Module ScanDirAndFile
 #End Region
 
 #Region "Method related to all"
+        Private Sub ShowItem()
+            JunkListView.Items.Add(objLVI)
+            objLVI.EnsureVisible()
+        End Sub
+
         ''' <summary>
         ''' Exact full-path match ignoring case, with no separator handling, so "C:\Temp\" does not
         ''' match "C:\Temp". A Nothing list, or a Nothing entry reached before a match, makes this
@@ -477,4 +476,20 @@ Module ScanDirAndFile
 #End Region
 
     End Class
+
+    ''' <summary>
+    ''' Windows carries out a call on a control in the thread that made the control, and the scan
+    ''' thread rests on that. Mono carries it out in the calling thread, racing the form's thread:
+    ''' a row scrolled into view there waited for ever for its X event, so Stop Scan hung. Under
+    ''' Mono the call is handed to the control's thread; a hand-over is a message there, so the
+    ''' scan pauses a moment after each, letting the form's DoEvents (Stop Scan) come back.
+    ''' </summary>
+    Friend Sub RunOnOwner(ByVal ctl As Control, ByVal job As MethodInvoker)
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso ctl.InvokeRequired Then
+            ctl.Invoke(job)
+            Threading.Thread.Sleep(1)
+        Else
+            job()
+        End If
+    End Sub
 End Module

@@ -258,7 +258,7 @@ InvalidDrive:
                 If blnEmptyDir = True Then .StartScanNullDir(drive.SubItems(0).Text, ObjfrmOptions.GetSkipFolderItems())
             Next
         End With
-        Call proScanState(False, False, True)
+        RunOnOwner(Me, Sub() proScanState(False, False, True))
     End Sub
 
     ''' <summary>
