@@ -63,6 +63,33 @@ Public Class SideBarTests
         Assert.Same(child, t.GetField("ObjfrmProductKey", flags).GetValue(f))
         f.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub SideBarItemStartsItsPartByNameFromTheCurrentFolder()
+        ' 一个记录自己被启动的程序,以部件的名字放在当前文件夹
+        Dim host = Environment.GetEnvironmentVariable("PATH").Split(IO.Path.PathSeparator).Select(Function(d) IO.Path.Combine(d, "HostProgram.exe")).First(AddressOf IO.File.Exists)
+        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString)
+        IO.Directory.CreateDirectory(dir)
+        IO.File.Copy(host, IO.Path.Combine(dir, "ProcessManager.exe"))
+        Dim log = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "host-programs.log")
+        Dim before = If(IO.File.Exists(log), IO.File.ReadAllLines(log).Length, 0)
+        Dim f As New frmMain
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        GetType(frmMain).GetField("CheckedButtonItem", flags).SetValue(f, f.BIWelcome)
+        Dim old = Environment.CurrentDirectory
+        Environment.CurrentDirectory = dir
+        Try
+            GetType(frmMain).GetMethod("SideBar1_ItemClick", flags).Invoke(f, New Object() {f.BIProcessManager, EventArgs.Empty})
+        Finally
+            Environment.CurrentDirectory = old
+        End Try
+        Dim deadline = Date.Now.AddSeconds(30)
+        While (Not IO.File.Exists(log) OrElse IO.File.ReadAllLines(log).Length = before) AndAlso Date.Now < deadline
+            Threading.Thread.Sleep(200)
+        End While
+        Assert.Equal(before + 1, IO.File.ReadAllLines(log).Length)
+        f.Dispose()
+    End Sub
 End Class
 
 Public Class RegistryHelperTests
