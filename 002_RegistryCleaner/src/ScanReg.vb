@@ -37,13 +37,15 @@ Module ScanReg
             blnAdding = True
             Dim objLVI As New ListViewItem(New String() {root.Name, strKey, strValueName, strValue, strExplain})
             objLVI.ImageIndex = 0
-            ScanListView.Items.Add(objLVI)
-            objLVI.EnsureVisible()
+            RunOnOwner(ScanListView, Sub()
+                                         ScanListView.Items.Add(objLVI)
+                                         objLVI.EnsureVisible()
+                                     End Sub)
             blnAdding = False
         End Sub
 
         Private Sub ShowStatus(ByVal root As RegistryKey, ByVal strKey As String)
-            If Not ScanStatusBar Is Nothing Then ScanStatusBar.Text = CompactPath("Scanning: " & root.Name & "\" & strKey, g, StatusBarWidth)
+            If Not ScanStatusBar Is Nothing Then RunOnOwner(ScanStatusBar, Sub() ScanStatusBar.Text = CompactPath("Scanning: " & root.Name & "\" & strKey, g, StatusBarWidth))
         End Sub
 
         ''' <summary>
@@ -412,4 +414,16 @@ NextVersion:
         End Sub
 #End Region
     End Class
+
+    ''' <summary>
+    ''' Runs a change to a window's control. The scan runs on a thread of its own; Windows lets it
+    ''' change the window, under Mono the call is handed to the control's thread.
+    ''' </summary>
+    Friend Sub RunOnOwner(ByVal ctl As Control, ByVal job As MethodInvoker)
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso ctl.InvokeRequired Then
+            ctl.Invoke(job)
+        Else
+            job()
+        End If
+    End Sub
 End Module

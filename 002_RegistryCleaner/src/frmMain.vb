@@ -249,13 +249,13 @@ Public Class frmMain
                 End With
                 ' Green marks a finished category. proScanState resets every item to ControlText
                 ' when a new scan starts.
-                tlvItem.ForeColor = Color.Green
+                RunOnOwner(TreeListView1, Sub() tlvItem.ForeColor = Color.Green)
             End If
             Application.DoEvents()
         Next
 
-        ' This call runs on the scan thread, because StartScanReg is the thread's entry point.
-        proScanState(False, False, True)
+        ' StartScanReg is the thread's entry point; the window is changed on its own thread.
+        RunOnOwner(Me, Sub() proScanState(False, False, True))
     End Sub
 
     Sub DelListViewItem(ByVal ListViewName As ListView)

@@ -163,10 +163,13 @@ Public Class RegistryCleanerTests
         End Try
     End Sub
 
-    ' The job: Start Scan on "Search invalid path" lists the broken value, Delete removes it.
+    ' The job: Start Scan on "Search invalid path" lists the broken value, Delete removes it. The scan
+    ' thread changes the window on the window's own thread (Mono fails or hangs otherwise).
     <Fact>
     Public Sub ScanThenDeleteRemovesTheInvalidValue()
         Dim frm As New RegistryCleaner.frmMain
+        Dim threads As New List(Of Integer)
+        AddHandler frm.StatusBar1.TextChanged, Sub() threads.Add(Threading.Thread.CurrentThread.ManagedThreadId)
         Try
             With Registry.CurrentUser.CreateSubKey("Software\SvJob")
                 .SetValue("App", "C:\nope\app.exe")
@@ -182,6 +185,7 @@ Public Class RegistryCleanerTests
             Assert.Equal(1, rows.Length)
             Assert.Equal("App", rows(0).SubItems(2).Text)
             Assert.StartsWith("Scan completed, found ", frm.StatusBar1.Text)
+            Assert.Equal({Threading.Thread.CurrentThread.ManagedThreadId}, threads.Distinct())
 
             rows(0).Checked = True
             frm.DelListViewItem(frm.livScanReg)
