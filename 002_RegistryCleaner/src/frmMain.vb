@@ -380,9 +380,8 @@ Public Class frmMain
                     Dim intResult As DialogResult
                     intResult = MessageBox.Show("Backing up Registry successfully, do you want to view the backup file?", "Finish", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
                     If intResult = DialogResult.Yes Then
-                        ' Starting a directory path opens that folder in the shell, so the backup
-                        ' file can be seen.
-                        Process.Start(Path.GetDirectoryName(strBackupReg))
+                        ' Explorer opens the backup's folder, so the backup file can be seen.
+                        Process.Start("explorer", Path.GetDirectoryName(strBackupReg))
                     End If
                 Catch ex As Exception
                     StatusBar1.Text = "Fail in backup Registry!"

@@ -178,13 +178,13 @@ Public Class frmHistoryViewer
                         ' Only the part after the first "@" is opened; text with no "@" makes
                         ' strSub(1) throw, which is swallowed, so nothing opens.
                         strSub = livHistory.SelectedItems(0).Text.Split("@"c)        'the address follows the "@"
-                        Process.Start(strSub(1))                                        'View the webpage
+                        Process.Start("explorer", strSub(1))                            'View the webpage
                     ElseIf optTemp.Checked Then
-                        Process.Start(livHistory.SelectedItems(0).Text)                 'View local file
+                        Process.Start("explorer", livHistory.SelectedItems(0).Text)     'View local file
                     ElseIf optCookie.Checked Then
                         ' The Tag holds the cookie's local file name; only the cookie loads set
                         ' it.
-                        Process.Start(livHistory.SelectedItems(0).Tag)                  'View local file that marked as Cookie
+                        Process.Start("explorer", livHistory.SelectedItems(0).Tag)      'View local file that marked as Cookie
                     End If
                 End If
             Catch ex As Exception               'Catch unexpected but the others will be all right
@@ -192,7 +192,7 @@ Public Class frmHistoryViewer
         ElseIf TabControl1.SelectedTab Is tpTypedURLs Then
             Try
                 ' SubItems(1) is the address column; the first column holds the ID.
-                If livTypedURLs.SelectedItems.Count > 0 Then Process.Start(livTypedURLs.SelectedItems(0).SubItems(1).Text)
+                If livTypedURLs.SelectedItems.Count > 0 Then Process.Start("explorer", livTypedURLs.SelectedItems(0).SubItems(1).Text)
             Catch ex As Exception
             End Try
         End If

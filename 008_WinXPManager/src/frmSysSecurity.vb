@@ -259,8 +259,8 @@ Public Class frmSysSecurity
     '运行项目
     Private Sub BtnRunCP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRunCP.Click
         Try
-            ' The file name alone is passed, so the shell resolves it. Any failure is ignored.
-            Process.Start(livControlPanel.SelectedItems(0).SubItems(3).Text)
+            ' The applet's file is handed to Explorer, which runs it. Any failure is ignored.
+            Process.Start("explorer", livControlPanel.SelectedItems(0).SubItems(3).Text)
         Catch
         End Try
     End Sub

@@ -348,9 +348,8 @@ Public Class frmMain
     'show folder
     Private Sub menuOpen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles menuOpen.Click
         Try
-            ' The parent of the file path is the folder. Starting a folder path opens it in the
-            ' shell.
-            Process.Start(Directory.GetParent(GetFilePath(livProcess.SelectedItems.Item(0).SubItems(1).Text)).ToString)
+            ' The parent of the file path is the folder, which Explorer opens.
+            Process.Start("explorer", Directory.GetParent(GetFilePath(livProcess.SelectedItems.Item(0).SubItems(1).Text)).ToString)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

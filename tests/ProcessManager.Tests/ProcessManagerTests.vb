@@ -3,12 +3,12 @@ Imports Xunit
 Public Class ProcessManagerTests
     Private WithEvents tmrAnswer As New Timer With {.Interval = 100}
 
-    ' Answers a message box with Yes.
+    ' Answers a message box with Yes, or OK (so that a failing job fails the test instead of waiting).
     Private Sub tmrAnswer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrAnswer.Tick
         For Each frm As Form In Application.OpenForms
             If frm.GetType.Name.Contains("MessageBox") Then
                 For Each ctl As Control In frm.Controls
-                    If TypeOf ctl Is Button AndAlso ctl.Text.Replace("&", "") = "Yes" Then
+                    If TypeOf ctl Is Button AndAlso {"Yes", "OK"}.Contains(ctl.Text.Replace("&", "")) Then
                         CType(ctl, Button).PerformClick()
                         Exit Sub
                     End If
@@ -34,7 +34,7 @@ Public Class ProcessManagerTests
     End Function
 
     <Fact>
-    Public Sub ARunningProcessIsListedAndTerminateEndsIt()
+    Public Sub ARunningProcessIsListedOpenedAndTerminated()
         Dim oSleep As Process = Process.Start(New ProcessStartInfo("sleep", "1000") With {.UseShellExecute = False})
         Try
             Dim frm As ProcessManager.frmMain = ShowLoaded()
@@ -47,7 +47,11 @@ Public Class ProcessManagerTests
 
             frm.livProcess.SelectedItems.Clear()
             itm.Selected = True
+            ' Open Folder hands the program's folder to Explorer (the host stand-in, which logs it).
+            Dim strLog As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "host-programs.log")
             tmrAnswer.Start()
+            frm.menuOpen.PerformClick()
+            Assert.True(Threading.SpinWait.SpinUntil(Function() IO.File.Exists(strLog) AndAlso IO.File.ReadAllText(strLog).Contains("explorer " & IO.Path.GetDirectoryName(oSleep.MainModule.FileName) & vbLf), 10000))
             frm.menuTerminate.PerformClick()
             tmrAnswer.Stop()
             Assert.True(oSleep.WaitForExit(5000))

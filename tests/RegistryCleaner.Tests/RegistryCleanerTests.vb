@@ -199,13 +199,14 @@ Public Class RegistryCleanerTests
 
     ' The job: Backup Reg exports the registry through regedit (the host stand-in on PATH), Restore Reg
     ' imports the file again, which brings back a key deleted in between. The dialogs are answered
-    ' by clicking their buttons: Save and No for the backup, Open and OK for the restore; an error box
+    ' by clicking their buttons: Save and Yes for the backup (its folder goes to the explorer stand-in),
+    ' Open and OK for the restore; an error box
     ' gets OK, so that a failing job fails the test instead of waiting.
     <Fact>
     Public Sub BackupThenRestoreBringsADeletedKeyBack()
         Dim frm As New RegistryCleaner.frmMain
         Dim strCurrent As String = Environment.CurrentDirectory
-        Dim queAnswers As New Queue(Of String)({"Save", "No"})
+        Dim queAnswers As New Queue(Of String)({"Save", "Yes"})
         Dim tmrAnswer As New Timer With {.Interval = 300}
         AddHandler tmrAnswer.Tick, Sub()
                                        For Each frmDialog As Form In Application.OpenForms.Cast(Of Form).ToArray()
@@ -230,6 +231,8 @@ Public Class RegistryCleanerTests
             GetType(RegistryCleaner.frmMain).GetMethod("ToolBar1_ButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {frm.ToolBar1, New ToolBarButtonClickEventArgs(frm.TBBBackupRegistry)})
             Dim strBackup As String = Path.Combine(strDir, "BackupRegistry(" & Format(Now, "yyyyMMdd") & ").reg")
             Assert.True(File.Exists(strBackup))
+            Dim strLog As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "host-programs.log")
+            Assert.True(Threading.SpinWait.SpinUntil(Function() File.Exists(strLog) AndAlso File.ReadAllText(strLog).Contains("explorer " & strDir & vbLf), 10000))
 
             Registry.CurrentUser.DeleteSubKeyTree("Software\SvBackup")
             frm.ofdResRegistry.FileName = strBackup

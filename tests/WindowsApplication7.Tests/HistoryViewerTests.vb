@@ -76,4 +76,25 @@ Public Class HistoryViewerTests
         Assert.Equal("The checked entries deleted.", frm.lblStatus.Text)
         frm.Dispose()
     End Sub
+
+    ' View hands the visited page's address, and a typed URL, to Explorer (the host stand-in, which logs it).
+    <Fact>
+    Public Sub ViewOpensTheVisitedAddressAndTheTypedURL()
+        WriteCache(New Object() {"Visited: user@http://a.example/page", "", Today.AddHours(9), 3})
+        Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\TypedURLs").SetValue("url1", "http://typed.example/")
+        Dim strLog As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "host-programs.log")
+        Dim frm As New WindowsApplication7.frmHistoryViewer
+        frm.Show()
+        While frm.livTypedURLs.Items.Count = 0 And frm.Timer1.Enabled
+            Application.DoEvents()
+        End While
+        frm.livHistory.Items(0).Selected = True
+        frm.btnView.PerformClick()
+        Assert.True(Threading.SpinWait.SpinUntil(Function() File.Exists(strLog) AndAlso File.ReadAllText(strLog).Contains("explorer http://a.example/page" & vbLf), 10000))
+        frm.TabControl1.SelectedTab = frm.tpTypedURLs
+        frm.livTypedURLs.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "url1").Selected = True
+        frm.btnView.PerformClick()
+        Assert.True(Threading.SpinWait.SpinUntil(Function() File.ReadAllText(strLog).Contains("explorer http://typed.example/" & vbLf), 10000))
+        frm.Dispose()
+    End Sub
 End Class
