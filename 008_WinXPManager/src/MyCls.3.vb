@@ -428,9 +428,7 @@ Partial Module MyCls
 			listviewName.SmallImageList = ILWP
 			Dim TyyFolder As String
 			Try
-				' The parent of the system folder is the Windows folder, for example
-				' C:\Windows\System32 gives C:\Windows.
-				TyyFolder = Directory.GetParent(Environment.GetFolderPath(Environment.SpecialFolder.System)).ToString
+				TyyFolder = MyClsSysInfo.GetWinPath
 				Dim FilePath() As String = Directory.GetFiles(TyyFolder, "*.bmp")
 				GetEachWP(listviewName, FilePath)
 			Catch
@@ -440,7 +438,7 @@ Partial Module MyCls
 			' Each folder has its own Try, so a missing folder does not stop the others from being
 			' listed.
 			Try
-				TyyFolder = Directory.GetParent(Environment.GetFolderPath(Environment.SpecialFolder.System)).ToString & "\Web\Wallpaper"
+				TyyFolder = MyClsSysInfo.GetWinPath & "\Web\Wallpaper"
 				Dim FilePath() As String = Directory.GetFiles(TyyFolder)
 				GetEachWP(listviewName, FilePath)
 			Catch
@@ -527,7 +525,7 @@ Partial Module MyCls
 			Try
 				' Copies into Web\Wallpaper. Any error, such as an existing file of the same name,
 				' is swallowed.
-				File.Copy(sourceFileName, Directory.GetParent(Environment.GetFolderPath(Environment.SpecialFolder.System)).ToString & "\Web\Wallpaper\" & Path.GetFileName(sourceFileName))
+				File.Copy(sourceFileName, MyClsSysInfo.GetWinPath & "\Web\Wallpaper\" & Path.GetFileName(sourceFileName))
 			Catch
 
 			End Try
@@ -541,9 +539,9 @@ Partial Module MyCls
 			Dim arrItem(3) As String
 			ILSCR.ColorDepth = ColorDepth.Depth32Bit
 			listviewName.SmallImageList = ILSCR
-			' Mono gives no system folder: no screen savers to list.
-			If Environment.SystemDirectory = "" Then Exit Sub
-			Dim strSCRFile() As String = Directory.GetFiles(Environment.SystemDirectory, "*.scr")
+			' No system folder (Mono without WINDIR): no screen savers to list.
+			If MyClsSysInfo.GetSysDirectory = "" Then Exit Sub
+			Dim strSCRFile() As String = Directory.GetFiles(MyClsSysInfo.GetSysDirectory, "*.scr")
 			Dim ObjFI As FileInfo
 			For Each EachItem In strSCRFile
 				Try
@@ -560,7 +558,7 @@ Partial Module MyCls
 
 				End Try
 			Next EachItem
-			strSCRFile = Directory.GetFiles(Directory.GetParent(Environment.GetFolderPath(Environment.SpecialFolder.System)).ToString, "*.scr")
+			strSCRFile = Directory.GetFiles(MyClsSysInfo.GetWinPath, "*.scr")
 			For Each EachItem In strSCRFile
 				Try
 					ObjFI = New FileInfo(EachItem)
@@ -597,7 +595,7 @@ Partial Module MyCls
 						If ObjRK.GetValue("Layout File").ToString.ToLower <> "kbdus.dll" Then
 							arrItem(0) = ObjRK.GetValue("Layout Text")
 							arrItem(1) = ObjRK.GetValue("Layout File")
-							arrItem(2) = MyClsOther.MyClsGetFileInfo.GetFileSize(Environment.SystemDirectory & "\" & arrItem(1))
+							arrItem(2) = MyClsOther.MyClsGetFileInfo.GetFileSize(MyClsSysInfo.GetSysDirectory & "\" & arrItem(1))
 							arrItem(3) = EachItem
 							ObjLVI = New ListViewItem(arrItem)
 							ListViewName.Items.Add(ObjLVI)

@@ -9,11 +9,11 @@ Partial Module MyCls
         ''' </summary>
         Public Sub DelLanguageFiles(ByVal fileName As String) '删除语言文件
             Try
-                System.IO.File.Delete(Environment.SystemDirectory & "\" & fileName)
+                System.IO.File.Delete(MyClsSysInfo.GetSysDirectory & "\" & fileName)
             Catch
             End Try
             Try
-                System.IO.File.Delete(Environment.SystemDirectory & "\dllcache\" & fileName)
+                System.IO.File.Delete(MyClsSysInfo.GetSysDirectory & "\dllcache\" & fileName)
             Catch
             End Try
         End Sub

@@ -100,11 +100,10 @@ Partial Module MyCls
         ''' <remarks></remarks>
         Public Shared Sub ClearPrefetch()
             Try
-                ' The prefetch folder is taken as a sibling of the system folder. For example,
-                ' C:\Windows\System32 gives C:\Windows\prefetch\. The folder itself is deleted
-                ' recursively, not just its contents. Any failure, such as a file in use, is
-                ' swallowed.
-                Directory.Delete(Directory.GetParent(Environment.GetFolderPath(Environment.SpecialFolder.System)).ToString & "\prefetch\", True)
+                ' The prefetch folder is in the Windows folder, for example C:\Windows\prefetch\.
+                ' The folder itself is deleted recursively, not just its contents. Any failure,
+                ' such as a file in use, is swallowed.
+                Directory.Delete(MyClsSysInfo.GetWinPath & "\prefetch\", True)
             Catch
             End Try
         End Sub

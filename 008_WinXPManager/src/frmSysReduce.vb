@@ -12,7 +12,7 @@ Public Class frmSysReduce
     ''' C:\WINDOWS\system32 gives C:\WINDOWS.
     ''' </summary>
     ' Mono gives no system folder: the path is then "".
-    Private strWinPath As String = If(Environment.SystemDirectory = "", "", IO.Directory.GetParent(Environment.GetFolderPath(Environment.SpecialFolder.System)).ToString)
+    Private strWinPath As String = MyCls.MyClsSysInfo.GetWinPath
     '---- 分组声明 ----
     Private fs As IO.FileStream
     ''' <summary>
@@ -154,7 +154,7 @@ Public Class frmSysReduce
             Application.DoEvents()
             If Me.chkDelDllFile.Enabled And Me.chkDelDllFile.Checked Then
                 Try
-                    IO.Directory.Delete(Environment.SystemDirectory & "\dllcache", True)
+                    IO.Directory.Delete(MyCls.MyClsSysInfo.GetSysDirectory & "\dllcache", True)
                     MyClsAccessINI.INIWrite(Application.StartupPath & "\Config.ini", "reduce", "删除备份Dll", True)
                     Me.chkDelDllFile.Enabled = False
                 Catch
@@ -354,7 +354,7 @@ Public Class frmSysReduce
             Try
                 ' Removes the copy of the same file name under dllcache, then the list helper
                 ' handles the selected item through its full path in column 2.
-                System.IO.File.Delete(Environment.SystemDirectory & "\dllcache\" & Me.livSCR.SelectedItems(0).Text)
+                System.IO.File.Delete(MyCls.MyClsSysInfo.GetSysDirectory & "\dllcache\" & Me.livSCR.SelectedItems(0).Text)
             Catch
             End Try
             Application.DoEvents()

@@ -180,7 +180,7 @@ Partial Public Class frmSysRepair
             ' Only top-level *.dll files are scanned. Each one with CompanyName "microsoft
             ' corporation" (case-insensitive) is registered twice, once plain and once with /i. A
             ' Nothing CompanyName throws, and that file is skipped.
-            Dim files As String() = System.IO.Directory.GetFiles(System.Environment.SystemDirectory, "*.dll")
+            Dim files As String() = System.IO.Directory.GetFiles(MyCls.MyClsSysInfo.GetSysDirectory, "*.dll")
             MainStatus(True, "Repairing System Components...", "", files.Length)
             For Each file As String In files
                 ObjfrmMain.BIStatus.Text = "Repairing Component " & Path.GetFileNameWithoutExtension(file) & "..."

@@ -182,7 +182,7 @@ Public Class frmSysSecurity
 
     Private Sub LoadApplets()
         _appletEngine = New AppletEngine.AppletEngine
-        Dim appletLibs As IO.FileInfo() = _appletEngine.FindAppletLibraries(Environment.SystemDirectory)
+        Dim appletLibs As IO.FileInfo() = _appletEngine.FindAppletLibraries(MyCls.MyClsSysInfo.GetSysDirectory)
         ' The form's window handle is passed as the parent for the applets. A new engine is built
         ' on each call.
         _appletLibraries = _appletEngine.CreateApplets(appletLibs, Me.Handle)
@@ -277,7 +277,7 @@ Public Class frmSysSecurity
     Private Sub DelCPItem(ByVal FileName As String)
         Try
             ' The path is the system folder plus the file name taken from column 3.
-            File.Delete(Environment.GetFolderPath(Environment.SpecialFolder.System) & "\" & FileName)
+            File.Delete(MyCls.MyClsSysInfo.GetSysDirectory & "\" & FileName)
         Catch
         End Try
     End Sub

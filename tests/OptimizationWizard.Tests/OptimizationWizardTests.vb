@@ -17,21 +17,27 @@ Public Class OptimizationWizardTests
         frm.GetType.GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, New Object() {frm.AdvancedWizard1, e})
     End Sub
 
-    ' 第 2 步(位置 1)的 Next:关闭索引服务、不检测 IDE 通道;不勾选则恢复
+    ' 第 2 步(位置 1)的 Next:关闭索引服务、不检测 IDE 通道、清空 WINDIR 下的 prefetch;不勾选则恢复
     <Fact>
     Public Sub TweakStepWritesAndUndoesTheServiceAndIdeSettings()
+        Dim win As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString)
+        IO.Directory.CreateDirectory(IO.Path.Combine(win, "prefetch"))
+        IO.File.WriteAllText(IO.Path.Combine(win, "prefetch", "NOTEPAD.EXE-336351A9.pf"), "x")
+        Environment.SetEnvironmentVariable("WINDIR", win)
         Registry.LocalMachine.CreateSubKey(Cisvc).SetValue("Start", 3)
         Registry.LocalMachine.CreateSubKey(IDE0001).DeleteValue("UserMasterDeviceType", False)
         Registry.LocalMachine.CreateSubKey(IDE0001.Replace("0001", "0002"))
         Dim frm = NewWizard()
         frm.chkCloseZip.Checked = False
-        frm.chkClearPrefetch.Checked = False
         frm.chkCloseIndexingService.Checked = True
         frm.chkDisableIDE.Checked = True
         Raise(frm, "AdvancedWizard1_Next", New WizardEventArgs(1))
+        Environment.SetEnvironmentVariable("WINDIR", Nothing)
+        Assert.False(IO.Directory.Exists(IO.Path.Combine(win, "prefetch")))
         Assert.Equal(4, Registry.LocalMachine.OpenSubKey(Cisvc).GetValue("Start"))
         Assert.Equal(3, Registry.LocalMachine.OpenSubKey(IDE0001).GetValue("UserMasterDeviceType"))
 
+        frm.chkClearPrefetch.Checked = False
         frm.chkCloseIndexingService.Checked = False
         frm.chkDisableIDE.Checked = False
         Raise(frm, "AdvancedWizard1_Next", New WizardEventArgs(1))
