@@ -3,7 +3,7 @@ Imports Xunit
 Imports WinXP_Manager
 
 Public Class OlderSideBarTests
-    Private Shared Function HostLog() As String
+    Friend Shared Function HostLog() As String
         Dim file As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "host-programs.log")
         Return If(IO.File.Exists(file), IO.File.ReadAllText(file), "")
     End Function

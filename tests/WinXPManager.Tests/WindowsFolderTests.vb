@@ -43,8 +43,7 @@ Public Class WindowsFolderTests
         Assert.Equal({"access", "desk"}, Texts(f.livControlPanel))
         f.livControlPanel.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "desk").Selected = True
         Handler(f, "BtnRunCP_Click")
-        Dim log As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "host-programs.log")
-        Assert.True(Threading.SpinWait.SpinUntil(Function() IO.File.Exists(log) AndAlso IO.File.ReadAllText(log).Contains("explorer desk.cpl" & vbLf), 10000))
+        Assert.True(Threading.SpinWait.SpinUntil(Function() OlderSideBarTests.HostLog.Contains("explorer desk.cpl" & vbLf), 10000))
         Handler(f, "BtnDelCP_Click")
         Assert.False(IO.File.Exists(IO.Path.Combine(sys, "desk.cpl")))
         Assert.Equal({"access"}, Texts(f.livControlPanel))
@@ -93,9 +92,8 @@ Public Class WindowsFolderTests
         frmSysRepair.ObjfrmMain = New frmMain
         Dim f As New frmSysRepair
         Handler(f, "btnRepairSysCom_Click")
-        Dim log As String = IO.File.ReadAllText(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "host-programs.log"))
-        Assert.Contains("System.Resources.Extensions.dll", log)
-        Assert.DoesNotContain("LORVARA.dll", log)
+        Assert.Contains("System.Resources.Extensions.dll", OlderSideBarTests.HostLog)
+        Assert.DoesNotContain("LORVARA.dll", OlderSideBarTests.HostLog)
         f.Dispose()
     End Sub
 End Class
