@@ -279,6 +279,8 @@ namespace FenroLin
             System.Threading.Monitor.Enter(this);
             try
             {
+                if (m_aEventSinkHelpers == null)
+                    return;
                 int len = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < len; i++)
                 {
@@ -350,6 +352,8 @@ namespace FenroLin
             System.Threading.Monitor.Enter(this);
             try
             {
+                if (m_aEventSinkHelpers == null)
+                    return;
                 int len = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < len; i++)
                 {
@@ -404,6 +408,8 @@ namespace FenroLin
             System.Threading.Monitor.Enter(this);
             try
             {
+                if (m_aEventSinkHelpers == null)
+                    return;
                 int len = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < len; i++)
                 {
@@ -458,6 +464,8 @@ namespace FenroLin
             System.Threading.Monitor.Enter(this);
             try
             {
+                if (m_aEventSinkHelpers == null)
+                    return;
                 int len = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < len; i++)
                 {
@@ -512,6 +520,8 @@ namespace FenroLin
             System.Threading.Monitor.Enter(this);
             try
             {
+                if (m_aEventSinkHelpers == null)
+                    return;
                 int len = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < len; i++)
                 {
@@ -566,6 +576,8 @@ namespace FenroLin
             System.Threading.Monitor.Enter(this);
             try
             {
+                if (m_aEventSinkHelpers == null)
+                    return;
                 int len = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < len; i++)
                 {
@@ -620,6 +632,8 @@ namespace FenroLin
             System.Threading.Monitor.Enter(this);
             try
             {
+                if (m_aEventSinkHelpers == null)
+                    return;
                 int len = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < len; i++)
                 {
@@ -674,6 +688,8 @@ namespace FenroLin
             System.Threading.Monitor.Enter(this);
             try
             {
+                if (m_aEventSinkHelpers == null)
+                    return;
                 int len = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < len; i++)
                 {
@@ -728,6 +744,8 @@ namespace FenroLin
             System.Threading.Monitor.Enter(this);
             try
             {
+                if (m_aEventSinkHelpers == null)
+                    return;
                 int len = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < len; i++)
                 {
@@ -782,6 +800,8 @@ namespace FenroLin
             System.Threading.Monitor.Enter(this);
             try
             {
+                if (m_aEventSinkHelpers == null)
+                    return;
                 int len = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < len; i++)
                 {
@@ -836,6 +856,8 @@ namespace FenroLin
             System.Threading.Monitor.Enter(this);
             try
             {
+                if (m_aEventSinkHelpers == null)
+                    return;
                 int len = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < len; i++)
                 {
@@ -890,6 +912,8 @@ namespace FenroLin
             System.Threading.Monitor.Enter(this);
             try
             {
+                if (m_aEventSinkHelpers == null)
+                    return;
                 int len = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < len; i++)
                 {
@@ -944,6 +968,8 @@ namespace FenroLin
             System.Threading.Monitor.Enter(this);
             try
             {
+                if (m_aEventSinkHelpers == null)
+                    return;
                 int len = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < len; i++)
                 {
@@ -979,7 +1005,21 @@ namespace FenroLin
 
         public void Dispose()
         {
-            Finalize();
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                if (m_ConnectionPoint != null)
+                {
+                    foreach (__ButtnBar_SinkHelper helper in m_aEventSinkHelpers)
+                        m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
             System.GC.SuppressFinalize(this);
         }
     }
@@ -1039,6 +1079,8 @@ namespace FenroLin
             System.Threading.Monitor.Enter(this);
             try
             {
+                if (m_aEventSinkHelpers == null)
+                    return;
                 int len = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < len; i++)
                 {
@@ -1078,7 +1120,21 @@ namespace FenroLin
 
         public void Dispose()
         {
-            Finalize();
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                if (m_ConnectionPoint != null)
+                {
+                    foreach (__clsNavigation_SinkHelper helper in m_aEventSinkHelpers)
+                        m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
             System.GC.SuppressFinalize(this);
         }
     }
