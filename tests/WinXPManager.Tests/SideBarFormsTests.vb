@@ -2,7 +2,7 @@ Imports Microsoft.Win32
 Imports Xunit
 Imports WinXP_Manager
 
-' 侧边栏及关于菜单打开的窗体(issue 27):每个窗体的工作经由它的 MyCls 类
+' 侧边栏及关于菜单打开的窗体:每个窗体的工作经由它的 MyCls 类
 Public Class SideBarFormsTests
     <Fact>
     Public Sub IMEOrderSavedAndReadBackStyleAndTip()
