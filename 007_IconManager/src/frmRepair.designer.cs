@@ -202,7 +202,7 @@ namespace IconManager
             //
             //Label3
             //
-            this.Label3.Font = new System.Drawing.Font("Tohoma", 11.0f, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, Conversions.ToByte("134"));
+            this.Label3.Font = new System.Drawing.Font("Tahoma", 11.0f, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, Conversions.ToByte("134"));
             this.Label3.Image = (System.Drawing.Image)resources.GetObject("Label3.Image");
             this.Label3.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft;
             this.Label3.Location = new System.Drawing.Point(17, 23);
