@@ -8,7 +8,7 @@ Imports System.Runtime.InteropServices
 Imports System.Management
 Imports System.IO
 Imports LORVARA
-Imports ServiceControllerEx
+Imports ServiceControllerExtended
 Imports System.Drawing
 Imports System.Drawing.Drawing2D
 Imports System.Drawing.Text

@@ -1,6 +1,6 @@
 Imports LORVARA
 Imports Microsoft.Win32
-Imports AppletEngie
+Imports AppletEngine
 Imports System.ServiceProcess
 Partial Public Class frmSysPerSet
     Inherits System.Windows.Forms.Form
