@@ -650,7 +650,7 @@ Partial Public Class frmIE
         System.Diagnostics.Process.Start("rundll32.exe", "setupapi,InstallHinfSection DefaultInstall 132 " & MyCls.MyClsSysInfo.GetWinPath & "\Inf\ie.inf")
     End Sub
 
-    Private Sub btnIENew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         'Repair ie
         Me.Cursor = Cursors.WaitCursor
         Call ProcessRegsvr("actxprxy.dll")

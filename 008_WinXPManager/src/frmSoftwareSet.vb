@@ -87,7 +87,7 @@ end_sub:
     ''' Handles Click rather than CheckedChanged, so GetNoTray setting Checked at load writes
     ''' nothing. Checked already holds the new state here.
     ''' </summary>
-    Private Sub chkNoTray_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkHideTray.Click
+    Private Sub chkHideTray_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkHideTray.Click
         If chkHideTray.Checked = True Then
             Try
                 MyClsOther.MyClsRegConfig.DelValueName("NoTray")

@@ -80,7 +80,7 @@ Public Class frmFindInvalidFolder
         proListView(livInvalidProgramFilesDir.Items.Count, livInvalidProgramFilesDir.CheckedItems.Count)
     End Sub
 
-    Private Sub livScanReg_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles livInvalidProgramFilesDir.ColumnClick
+    Private Sub livInvalidProgramFilesDir_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles livInvalidProgramFilesDir.ColumnClick
         LORVARA.clsListViewItemSorter.sortListView(livInvalidProgramFilesDir, e)
     End Sub
 

@@ -382,10 +382,10 @@ InvalidDrive:
     End Sub
 
     '*******************************
-    Private Sub livScanReg_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles livScanFile.ColumnClick
+    Private Sub livScanFile_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles livScanFile.ColumnClick
         Call sortListView(Me.livScanFile, e)
     End Sub
-    Private Sub livScanReg_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles livScanFile.ItemCheck
+    Private Sub livScanFile_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles livScanFile.ItemCheck
         ' ItemCheck fires before the new check state is applied, so CheckedItems.Count still
         ' has the old count. It is moved by one toward the pending state so the toolbar
         ' matches what the user will see.

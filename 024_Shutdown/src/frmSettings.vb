@@ -7,14 +7,14 @@ Partial Public Class frmSettings
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call
-        AddHandler MyBase.Load, AddressOf frmPWD_Load
+        AddHandler MyBase.Load, AddressOf frmSettings_Load
         AddHandler btnOK.Click, AddressOf btnOK_Click
     End Sub
 
     ''' <summary>
     ''' Shows the saved options; each check box and the wav path are kept under its control name.
     ''' </summary>
-    Private Sub frmPWD_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmSettings_Load(ByVal sender As Object, ByVal e As System.EventArgs)
         For Each chk As CheckBox In New CheckBox() {chkDisableTM, chkDisableRE, chkRelease, chkAutoDisable, chkEveryDay, chkPlaySound, chkLoop}
             chk.Checked = (RegistryPro.objMyClsProReg(chk.Name) = "True")
         Next

@@ -2,7 +2,7 @@ Namespace WindowsUtilities
 Partial Public Class frmDisk
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmMMC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDisk_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Suspends repainting while items are added; EndUpdate must pair with it.
         livDisk.BeginUpdate()

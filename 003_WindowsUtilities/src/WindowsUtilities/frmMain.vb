@@ -91,7 +91,7 @@ Public Class frmMain
         End If
     End Sub
 
-    Private Sub BICMD_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BIOther.Click
+    Private Sub BIOther_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BIOther.Click
         Me.PEFunction.Text = CType(sender, DevComponents.DotNetBar.ButtonItem).Text
 
         If objFrmOther Is Nothing Then
@@ -103,7 +103,7 @@ Public Class frmMain
         End If
     End Sub
 
-    Private Sub BIMMC_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BIDisk.Click
+    Private Sub BIDisk_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BIDisk.Click
         Me.PEFunction.Text = CType(sender, DevComponents.DotNetBar.ButtonItem).Text
 
         If objFrmDisk Is Nothing Then

@@ -13,7 +13,7 @@ Namespace WindowsUtilities
 ''' </summary>
 Public Class frmNetwork
 
-    Private Sub frmSystem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmNetwork_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim stSystemDir As String ' 系统文件夹
         Dim stWinDir As String ' Windows文件夹
         Dim stProDir As String ' Program文件夹

@@ -18,7 +18,7 @@ Public Class frmOther
     ''' Entries appear in the order of the calls below. GetItem skips tools whose file is not on
     ''' this machine.
     ''' </summary>
-    Private Sub frmCMD_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmOther_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim stSystemDir As String ' 系统文件夹
 
         livOther.BeginUpdate()
