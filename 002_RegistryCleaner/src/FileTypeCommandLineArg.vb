@@ -16,7 +16,7 @@ Module Module2
             Try
 
                 '先获取目标路径
-                Dim strFile As String = reglx(strCommandLineArg)
+                Dim strFile As String = GetTargetPath(strCommandLineArg)
                 If strFile = "" Then Return ""
 
                 '如果目标路径不是带路径的全路径,即不带盘符和级的全路径,则试图查找系统目录、windows目录、注册表
@@ -38,7 +38,7 @@ Module Module2
         End Function
 
 
-        Private Function reglx(ByVal strCommandLineArg As String) As String
+        Private Function GetTargetPath(ByVal strCommandLineArg As String) As String
 
             '去掉%后面的部分,如WINDBG.EXE  "%1"
             '去掉%后面的部分,如rundll32.exe user32.dll,ShowIcons %windir%\system32\user32.dll
@@ -175,15 +175,15 @@ Module Module2
             ''文件不带路径则去查找
             Dim result As String
             '去系统目录查看文件是否存在不是全路径
-            result = IsInSystem32(strFileName)
+            result = FindInSystem32(strFileName)
             If result <> "" Then Return result
 
             '去windows目录查看文件是否存在不是全路径
-            result = IsInWindows(strFileName)
+            result = FindInWindows(strFileName)
             If result <> "" Then Return result
 
             '去注册表appPath找文件
-            result = IsInRegistry(strFileName)
+            result = FindInAppPaths(strFileName)
             If result <> "" Then Return result
 
 
@@ -193,7 +193,7 @@ Module Module2
         ''' <summary>
         ''' The last check adds .exe and resolves against the current directory, not System32.
         ''' </summary>
-        Private Function IsInSystem32(ByVal filePath As String) As String
+        Private Function FindInSystem32(ByVal filePath As String) As String
             '判断文件是否在System32目录 
             '# <param name="filePath">文件路径</param> 
 
@@ -211,7 +211,7 @@ Module Module2
             End If
         End Function
 
-        Private Function IsInWindows(ByVal filePath As String) As String
+        Private Function FindInWindows(ByVal filePath As String) As String
             ' The Windows folder is taken as the parent of the system directory.
             Dim winPath As String = IO.Directory.GetParent(System.Environment.SystemDirectory).ToString()
             If IO.File.Exists(winPath + Path.DirectorySeparatorChar + filePath) Then
@@ -226,7 +226,7 @@ Module Module2
             End If
         End Function
 
-        Private Function IsInRegistry(ByVal filePath As String) As String
+        Private Function FindInAppPaths(ByVal filePath As String) As String
             Dim arrSub As String() = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\App Paths").GetSubKeyNames()
             For Each f As String In arrSub
                 ' A failing key is skipped and the loop goes on. A match returns that key's "Path"

@@ -163,14 +163,14 @@ Module Module4
     '  00,31,00,00,00
     Private Function GetClassIcon(ByVal ClassID As String) As System.Drawing.Icon
         Try
-            Dim RegValue As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CLSID\" + ClassID + "\DefaultIcon")
+            Dim DefaultIconKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CLSID\" + ClassID + "\DefaultIcon")
             Dim MyClsIcon As New LORVARA.MyClsIcon
             ' DefaultIcon holds "file,index". Only the file part is expanded, for example
             ' "%SystemRoot%\app.dll,3" gives the expanded path and index "3".
-            Dim RegPath As String = System.Environment.ExpandEnvironmentVariables(RegValue.GetValue("", ""))
+            Dim RegPath As String = System.Environment.ExpandEnvironmentVariables(DefaultIconKey.GetValue("", ""))
 
             ' A value with no comma makes index (1) throw, and the result is Nothing.
-            Return MyClsIcon.ExtractIcons(RegPath.Split(",")(0), RegValue.GetValue("", "").split(",")(1))
+            Return MyClsIcon.ExtractIcons(RegPath.Split(",")(0), DefaultIconKey.GetValue("", "").split(",")(1))
         Catch ex As Exception
             Return Nothing
         End Try
@@ -197,12 +197,12 @@ Module Module4
                         End If
                     Else  '否则可能因为“默认”无法正常写入。需要单独写入。
                         ' When the ID has two rows, both write here and the later row wins.
-                        Dim getregpolicy As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey( _
+                        Dim NonEnumKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey( _
                             "Software\Microsoft\Windows\CurrentVersion\Policies\NonEnum")
                         If lvi.Checked Then  '图标为显示则保存数据0.
-                            getregpolicy.SetValue("{645FF040-5081-101B-9F08-00AA002F954E}", 0)
+                            NonEnumKey.SetValue("{645FF040-5081-101B-9F08-00AA002F954E}", 0)
                         Else
-                            getregpolicy.SetValue("{645FF040-5081-101B-9F08-00AA002F954E}", 1)
+                            NonEnumKey.SetValue("{645FF040-5081-101B-9F08-00AA002F954E}", 1)
                         End If
                     End If
                 Catch ex As Exception
@@ -228,11 +228,11 @@ Module Module4
             Try
                 ' Converting to Byte throws for values above 255, and the Catch then returns "My
                 ' Computer". A missing value reads as 0.
-                Dim GetRegValue As Byte = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CLSID\{450D8FBA-AD25-11D0-98A8-0800361B1103}").GetValue("SortOrderIndex", 0)
+                Dim SortOrderIndex As Byte = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CLSID\{450D8FBA-AD25-11D0-98A8-0800361B1103}").GetValue("SortOrderIndex", 0)
                 ' Only 72 means "My Documents". Every other value falls back to "My Computer".
-                If GetRegValue = 84 Then
+                If SortOrderIndex = 84 Then
                     Return "My Computer"
-                ElseIf GetRegValue = 72 Then
+                ElseIf SortOrderIndex = 72 Then
                     Return "My Documents"
                 Else
                     Return "My Computer"

@@ -426,10 +426,10 @@ Partial Module MyCls
 		Public Sub GetWallpaper(ByVal listviewName As ListView)
 			ILWP.ColorDepth = ColorDepth.Depth32Bit
 			listviewName.SmallImageList = ILWP
-			Dim TyyFolder As String
+			Dim WallpaperFolder As String
 			Try
-				TyyFolder = MyClsSysInfo.GetWinPath
-				Dim FilePath() As String = Directory.GetFiles(TyyFolder, "*.bmp")
+				WallpaperFolder = MyClsSysInfo.GetWinPath
+				Dim FilePath() As String = Directory.GetFiles(WallpaperFolder, "*.bmp")
 				GetEachWP(listviewName, FilePath)
 			Catch
 
@@ -438,22 +438,22 @@ Partial Module MyCls
 			' Each folder has its own Try, so a missing folder does not stop the others from being
 			' listed.
 			Try
-				TyyFolder = MyClsSysInfo.GetWinPath & "\Web\Wallpaper"
-				Dim FilePath() As String = Directory.GetFiles(TyyFolder)
+				WallpaperFolder = MyClsSysInfo.GetWinPath & "\Web\Wallpaper"
+				Dim FilePath() As String = Directory.GetFiles(WallpaperFolder)
 				GetEachWP(listviewName, FilePath)
 			Catch
 
 			End Try
 
 			Try
-				TyyFolder = Environment.GetFolderPath(Environment.SpecialFolder.Personal).ToString & "\My Pictures"
-				Dim FilePath() As String = Directory.GetFiles(TyyFolder, "*.jpg")
+				WallpaperFolder = Environment.GetFolderPath(Environment.SpecialFolder.Personal).ToString & "\My Pictures"
+				Dim FilePath() As String = Directory.GetFiles(WallpaperFolder, "*.jpg")
 				GetEachWP(listviewName, FilePath)
-				FilePath = Directory.GetFiles(TyyFolder, "*.bmp")
+				FilePath = Directory.GetFiles(WallpaperFolder, "*.bmp")
 				GetEachWP(listviewName, FilePath)
-				FilePath = Directory.GetFiles(TyyFolder, "*.gif")
+				FilePath = Directory.GetFiles(WallpaperFolder, "*.gif")
 				GetEachWP(listviewName, FilePath)
-				FilePath = Directory.GetFiles(TyyFolder, "*.png")
+				FilePath = Directory.GetFiles(WallpaperFolder, "*.png")
 				GetEachWP(listviewName, FilePath)
 			Catch
 

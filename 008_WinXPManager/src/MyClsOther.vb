@@ -227,10 +227,10 @@ Module MyClsOther
     ''' </summary>
     Public Class MyClsCopyMoveEntireDir
         ''' <summary>
-        ''' Holds the action text shown in the dialog, not a Boolean. ProFiles compares it to choose
+        ''' Holds the action text shown in the dialog. ProFiles compares it to choose
         ''' the animation.
         ''' </summary>
-        Dim blnCopyOrMove As String
+        Dim strCopyOrMove As String
         Dim strSourcePath As String
         Dim strNewPath As String
         Dim blnShowProgressDialog As Boolean
@@ -271,7 +271,7 @@ Module MyClsOther
         End Sub
 
         Public Sub CopyAllFile()
-            blnCopyOrMove = "复制文件"
+            strCopyOrMove = "复制文件"
             ProFiles()
             Try
                 ' objPD is Nothing when no dialog was shown, and the resulting exception is
@@ -282,7 +282,7 @@ Module MyClsOther
         End Sub
 
         Public Sub MoveAllFile()
-            blnCopyOrMove = "移动文件"
+            strCopyOrMove = "移动文件"
             ProFiles()
             Try
                 ' Deletes the whole source tree recursively once ProFiles returns. A delete
@@ -300,12 +300,12 @@ Module MyClsOther
             Try
                 If blnShowProgressDialog = True Then
                     objPD = New LORVARA.ProgressDialog
-                    If blnCopyOrMove = "移动文件" Then
+                    If strCopyOrMove = "移动文件" Then
                         objPD.ProgressAnimation = LORVARA.ProgressDialog.StandardProgressAnimations.PROGRESS_FILE_CUT
                     Else
                         objPD.ProgressAnimation = LORVARA.ProgressDialog.StandardProgressAnimations.PROGRESS_FILE_COPY
                     End If
-                    objPD.Show(0, "正在" & blnCopyOrMove & "...", "")
+                    objPD.Show(0, "正在" & strCopyOrMove & "...", "")
                     Threading.Thread.Sleep(1000)
                     ' The dialog is shown before counting, so it is visible while a large tree is
                     ' scanned.

@@ -55,10 +55,10 @@ Module ScanDirAndFile
             End Set
         End Property
 
-        Public Sub StartScanUnlessDir(ByVal strScanedDirName As String)
-            Me.ScanUnlessChildDir(strScanedDirName)
+        Public Sub StartScanUselessDir(ByVal strScanedDirName As String)
+            Me.ScanUselessChildDir(strScanedDirName)
         End Sub
-        Private Sub ScanUnlessChildDir(ByVal strCurrentDir As String)
+        Private Sub ScanUselessChildDir(ByVal strCurrentDir As String)
             Dim str As String
 
             For Each str In UselessDirTypes
@@ -90,7 +90,7 @@ Module ScanDirAndFile
                 Try
                     ObjfrmMain.BIStatus.Text = "Searching invalid folder: " & EachItem
                     Application.DoEvents()
-                    Call ScanUnlessChildDir(EachItem)
+                    Call ScanUselessChildDir(EachItem)
                 Catch
                 End Try
             Next

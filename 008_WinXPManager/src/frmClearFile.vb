@@ -80,22 +80,20 @@ Public Class frmClearFile
     Private Sub StartScan()
         livScanFile.Items.Clear()
         Dim strFilter As String
-        Dim ScanLan, ScanTime, ScanNull, ScanTempDir, ScanFrontPage As Boolean
-        ' These strings must match the settings form's item texts exactly. The flag names do not
-        ' follow the option names: ScanLan means invalid shortcuts, ScanTime zero-length files,
-        ' ScanFrontPage invalid folders and ScanNull empty folders.
+        Dim ScanInvalidShortcut, Scan0Byte, ScanEmptyFolder, ScanTempDir, ScanInvalidFolder As Boolean
+        ' These strings must match the settings form's item texts exactly.
         For Each strFilter In ObjfrmSetClearFile.GetAllOtherCheckedItems
             Select Case strFilter
                 Case "Search invalid Shortcut"
-                    ScanLan = True
+                    ScanInvalidShortcut = True
                 Case "Search 0-length file"
-                    ScanTime = True
+                    Scan0Byte = True
                 Case "Search temporary directory"
                     ScanTempDir = True
                 Case "Search invalid folder"
-                    ScanFrontPage = True
+                    ScanInvalidFolder = True
                 Case "Search empty folder"
-                    ScanNull = True
+                    ScanEmptyFolder = True
             End Select
         Next
 
@@ -115,7 +113,7 @@ Public Class frmClearFile
             For Each ScanSel In Me.LivDrv.CheckedItems
                 ' The drive's file scan runs when any file type is checked or the shortcut or
                 ' zero-length search is on.
-                If ScanFileTypeCount <> 0 Or ScanLan Or ScanTime Then .StartScanFile(ScanSel.SubItems(0).Text, ObjfrmSetClearFile.GetAllFileTypeCheckedItems, ScanLan, ScanTime)
+                If ScanFileTypeCount <> 0 Or ScanInvalidShortcut Or Scan0Byte Then .StartScanFile(ScanSel.SubItems(0).Text, ObjfrmSetClearFile.GetAllFileTypeCheckedItems, ScanInvalidShortcut, Scan0Byte)
                 If ScanTempDir Then
                     If ScanFileTypeCount <> 0 Then
                         .StartScanFile(System.IO.Path.GetTempPath, ObjfrmSetClearFile.GetAllFileTypeCheckedItems)
@@ -125,8 +123,8 @@ Public Class frmClearFile
                         .StartScanFile(System.IO.Path.GetTempPath, Nothing)
                     End If
                 End If
-                If ScanFrontPage Then .StartScanUnlessDir(ScanSel.SubItems(0).Text)
-                If ScanNull Then .StartScanNullDir(ScanSel.SubItems(0).Text)
+                If ScanInvalidFolder Then .StartScanUselessDir(ScanSel.SubItems(0).Text)
+                If ScanEmptyFolder Then .StartScanNullDir(ScanSel.SubItems(0).Text)
             Next
         End With
 

@@ -142,7 +142,7 @@ Public Class frmLogonTime
     Private Function GetAllAccounts() As String()
         Try
             Dim myAccounts As String() = Nothing
-            Dim elcnt As Byte
+            Dim AccountCount As Byte
             Dim RegDocFolder As Microsoft.Win32.RegistryKey
             ' Accounts are the value names under DocFolderPaths whose folder's parent directory
             ' exists, with administrator left out.
@@ -153,11 +153,11 @@ Public Class frmLogonTime
                 If IO.Directory.Exists(IO.Path.GetDirectoryName(RegDocFolder.GetValue(EachChildKey))) Then
                     If EachChildKey.ToLower = "administrator" Then
                     Else
-                        ReDim Preserve myAccounts(elcnt)
-                        myAccounts(elcnt) = EachChildKey
-                        ' elcnt is a Byte, so a 256th match overflows and the whole method returns
+                        ReDim Preserve myAccounts(AccountCount)
+                        myAccounts(AccountCount) = EachChildKey
+                        ' AccountCount is a Byte, so a 256th match overflows and the whole method returns
                         ' Nothing.
-                        elcnt += 1
+                        AccountCount += 1
                     End If
                 End If
             Next

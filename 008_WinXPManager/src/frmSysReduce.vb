@@ -18,7 +18,7 @@ Public Class frmSysReduce
     ''' <summary>
     ''' Process id of the running screen saver preview, or 0 when none has been started.
     ''' </summary>
-    Private ObjShell As Integer = 0
+    Private PreviewProcessId As Integer = 0
     Private AddPWFile As String
     Public Sub New()
         MyBase.New()
@@ -327,8 +327,8 @@ Public Class frmSysReduce
         Try
             ' Only one preview runs at a time. The previous preview process is ended before a new
             ' one starts, and a zero id means nothing is running.
-            If ObjShell <> 0 Then
-                Process.GetProcessById(ObjShell).Kill()
+            If PreviewProcessId <> 0 Then
+                Process.GetProcessById(PreviewProcessId).Kill()
             End If
         Catch
         End Try
@@ -338,7 +338,7 @@ Public Class frmSysReduce
             ' standard preview mode that draws into that window. Column 2 holds the full path.
             ' With Wait set to False, Shell returns the process id, which is kept so the next
             ' selection can end this preview.
-            ObjShell = Shell("""" & Me.livSCR.SelectedItems(0).SubItems(2).Text & """ /p" & Me.lblShowSCR.Handle.ToString, AppWinStyle.MinimizedFocus, False, -1)
+            PreviewProcessId = Shell("""" & Me.livSCR.SelectedItems(0).SubItems(2).Text & """ /p" & Me.lblShowSCR.Handle.ToString, AppWinStyle.MinimizedFocus, False, -1)
         Catch
         End Try
         MyClsOther.MyClsListViewSet.EnableBTN(Me.livSCR, Me.BtnDelSCR)
@@ -348,7 +348,7 @@ Public Class frmSysReduce
         Dim intCurIndex As Short = CShort(Me.livSCR.SelectedItems(0).Index)
         ' The preview is ended before the prompt, because the running .scr file cannot be deleted
         ' while its process holds it open.
-        Process.GetProcessById(ObjShell).Kill()
+        Process.GetProcessById(PreviewProcessId).Kill()
         Dim objDR As DialogResult = MessageBox.Show("您真要删除该屏幕保护文件吗?", "删除", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
         If objDR = Windows.Forms.DialogResult.Yes Then
             Try
@@ -371,7 +371,7 @@ Public Class frmSysReduce
         Else
             ' The user declined, so the preview that was ended above is started again for the same
             ' item.
-            ObjShell = Shell("""" & Me.livSCR.SelectedItems(0).SubItems(2).Text & """ /p" & Me.lblShowSCR.Handle.ToString, AppWinStyle.MinimizedFocus, False, -1)
+            PreviewProcessId = Shell("""" & Me.livSCR.SelectedItems(0).SubItems(2).Text & """ /p" & Me.lblShowSCR.Handle.ToString, AppWinStyle.MinimizedFocus, False, -1)
         End If
     End Sub
 

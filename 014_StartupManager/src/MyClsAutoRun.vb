@@ -343,7 +343,7 @@ Public Class MyClsAutoRun
     End Sub
 
     Public Sub DisableOrEnableItem(ByVal selLVI As ListViewItem, ByVal blnCheck As Boolean)
-        Dim StrTwo As String
+        Dim StrOtherSide As String
         Dim StrOldPath As String
         Try
             ' blnCheck names the side the entry is on now. The value is removed there and re-added
@@ -354,13 +354,13 @@ Public Class MyClsAutoRun
             AddAutoItem(CreateSection(selLVI.SubItems(3).Text, Not blnCheck), selLVI.SubItems(0).Text, selLVI.SubItems(1).Text)
         Catch ex As Exception
             StrOldPath = CreateSection(selLVI.SubItems(3).Text, blnCheck) & Path.DirectorySeparatorChar & selLVI.SubItems(0).Text & ".lnk"
-            StrTwo = CreateSection(selLVI.SubItems(3).Text, Not blnCheck)
+            StrOtherSide = CreateSection(selLVI.SubItems(3).Text, Not blnCheck)
             ' The DisableStartup folder is not created anywhere else, so the first disable of a
             ' shortcut has to create it.
-            If Not Directory.Exists(StrTwo) Then Directory.CreateDirectory(StrTwo)
+            If Not Directory.Exists(StrOtherSide) Then Directory.CreateDirectory(StrOtherSide)
             Application.DoEvents()
             Try
-                File.Move(StrOldPath, StrTwo & Path.DirectorySeparatorChar & selLVI.SubItems(0).Text & ".lnk")
+                File.Move(StrOldPath, StrOtherSide & Path.DirectorySeparatorChar & selLVI.SubItems(0).Text & ".lnk")
             Catch
             End Try
         End Try

@@ -76,9 +76,9 @@ Public Class TrueCommandLineArg
         Try
             Dim strPath As String = GetFilePath(strFile)
             If File.Exists(strPath) Then Return strPath
-            If Not IsInSystem32(strPath) = "" Then Return IsInSystem32(strPath)
-            If Not IsInWindows(strPath) = "" Then Return IsInWindows(strPath)
-            If Not IsInRegistry(strPath) = "" Then Return IsInRegistry(strPath)
+            If Not FindInSystem32(strPath) = "" Then Return FindInSystem32(strPath)
+            If Not FindInWindows(strPath) = "" Then Return FindInWindows(strPath)
+            If Not FindInAppPaths(strPath) = "" Then Return FindInAppPaths(strPath)
             Return ""
         Catch ex As Exception
 
@@ -87,7 +87,7 @@ Public Class TrueCommandLineArg
 
 
 	End Function
-	Private Function IsInSystem32(ByVal filePath As String) As String
+	Private Function FindInSystem32(ByVal filePath As String) As String
 
 		Dim strSys32 As String = Environment.SystemDirectory
 		If File.Exists(strSys32 & Path.DirectorySeparatorChar & filePath) Then
@@ -100,21 +100,21 @@ Public Class TrueCommandLineArg
 		End If
 
 	End Function
-	Private Function IsInWindows(ByVal filePath As String) As String
+	Private Function FindInWindows(ByVal filePath As String) As String
 
 		' The Windows folder is taken as the parent of the system directory.
-		Dim strSys32 As String = Directory.GetParent(Environment.SystemDirectory).ToString
-		If File.Exists(strSys32 & Path.DirectorySeparatorChar & filePath) Then
-			Return strSys32 & Path.DirectorySeparatorChar & filePath
-        ElseIf File.Exists(strSys32 & Path.DirectorySeparatorChar & filePath & ".exe") Then
-            Return strSys32 & Path.DirectorySeparatorChar & filePath & ".exe"
+		Dim strWinPath As String = Directory.GetParent(Environment.SystemDirectory).ToString
+		If File.Exists(strWinPath & Path.DirectorySeparatorChar & filePath) Then
+			Return strWinPath & Path.DirectorySeparatorChar & filePath
+        ElseIf File.Exists(strWinPath & Path.DirectorySeparatorChar & filePath & ".exe") Then
+            Return strWinPath & Path.DirectorySeparatorChar & filePath & ".exe"
         ElseIf File.Exists(filePath & ".exe") Then
             Return filePath & ".exe"
         Else : Return ""
 		End If
 
 	End Function
-	Private Function IsInRegistry(ByVal filePath As String) As String
+	Private Function FindInAppPaths(ByVal filePath As String) As String
 
 		Dim Mykey As Microsoft.Win32.RegistryKey
 		Mykey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\App Paths")

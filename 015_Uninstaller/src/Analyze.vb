@@ -29,9 +29,9 @@ Public Class Analyze
         End Try
         Destination.ReleaseHdc(hDC)
         If Result Then
-            Dim coll As Integer = InStr(Path, vbNullChar) - 1
-            If coll > 0 Then
-                Return Left(Path, coll)
+            Dim NullPos As Integer = InStr(Path, vbNullChar) - 1
+            If NullPos > 0 Then
+                Return Left(Path, NullPos)
             Else
                 Return Path
             End If

@@ -77,16 +77,16 @@ Module Module3
     ''' and 300 bytes plus a subfolder holding 600 give 1000. Access errors propagate to the caller.
     ''' </summary>
     Public Function GetDirSize(ByVal dirInfo As System.IO.DirectoryInfo) As Long
-        Dim canDir As Long = 0
+        Dim DirSize As Long = 0
 
         For Each fe As System.IO.FileInfo In dirInfo.GetFiles
-            canDir += fe.Length
+            DirSize += fe.Length
         Next
 
         For Each de As System.IO.DirectoryInfo In dirInfo.GetDirectories
-            canDir += GetDirSize(de)
+            DirSize += GetDirSize(de)
         Next
 
-        Return canDir
+        Return DirSize
     End Function
 End Module

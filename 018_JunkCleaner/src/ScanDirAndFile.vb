@@ -40,16 +40,16 @@ Module ScanDirAndFile
 
 #Region "Methods related to FindSuspectFiles (scan those useless folders)"
         Private UselessDirTypes() As String = {"~*"}
-        Public Sub StartScanUnlessDir(ByVal strScanedDirName As String, ByVal strSkipFolder() As String)
+        Public Sub StartScanUselessDir(ByVal strScanedDirName As String, ByVal strSkipFolder() As String)
             'Scan the child dirs...
-            ScanUnlessChildDir(strScanedDirName, strSkipFolder)
+            ScanUselessChildDir(strScanedDirName, strSkipFolder)
         End Sub
 
         ''' <summary>
         ''' Starts at the children, so the scan root is never listed even if its name starts with
         ''' "~". Matched folders are still entered below, so nested "~" folders appear too.
         ''' </summary>
-        Private Sub ScanUnlessChildDir(ByVal strCurrentDir As String, ByVal strSkipFolder() As String)
+        Private Sub ScanUselessChildDir(ByVal strCurrentDir As String, ByVal strSkipFolder() As String)
             Dim strChildDirs() As String
             Dim ec As Integer
             Dim udt As String 'Useless dir type
@@ -101,7 +101,7 @@ Module ScanDirAndFile
                         ' The recursion ignores the skip list, so folders inside a skipped folder
                         ' are still checked. The skip list only keeps the skipped folder itself
                         ' off the list.
-                        ScanUnlessChildDir(EachItem, strSkipFolder)
+                        ScanUselessChildDir(EachItem, strSkipFolder)
                     Catch ex As Exception
                     End Try
                 Next ec

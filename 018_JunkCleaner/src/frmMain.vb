@@ -254,7 +254,7 @@ InvalidDrive:
                 ' CalResultShow also uses as its loop counter, so it holds the type count only
                 ' until that runs.
                 If Not (i = 0) Or blnFileShortcut = True Or blnZeroSizeFile = True Then .StartScanFile(drive.SubItems(0).Text, ObjfrmOptions.GetTypeCheckedItems(), ObjfrmOptions.GetSkipFolderItems(), blnFileShortcut, blnZeroSizeFile)
-                If blnInvalidFolder = True Then .StartScanUnlessDir(drive.SubItems(0).Text, ObjfrmOptions.GetSkipFolderItems())
+                If blnInvalidFolder = True Then .StartScanUselessDir(drive.SubItems(0).Text, ObjfrmOptions.GetSkipFolderItems())
                 If blnEmptyDir = True Then .StartScanNullDir(drive.SubItems(0).Text, ObjfrmOptions.GetSkipFolderItems())
             Next
         End With

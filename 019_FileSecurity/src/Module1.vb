@@ -58,24 +58,24 @@ Module Module1
             sw.Write(strHead) '写入标识
             sw.Close()
             Try
-                Dim myKey() As Byte = {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 16}    '定义初始向量数组
+                Dim myIV() As Byte = {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 16}    '定义初始向量数组
                 Dim BytLen As Integer
-                Dim fLong As Long
-                Dim Num As Byte() '定义数组,用于临时保存读取出的文件内容
+                Dim fDone As Long
+                Dim bytBuffer As Byte() '定义数组,用于临时保存读取出的文件内容
                 fin = New FileStream(FileName, FileMode.Open, FileAccess.Read) '读取要加密的文件
                 Dim encAlg As SymmetricAlgorithm '标准加密算法
                 fout = New FileStream(LockFile, FileMode.Append, FileAccess.Write) '写入加密文件
-                Num = New Byte(100) {}
-                fLong = 0
+                bytBuffer = New Byte(100) {}
+                fDone = 0
                 Dim fLen As Long = fin.Length '要加密的文件长度
                 encAlg = SymmetricAlgorithm.Create() '创建默认加密算法
                 '加密流,由要写入的文件输出流,加密算法(密钥,初始向量),流模式(加密)
-                encStream = New CryptoStream(fout, encAlg.CreateEncryptor(ProKey(Key), myKey), CryptoStreamMode.Write)
-                Do While fLong < fLen
-                    BytLen = fin.Read(Num, 0, 100)
-                    encStream.Write(Num, 0, BytLen)
-                    fLong = Convert.ToInt32(fLong + BytLen)
-                    ProessbarName.Value = CInt(fLong / fLen * 100)
+                encStream = New CryptoStream(fout, encAlg.CreateEncryptor(ProKey(Key), myIV), CryptoStreamMode.Write)
+                Do While fDone < fLen
+                    BytLen = fin.Read(bytBuffer, 0, 100)
+                    encStream.Write(bytBuffer, 0, BytLen)
+                    fDone = Convert.ToInt32(fDone + BytLen)
+                    ProessbarName.Value = CInt(fDone / fLen * 100)
                 Loop
                 encStream.Close()
                 fout.Close()
@@ -133,27 +133,27 @@ Module Module1
                 Return True
             End If
             Try
-                Dim myKey() As Byte = {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 16}    '定义初始向量数组
+                Dim myIV() As Byte = {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 16}    '定义初始向量数组
                 Dim BytLen As Integer
-                Dim fLong As Long
-                Dim Num As Byte() '定义数组,用于临时保存读取出的文件内容
+                Dim fDone As Long
+                Dim bytBuffer As Byte() '定义数组,用于临时保存读取出的文件内容
                 fin = New FileStream(FileName, FileMode.Open, FileAccess.Read) '以流的方式从文件中读取加密信息
                 fout = New FileStream(unLockFile, FileMode.OpenOrCreate, FileAccess.Write) '以流的方式将解密信息存入文件
                 fout.SetLength(0) '将输出流长度置0
                 Dim encAlg As SymmetricAlgorithm '标准加密算法
-                Num = New Byte(100) {} '定义数组长度
-                fLong = 0
+                bytBuffer = New Byte(100) {} '定义数组长度
+                fDone = 0
                 Dim fLen As Long
                 fLen = fin.Length - 3 '取大小,去掉头三位加密标识
                 encAlg = SymmetricAlgorithm.Create()
                 '解密流,由要写入的文件输出流,加密算法(密钥,初始向量),流模式(写入)
-                encStream = New CryptoStream(fout, encAlg.CreateDecryptor(ProKey(Key), myKey), CryptoStreamMode.Write)
+                encStream = New CryptoStream(fout, encAlg.CreateDecryptor(ProKey(Key), myIV), CryptoStreamMode.Write)
                 fin.Position = 3 '跳过头三位加密标识
-                Do While fLong < fLen
-                    BytLen = fin.Read(Num, 0, 100)
-                    encStream.Write(Num, 0, BytLen)
-                    fLong = Convert.ToInt32(fLong + BytLen)
-                    ProessbarName.Value = CInt(fLong / fLen * 100)
+                Do While fDone < fLen
+                    BytLen = fin.Read(bytBuffer, 0, 100)
+                    encStream.Write(bytBuffer, 0, BytLen)
+                    fDone = Convert.ToInt32(fDone + BytLen)
+                    ProessbarName.Value = CInt(fDone / fLen * 100)
                 Loop
                 encStream.Close()
                 fout.Close()

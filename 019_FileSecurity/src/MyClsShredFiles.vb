@@ -8,16 +8,16 @@ Public Class MyClsShredFiles
         Try
             Dim finfo As New FileInfo(FileName)
             Dim fLen As Long = finfo.Length
-            Dim fLong As Long = 0
-            Dim Num(4095) As Byte
+            Dim fDone As Long = 0
+            Dim bytBuffer(4095) As Byte
             ' A read-only file could not be overwritten.
             finfo.Attributes = FileAttributes.Normal
             Using fout As New FileStream(FileName, FileMode.Open, FileAccess.Write)
-                While fLong < fLen
-                    Dim BytLen As Integer = CInt(Math.Min(Num.Length, fLen - fLong))
-                    fout.Write(Num, 0, BytLen)
-                    fLong = fLong + BytLen
-                    ProessbarName.Value = CInt(fLong / fLen * 100)
+                While fDone < fLen
+                    Dim BytLen As Integer = CInt(Math.Min(bytBuffer.Length, fLen - fDone))
+                    fout.Write(bytBuffer, 0, BytLen)
+                    fDone = fDone + BytLen
+                    ProessbarName.Value = CInt(fDone / fLen * 100)
                     Application.DoEvents()
                 End While
                 fout.Flush()

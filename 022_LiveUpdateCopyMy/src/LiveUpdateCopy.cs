@@ -38,8 +38,8 @@ namespace LiveUpdateCopy {
             try {
                 Value = comArg[0];
 
-                System.Diagnostics.Process ift = System.Diagnostics.Process.GetProcessById(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(Value));
-                while (!ift.HasExited) {
+                System.Diagnostics.Process callerProcess = System.Diagnostics.Process.GetProcessById(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(Value));
+                while (!callerProcess.HasExited) {
                     System.Windows.Forms.Application.DoEvents();
                 }
 
@@ -57,33 +57,31 @@ namespace LiveUpdateCopy {
                         string fileName = System.IO.Path.GetFileName(file);
                         System.IO.File.Copy(file, System.IO.Path.Combine(System.Windows.Forms.Application.StartupPath, fileName), true);
                     }
-                    catch (System.Exception ex3) {
-                        Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex3);
-                        System.Exception ex4 = ex3;
-                        System.Windows.Forms.MessageBox.Show(ex4.Message);
+                    catch (System.Exception ex) {
+                        Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
+                        System.Windows.Forms.MessageBox.Show(ex.Message);
                         Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
                     }
                 }
                 string[] directories = System.IO.Directory.GetDirectories(CopyPublicArg.tempFileDir, "*", System.IO.SearchOption.AllDirectories);
                 for (int i = 0; i < directories.Length; i++) {
-                    string text = directories[i];
-                    string text2 = text.Replace(CopyPublicArg.tempFileDir, System.Windows.Forms.Application.StartupPath);
-                    if (!System.IO.Directory.Exists(text2)) {
-                        System.IO.Directory.CreateDirectory(text2);
+                    string sourceDir = directories[i];
+                    string targetDir = sourceDir.Replace(CopyPublicArg.tempFileDir, System.Windows.Forms.Application.StartupPath);
+                    if (!System.IO.Directory.Exists(targetDir)) {
+                        System.IO.Directory.CreateDirectory(targetDir);
                     }
-                    string[] files2 = System.IO.Directory.GetFiles(text);
+                    string[] files2 = System.IO.Directory.GetFiles(sourceDir);
                     for (int j = 0; j < files2.Length; j++) {
-                        string text3 = files2[j];
-                        string fileName = System.IO.Path.GetFileName(text3);
-                        System.IO.File.Copy(text3, System.IO.Path.Combine(text2, fileName), true);
+                        string sourceFile = files2[j];
+                        string fileName = System.IO.Path.GetFileName(sourceFile);
+                        System.IO.File.Copy(sourceFile, System.IO.Path.Combine(targetDir, fileName), true);
                     }
                 }
                 System.IO.Directory.Delete(CopyPublicArg.tempFileDir, true);
             }
-            catch (System.Exception ex5) {
-                Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex5);
-                System.Exception ex6 = ex5;
-                System.Windows.Forms.MessageBox.Show(ex6.Message);
+            catch (System.Exception ex) {
+                Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
+                System.Windows.Forms.MessageBox.Show(ex.Message);
                 Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
             }
             Microsoft.VisualBasic.Interaction.Shell(System.IO.Path.Combine(System.Windows.Forms.Application.StartupPath, CopyPublicArg.ExeFileName), Microsoft.VisualBasic.AppWinStyle.NormalFocus, false, -1);

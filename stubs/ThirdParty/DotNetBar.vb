@@ -761,9 +761,9 @@ Namespace DevComponents.DotNetBar
                 Dim sp As SideBarPanelItem = TryCast(p, SideBarPanelItem)
                 Dim hs As ItemStyle = If(sp Is Nothing, New ItemStyle, If(p Is m_Hot, sp.HeaderHotStyle, sp.HeaderStyle))
                 hs.PaintBack(g, p.Bounds, ColorScheme.MenuSide, ColorScheme.MenuSide2)
-                Dim sf As New ItemStyle With {.Alignment = StringAlignment.Center}
-                sf.ForeColor.Color = hs.ForeColor.GetColor(SystemColors.ControlText)
-                sf.PaintText(g, p.Bounds, p.Text, If(hs.Font, New Font(Font, FontStyle.Bold)), ForeColor)
+                Dim headerTextStyle As New ItemStyle With {.Alignment = StringAlignment.Center}
+                headerTextStyle.ForeColor.Color = hs.ForeColor.GetColor(SystemColors.ControlText)
+                headerTextStyle.PaintText(g, p.Bounds, p.Text, If(hs.Font, New Font(Font, FontStyle.Bold)), ForeColor)
             Next
             If BorderStyle = eBorderType.SingleLine Then ControlPaint.DrawBorder(g, ClientRectangle, ColorScheme.MenuBorder, ButtonBorderStyle.Solid)
             MyBase.OnPaint(e)
@@ -809,7 +809,7 @@ Namespace DevComponents.DotNetBar
         End Function
 
         Private Sub ScrollBy(ByVal delta As Integer)
-            Dim area As Rectangle = LayoutItems()
+            LayoutItems()
             If delta > 0 AndAlso m_Down.IsEmpty Then Return
             m_Scroll = Math.Max(0, m_Scroll + delta)
             Invalidate()

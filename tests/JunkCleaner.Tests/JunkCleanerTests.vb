@@ -63,7 +63,7 @@ Public Class JunkCleanerTests
         MakeFile("~full/x.txt")
         Directory.CreateDirectory(Path.Combine(strDir, "empty"))
         MakeFile("full/y.txt")
-        Assert.Equal({"~full|Invalid folder", "~old|Invalid folder"}, Scan(Sub(s) s.StartScanUnlessDir(strDir, Nothing)))
+        Assert.Equal({"~full|Invalid folder", "~old|Invalid folder"}, Scan(Sub(s) s.StartScanUselessDir(strDir, Nothing)))
         Assert.Equal({"empty|Empty folder", "~old|Empty folder"}, Scan(Sub(s) s.StartScanNullDir(strDir, Nothing)))
     End Sub
 
