@@ -121,7 +121,7 @@ Public Class frmMain
                 End Try
 
                 If strPath <> "" Then
-                    ProIcon = MyClsIcon.GetDefaultIcon(GetFilePath(strPath), 1, "")
+                    ProIcon = MyClsIcon.GetDefaultIcon(GetFilePath(strPath), MyClsIcon.IconSize.SmallIcon, "")
                     If Not ProIcon Is Nothing Then
                         ILFile.Images.Add(ProIcon)
                         ' The new icon was appended, so it is the last image.

@@ -195,9 +195,9 @@ Module SystemInfo
             AddMainNode(TreeViewName, "LogicalDisk", imageID)
             For Each info In search.Get
                 Try
-                    ' Only drives whose DriveType equals 3 are listed. GetHDSize uses the same
+                    ' Only drives whose DriveType is LocalDisk are listed. GetHDSize uses the same
                     ' test, so its totals cover the same drives.
-                    If CDbl(info("DriveType").ToString) = 3 Then
+                    If CDbl(info("DriveType").ToString) = MyClsWMIInfo.DriveType.LocalDisk Then
                         HardName = "Name: " & info("Name")
                         strAddArray("FileSystem: ", "FileSystem")
                         strAddArray("VolumeName: ", "VolumeName")
@@ -216,7 +216,7 @@ Module SystemInfo
             search = New ManagementObjectSearcher(query)
             For Each info In search.Get
                 Try
-                    If CDbl(info("DriveType").ToString) = 3 Then
+                    If CDbl(info("DriveType").ToString) = MyClsWMIInfo.DriveType.LocalDisk Then
                         Try
                             ' Size is in bytes and divided three times, so TotalHDSize is in GB,
                             ' rounded up per drive. Example: 256060510208 bytes is 238.47, added

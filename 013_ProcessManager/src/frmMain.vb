@@ -257,13 +257,12 @@ Public Class frmMain
                         Case "system"
                             lblDescription.Text = ""
                     End Select
-                    ' Toolbar indexes count the separators too: 3 is Details, 4 is Open and 6 is
-                    ' Terminate. Terminate is disabled for the listed system processes.
-                    Me.ToolBar1.Buttons(6).Enabled = False
+                    ' Terminate is disabled for the listed system processes.
+                    Me.tbbStop.Enabled = False
                 Else
                     lblName.Text = strProcessName & " -- " & oSelectedP.MainWindowTitle
                     lblDescription.Text = FileVersionInfo.GetVersionInfo(strFilePath).FileDescription
-                    Me.ToolBar1.Buttons(6).Enabled = True
+                    Me.tbbStop.Enabled = True
                 End If
                 Application.DoEvents()
                 'Show selected process memory
@@ -284,12 +283,12 @@ Public Class frmMain
                     sbpModule.Text = "ModuleSize: "
                 End Try
                 Application.DoEvents()
-                Me.ToolBar1.Buttons(3).Enabled = True
+                Me.tbbDetails.Enabled = True
                 ' Open Folder needs a known file path.
                 If Not strFilePath = "" Then
-                    Me.ToolBar1.Buttons(4).Enabled = True
+                    Me.tbbOpen.Enabled = True
                 Else
-                    Me.ToolBar1.Buttons(4).Enabled = False
+                    Me.tbbOpen.Enabled = False
                 End If
                 livProcess.Focus()
             Catch ex As Exception
@@ -303,9 +302,9 @@ Public Class frmMain
         ' A click on empty space leaves nothing selected. The actions are then disabled and the
         ' panel is cleared.
         If livProcess.SelectedItems.Count = 0 Then
-            Me.ToolBar1.Buttons(3).Enabled = False
-            Me.ToolBar1.Buttons(4).Enabled = False
-            Me.ToolBar1.Buttons(6).Enabled = False
+            Me.tbbDetails.Enabled = False
+            Me.tbbOpen.Enabled = False
+            Me.tbbStop.Enabled = False
             picProcess.Image = Nothing
             lblName.Text = ""
             lblDescription.Text = ""
@@ -333,11 +332,11 @@ Public Class frmMain
                 sbpModule.Text = "ModuleSize: "
             End If
             'Details
-            Me.menuDetails.Enabled = Me.ToolBar1.Buttons(3).Enabled
+            Me.menuDetails.Enabled = Me.tbbDetails.Enabled
             'Show folder
-            Me.menuOpen.Enabled = Me.ToolBar1.Buttons(4).Enabled
+            Me.menuOpen.Enabled = Me.tbbOpen.Enabled
             'Terminate
-            Me.menuTerminate.Enabled = Me.ToolBar1.Buttons(6).Enabled
+            Me.menuTerminate.Enabled = Me.tbbStop.Enabled
         Catch ex As Exception
             Me.menuDetails.Enabled = False
             Me.menuOpen.Enabled = False
