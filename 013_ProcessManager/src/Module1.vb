@@ -66,10 +66,7 @@ Module Module1
         Public Sub SetPicImage(ByVal picProcess As PictureBox, ByVal ProcessPath As String)
             picProcess.Image = ShellIcon(ProcessPath, 0)
             If picProcess.Image Is Nothing Then
-                Dim ocls As New MyClsIcon
-                ' The 0 matches LargeIcon (&H0), so this fallback asks for a large icon, not the
-                ' small default.
-                picProcess.Image = MyClsIcon.GetDefaultIcon(ProcessPath, 0).ToBitmap()
+                picProcess.Image = MyClsIcon.GetDefaultIcon(ProcessPath, MyClsIcon.IconSize.LargeIcon).ToBitmap()
             End If
         End Sub
 #Region "Win32 APIs and structures"
