@@ -97,7 +97,6 @@ Public Class frmMsgSender
 
     '查找在LAN中存在的电脑
     Private Sub picFindLAN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picFindLAN.Click
-        Dim ObjMyClsNet As New MyCls.MyClsNet
         cboNameOrIP.Text = ObjMyClsNet.GetBrowseNetworkWorkstation
     End Sub
 

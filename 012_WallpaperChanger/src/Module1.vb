@@ -16,8 +16,7 @@ Module Module1
     ''' </summary>
     Public Sub SetProcessWorkingSetSize()
         Try
-            Dim sMe As System.Diagnostics.Process = System.Diagnostics.Process.GetCurrentProcess
-            SetProcessWorkingSetSize(sMe.Handle, -1, -1)
+            SetProcessWorkingSetSize(System.Diagnostics.Process.GetCurrentProcess.Handle, -1, -1)
         Catch
         End Try
     End Sub
@@ -165,14 +164,14 @@ Module Module1
                 ' The style values are written before SystemParametersInfo, which reads them when
                 ' it applies the wallpaper.
                 If style = style.Stretched Then
-                    key.SetValue("WallpaperStyle", CType(2, String))
-                    key.SetValue("TileWallpaper", CType(0, String))
+                    key.SetValue("WallpaperStyle", "2")
+                    key.SetValue("TileWallpaper", "0")
                 ElseIf style = style.Centered Then
-                    key.SetValue("WallpaperStyle", CType(1, String))
-                    key.SetValue("TileWallpaper", CType(0, String))
+                    key.SetValue("WallpaperStyle", "1")
+                    key.SetValue("TileWallpaper", "0")
                 ElseIf style = style.Tiled Then
-                    key.SetValue("WallpaperStyle", CType(1, String))
-                    key.SetValue("TileWallpaper", CType(1, String))
+                    key.SetValue("WallpaperStyle", "1")
+                    key.SetValue("TileWallpaper", "1")
                 End If
 
                 ' Saves the change to the user profile and notifies other windows of the change.

@@ -408,8 +408,7 @@ Public Class frmDetails
     Private Sub AddLivItem(ByVal arrStr As String(), ByVal listViewName As ListView)
 
         'Adding to the list.
-        Dim newItem As ListViewItem = New ListViewItem(arrStr)
-        listViewName.Items.Add(newItem)
+        listViewName.Items.Add(New ListViewItem(arrStr))
 
     End Sub
 #End Region

@@ -13,7 +13,7 @@ Public Class TrueCommandLineArg
             If strFile <> "" Then
                 strFile = Environment.ExpandEnvironmentVariables(strFile)
                 ' Wholly quoted input loses only its first and last characters.
-                If (strFile.Chars(0) = """") And (strFile.Chars(strFile.Length - 1) = """") Then Return CStr(strFile.Remove(0, 1)).Remove(CStr(strFile.Remove(0, 1)).Length - 1, 1)
+                If (strFile.Chars(0) = """") And (strFile.Chars(strFile.Length - 1) = """") Then Return strFile.Remove(0, 1).Remove(strFile.Remove(0, 1).Length - 1, 1)
                 If strFile.Length > 5 Then
                     ' A dot 3 to 5 characters from the end is taken as a bare file with an
                     ' extension, such as C:\x\app.exe. Input of 5 characters or fewer is returned

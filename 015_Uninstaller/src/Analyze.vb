@@ -58,7 +58,7 @@ Public Class Analyze
         Try
             If System.IO.Directory.Exists(ItemInstallLocation) = True Then GetAllDirFilesRecurse(ItemInstallLocation)
             '扫描当前用户开始菜单
-            Dim tmpCurrentStartMenuDirPath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.StartMenu).ToString
+            Dim tmpCurrentStartMenuDirPath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.StartMenu)
             Dim tmpAllUsersStartMenuPath As String = tmpCurrentStartMenuDirPath.Replace(System.Environment.UserName, "All Users")
             ScanSMCurrentDirectory(tmpCurrentStartMenuDirPath)   '扫描当前用户开始菜单
             ScanSMCurrentDirectory(tmpAllUsersStartMenuPath)     '扫描所有用户开始菜单

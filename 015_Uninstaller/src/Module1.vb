@@ -16,7 +16,7 @@ Module Module1
             .InitialDirectory = BackupRegistryDirectory
             .OverwritePrompt = True
             .Title = "备份注册表"
-            If DirectCast(.ShowDialog(), DialogResult) = DialogResult.OK Then
+            If .ShowDialog() = DialogResult.OK Then
                 Dim fileRegOutput As String = .FileName
                 ' The folder is remembered as soon as a file is chosen, before the export runs, so
                 ' it is kept even if the backup later fails.

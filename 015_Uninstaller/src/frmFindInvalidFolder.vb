@@ -6,7 +6,7 @@ Public Class frmFindInvalidFolder
     Private Sub btnFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFind.Click
         Me.Cursor = Cursors.WaitCursor
         livInvalidProgramFilesDir.Items.Clear()
-        Dim sRealProgramFiles As String = System.Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles).ToString
+        Dim sRealProgramFiles As String = System.Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
         ' Mono gives "" for ProgramFiles; Windows keeps the same folder in the registry.
         If sRealProgramFiles = "" Then sRealProgramFiles = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion", "ProgramFilesDir", "")
         ScanInvalidProgramFile(sRealProgramFiles, livInvalidProgramFilesDir, ToolStripStatusLabel1)

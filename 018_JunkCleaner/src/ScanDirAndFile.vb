@@ -161,7 +161,7 @@ Module ScanDirAndFile
                     blnAdding = True
                     arrItem(0) = strCurrentDirName
                     arrItem(2) = "Empty folder"
-                    arrItem(1) = CStr(0)
+                    arrItem(1) = "0"
                     arrItem(3) = MyClsGetFileDirInfo.GetDirLastAccessTime(strCurrentDirName)
                     arrItem(4) = MyClsGetFileDirInfo.GetDirLastWriteTime(strCurrentDirName)
                     objLVI = New ListViewItem(arrItem)

@@ -42,7 +42,6 @@ Public Class LEDControl
             ' Only 0 to 10 are accepted. Any other value is ignored without an error, and the
             ' shown figure stays as it was.
             If Value >= 0 And Value < 11 Then
-                Dim oldValue As Integer = mNumber
                 mNumber = Value
                 ' This queues a redraw rather than painting now, so setting Number several times
                 ' before the next paint draws only the last value.
@@ -302,8 +301,7 @@ Public Class LEDControl
             Get
                 ' The fixed 2 to 5 pixel insets need room. Below about 10 pixels in width or
                 ' height, the start and end points of the bars cross each other.
-                Dim sz As New Size(32, 32)
-                Return sz
+                Return New Size(32, 32)
             End Get
         End Property
 #End Region

@@ -7,9 +7,6 @@ Partial Public Class frmDisk
         ' Suspends repainting while items are added; EndUpdate must pair with it.
         livDisk.BeginUpdate()
         Dim path As String = System.Environment.SystemDirectory
-        Dim winDrive As String
-        ' Under Mono the system folder reads as "" and has no parent.
-        If path <> "" Then winDrive = IO.Directory.GetParent(System.Environment.GetFolderPath(Environment.SpecialFolder.System)).ToString
         ' Paths sit under the system folder, e.g. C:\Windows\System32\dfrg.msc; GUI tools pass no
         ' arguments.
         Call GetItem(path & "\dfrg.msc", "Disk Defragmenter", livDisk, ILDisk, "", _

@@ -7,9 +7,6 @@ Partial Public Class frmFile
         ' Batches the item adds into a single repaint.
         livFile.BeginUpdate()
         Dim path As String = System.Environment.SystemDirectory
-        Dim winDrive As String
-        ' Under Mono the system folder reads as "" and has no parent.
-        If path <> "" Then winDrive = IO.Directory.GetParent(System.Environment.GetFolderPath(Environment.SpecialFolder.System)).ToString
         ' This tool sits in a subfolder of the system folder, unlike the others.
         Call GetItem(path & "\usmt\migwiz.exe", "Files and Settings Transfer Wizard", livFile, ILFile, "", _
                "Helps you transfer files and settings from your old computer to your noew one.")
