@@ -97,7 +97,10 @@ Module Module2
         ''' <param name="CLSName">CLSID名</param>
         Public Function ClSIDExists(ByVal CLSName As String) As Boolean
             Dim Reg As RegistryKey = Registry.ClassesRoot.OpenSubKey("CLSID\" & CLSName)
-            If Not Reg Is Nothing Then Return True
+            If Not Reg Is Nothing Then
+                Reg.Close()
+                Return True
+            End If
             Return False
         End Function
 
@@ -227,14 +230,22 @@ Module Module2
         End Function
 
         Private Function FindInAppPaths(ByVal filePath As String) As String
-            Dim arrSub As String() = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\App Paths").GetSubKeyNames()
+            Dim appPathsKey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\App Paths")
+            Dim arrSub As String()
+            Try
+                arrSub = appPathsKey.GetSubKeyNames()
+            Finally
+                If Not appPathsKey Is Nothing Then appPathsKey.Close()
+            End Try
             For Each f As String In arrSub
-                ' A failing key is skipped and the loop goes on. A match returns that key's "Path"
-                ' value, or "" if it is absent.
+                ' A failing key is skipped and the loop goes on. A match returns that key's default
+                ' value (the program's full path), or "" if it is absent.
                 Try
-                    If filePath = f Then
-                        Return CStr(Registry.LocalMachine.OpenSubKey( _
-                        "SOFTWARE\Microsoft\Windows\CurrentVersion\App Paths\" + f).GetValue("Path", ""))
+                    If String.Equals(filePath, f, StringComparison.OrdinalIgnoreCase) Then
+                        Using subKey As RegistryKey = Registry.LocalMachine.OpenSubKey( _
+                        "SOFTWARE\Microsoft\Windows\CurrentVersion\App Paths\" + f)
+                            Return CStr(subKey.GetValue("", ""))
+                        End Using
                     End If
                 Catch ex As Exception
                     '异常，忽略
