@@ -29,9 +29,8 @@ Public Class frmMain
         If chkLCAZ.CheckState = CheckState.Checked Then PWD = PWD + LCAZ
         If chk09.CheckState = CheckState.Checked Then PWD = PWD + S09
         If chkSymbols.CheckState = CheckState.Checked Then PWD = PWD + Symbols
-        ' Sets whose own boxes are still checked are added a second time, so their characters are
-        ' drawn twice as often.
-        If chkAll.CheckState = CheckState.Checked Then PWD = PWD + UCAZ + LCAZ + S09 + Symbols
+        ' The 'all' box replaces whatever the individual set boxes added, so each set appears once.
+        If chkAll.CheckState = CheckState.Checked Then PWD = UCAZ + LCAZ + S09 + Symbols
         If chkCustom.CheckState = CheckState.Checked Then PWD = PWD + txtCustom.Text
         Dim NewPWD As String
         Dim i As Integer
@@ -45,6 +44,7 @@ Public Class frmMain
         ' the loop.
         If Len(PWD) = 0 Then
             MsgBox("You must select which characters you would like to include.", MsgBoxStyle.Critical, "Error")
+            rng.Dispose()
             Exit Sub
         End If
         libPassword.Items.Clear()
@@ -59,6 +59,7 @@ Public Class frmMain
             ' NewPWD keeps growing, so it is cleared before the next password.
             NewPWD = ""
         Next
+        rng.Dispose()
     End Sub
 
     Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
