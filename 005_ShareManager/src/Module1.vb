@@ -38,6 +38,8 @@ Module Module1
             Catch
 
                 Return False
+            Finally
+                If ObjRK IsNot Nothing Then ObjRK.Close()
             End Try
         End Get
         Set(ByVal Value As Boolean)
@@ -48,6 +50,8 @@ Module Module1
                 ' absent. A write refused without admin rights is ignored.
                 If Value Then ObjRK.SetValue("AutoShareWks", 0) Else ObjRK.DeleteValue("AutoShareWks", False)
             Catch
+            Finally
+                If ObjRK IsNot Nothing Then ObjRK.Close()
             End Try
         End Set
     End Property
@@ -60,6 +64,8 @@ Module Module1
             Catch
 
                 Return False
+            Finally
+                If ObjRK IsNot Nothing Then ObjRK.Close()
             End Try
         End Get
         Set(ByVal Value As Boolean)
@@ -67,6 +73,8 @@ Module Module1
                 ObjRK = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Services\lanmanserver\parameters", True)
                 If Value Then ObjRK.SetValue("AutoShareServer", 0) Else ObjRK.DeleteValue("AutoShareServer", False)
             Catch
+            Finally
+                If ObjRK IsNot Nothing Then ObjRK.Close()
             End Try
         End Set
     End Property
@@ -79,6 +87,8 @@ Module Module1
             Catch
 
                 Return False
+            Finally
+                If ObjRK IsNot Nothing Then ObjRK.Close()
             End Try
         End Get
         Set(ByVal Value As Boolean)
@@ -86,6 +96,8 @@ Module Module1
                 ObjRK = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("System\CurrentControlSet\Control\Lsa", True)
                 If Value Then ObjRK.SetValue("RestrictAnonymous", 1) Else ObjRK.DeleteValue("RestrictAnonymous", False)
             Catch
+            Finally
+                If ObjRK IsNot Nothing Then ObjRK.Close()
             End Try
         End Set
     End Property
@@ -101,6 +113,8 @@ Module Module1
                 Return True
             Catch
                 Return True
+            Finally
+                If ObjRK IsNot Nothing Then ObjRK.Close()
             End Try
 
         End Get
@@ -112,9 +126,11 @@ Module Module1
                     ' swallowed.
                     ObjRK.DeleteSubKey("{59031a47-3f72-44a7-89c5-5595fe6b30ee}")
                 Else
-                    ObjRK.CreateSubKey("{59031a47-3f72-44a7-89c5-5595fe6b30ee}")
+                    ObjRK.CreateSubKey("{59031a47-3f72-44a7-89c5-5595fe6b30ee}").Close()
                 End If
             Catch
+            Finally
+                If ObjRK IsNot Nothing Then ObjRK.Close()
             End Try
         End Set
     End Property
@@ -127,16 +143,19 @@ Module Module1
             Catch
 
                 Return False
+            Finally
+                If ObjRK IsNot Nothing Then ObjRK.Close()
             End Try
 
         End Get
         Set(ByVal Value As Boolean)
             Try
-                ' If the policy key does not exist, OpenSubKey returns Nothing and nothing is
-                ' written.
-                ObjRK = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", True)
+                ' If the policy key does not exist, CreateSubKey creates it before writing.
+                ObjRK = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer")
                 If Value Then ObjRK.SetValue("NoRecentDocsNetHood", 1) Else ObjRK.DeleteValue("NoRecentDocsNetHood", False)
             Catch
+            Finally
+                If ObjRK IsNot Nothing Then ObjRK.Close()
             End Try
         End Set
     End Property
