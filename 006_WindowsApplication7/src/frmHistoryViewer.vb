@@ -22,10 +22,6 @@ Public Class frmHistoryViewer
     ''' There are five slots, 0 to 4, but only 0 to 3 are filled: URL, last access, expiry and hits.
     ''' </summary>
     Private eachItem(4) As String                                               'the items, needed to get a new instance of oLVI
-    ''' <summary>
-    ''' N and oLVI are form fields reused as loop variables by several handlers.
-    ''' </summary>
-    Private N As Integer                                                        'index
     Private xdate As Date                                                       'one date in the history
     Private sdate As Date                                                       'the selected date
     ''' <summary>
@@ -75,7 +71,7 @@ Public Class frmHistoryViewer
                 lblStatus.Text = "Deleting entries..."                          'we need to show status because it may take much time
                 Application.DoEvents()
                 'Enumerate the checked items and delete one by one
-                For Each oLVI In livHistory.CheckedItems
+                For Each oLVI As ListViewItem In livHistory.CheckedItems
                     ' The cache entry is found by the text of the first column, the source URL
                     ' name.
                     oHistoryClass.deleteselecteditem(oLVI.Text)                 'delete the entry from the cache
@@ -89,7 +85,7 @@ Public Class frmHistoryViewer
             If MessageBox.Show("Are you sure to delete the checked entries?", "Confirm delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 lblStatus.Text = "Deleting entries..."
                 Application.DoEvents()
-                For Each oLVI In livTypedURLs.CheckedItems
+                For Each oLVI As ListViewItem In livTypedURLs.CheckedItems
                     ' The first column of this list is the ID column, so the typed URL is deleted
                     ' by its ID, not by its address.
                     TypedURLs.delTypedURLs(oLVI.Text)
@@ -321,7 +317,7 @@ Public Class frmHistoryViewer
                     ' With UBound 5 the loop adds five rows, from indices 1 to 5; the entry at
                     ' index 0 is skipped.
                     Dim intTotal As Integer = UBound(URLHistory)
-                    For N = 1 To intTotal
+                    For N As Integer = 1 To intTotal
 
                         eachItem(0) = URLHistory(N).SourceUrlName
                         eachItem(1) = CStr(URLHistory(N).LastAccessTime)
@@ -340,7 +336,7 @@ Public Class frmHistoryViewer
                 ElseIf optTemp.Checked = True Then
 
                     Dim intTotal As Integer = UBound(URL)
-                    For N = 1 To intTotal
+                    For N As Integer = 1 To intTotal
 
                         eachItem(0) = URL(N).SourceUrlName
                         eachItem(1) = CStr(URL(N).LastAccessTime)
@@ -357,7 +353,7 @@ Public Class frmHistoryViewer
                 ElseIf optCookie.Checked = True Then
 
                     Dim intTotal As Integer = UBound(Cookies)
-                    For N = 1 To intTotal
+                    For N As Integer = 1 To intTotal
 
                         eachItem(0) = Cookies(N).SourceUrlName
                         eachItem(1) = CStr(Cookies(N).LastAccessTime)
@@ -419,7 +415,7 @@ Public Class frmHistoryViewer
 
                 ' Entries start at index 1, so index 0 is never listed; an array that is Nothing
                 ' makes UBound throw, and the outer Catch leaves the list empty.
-                For N = 1 To CInt(UBound(URLHistory))
+                For N As Integer = 1 To CInt(UBound(URLHistory))
                     Try
                         ' DateValue drops the time of day, so any entry from the selected calendar
                         ' day matches.
@@ -441,7 +437,7 @@ Public Class frmHistoryViewer
                 Next N
             ElseIf optTemp.Checked = True Then
 
-                For N = 1 To CInt(UBound(URL))
+                For N As Integer = 1 To CInt(UBound(URL))
                     Try
                         xdate = DateValue(CStr(URL(N).LastAccessTime))
                     Catch
@@ -461,7 +457,7 @@ Public Class frmHistoryViewer
                 Next N
             ElseIf optCookie.Checked = True Then
 
-                For N = 1 To CInt(UBound(Cookies))
+                For N As Integer = 1 To CInt(UBound(Cookies))
                     Try
                         xdate = DateValue(CStr(Cookies(N).LastAccessTime))
                     Catch
