@@ -152,6 +152,8 @@ Partial Module MyCls
                     If ObjRK.GetValue("UDBVersion") <> "" Then Return ObjRK.GetValue("UDBVersion")
                 Catch ex As Exception
 
+                Finally
+                    If ObjRK IsNot Nothing Then ObjRK.Close()
                 End Try
                 Return ""
             End Get
@@ -265,17 +267,29 @@ Partial Module MyCls
                             ' The three keys are written in order. If one is absent, OpenSubKey
                             ' returns Nothing and the chain stops there, while the earlier writes
                             ' stay in place.
-                            .OpenSubKey("SOFTWARE\Microsoft\MediaPlayer\Player\Extensions\Types", True).SetValue(ValueName, FileType)
+                            Using rk As RegistryKey = .OpenSubKey("SOFTWARE\Microsoft\MediaPlayer\Player\Extensions\Types", True)
+                                rk.SetValue(ValueName, FileType)
+                            End Using
                             ' The description joins the label and type, for example Desc "Video"
                             ' with FileType ".abc" gives "Video(.abc)".
-                            .OpenSubKey("SOFTWARE\Microsoft\MediaPlayer\Player\Extensions\Descriptions", True).SetValue(ValueName, Desc & "(" + FileType + ")")
-                            .OpenSubKey("SOFTWARE\Microsoft\MediaPlayer\Player\Extensions\MUIDescriptions", True).SetValue(ValueName, Desc)
+                            Using rk As RegistryKey = .OpenSubKey("SOFTWARE\Microsoft\MediaPlayer\Player\Extensions\Descriptions", True)
+                                rk.SetValue(ValueName, Desc & "(" + FileType + ")")
+                            End Using
+                            Using rk As RegistryKey = .OpenSubKey("SOFTWARE\Microsoft\MediaPlayer\Player\Extensions\MUIDescriptions", True)
+                                rk.SetValue(ValueName, Desc)
+                            End Using
                         End With
                     Else
                         With Registry.LocalMachine
-                            .OpenSubKey("SOFTWARE\Microsoft\MediaPlayer\Player\Extensions\Types", True).DeleteValue(ValueName, False)
-                            .OpenSubKey("SOFTWARE\Microsoft\MediaPlayer\Player\Extensions\Descriptions", True).DeleteValue(ValueName, False)
-                            .OpenSubKey("SOFTWARE\Microsoft\MediaPlayer\Player\Extensions\MUIDescriptions", True).DeleteValue(ValueName, False)
+                            Using rk As RegistryKey = .OpenSubKey("SOFTWARE\Microsoft\MediaPlayer\Player\Extensions\Types", True)
+                                rk.DeleteValue(ValueName, False)
+                            End Using
+                            Using rk As RegistryKey = .OpenSubKey("SOFTWARE\Microsoft\MediaPlayer\Player\Extensions\Descriptions", True)
+                                rk.DeleteValue(ValueName, False)
+                            End Using
+                            Using rk As RegistryKey = .OpenSubKey("SOFTWARE\Microsoft\MediaPlayer\Player\Extensions\MUIDescriptions", True)
+                                rk.DeleteValue(ValueName, False)
+                            End Using
                         End With
                     End If
                 Catch ex As Exception
