@@ -56,6 +56,8 @@ Partial Module MyCls
                     End If
                 Catch
                     Return False
+                Finally
+                    If ObjRK IsNot Nothing Then ObjRK.Close()
                 End Try
             End Get
             Set(ByVal Value As Boolean)
@@ -197,13 +199,13 @@ Partial Module MyCls
     ''' </summary>
     Public Class MyClsOE
         ''' <summary>
-        ''' Reads "Last User ID", while OEStoreRoot and EncodeMessages read "Default User ID". On
+        ''' Reads "Default User ID", as OEStoreRoot and EncodeMessages do. On
         ''' any failure it returns an empty string.
         ''' </summary>
         Public Function GetDefaultUserID() As String
             Try
                 ObjRK = Registry.CurrentUser.OpenSubKey("Identities")
-                GetDefaultUserID = ObjRK.GetValue("Last User ID")
+                GetDefaultUserID = ObjRK.GetValue("Default User ID")
             Catch
                 GetDefaultUserID = ""
             End Try
@@ -259,6 +261,7 @@ Partial Module MyCls
             Get
                 BlockAttachments = False
                 ObjRK = Registry.CurrentUser.OpenSubKey("Identities")
+                If ObjRK Is Nothing Then Exit Property
                 Dim IDsubKeyNames As String
                 Dim ID As String
                 ' GetSubKeyNames runs once before the loop starts. Reassigning ObjRK inside the
@@ -589,6 +592,7 @@ Partial Module MyCls
 				ObjRK = Registry.LocalMachine.OpenSubKey("SYSTEM\ControlSet001\Control\Keyboard Layouts")
 				For Each EachItem In ObjRK.GetSubKeyNames
 					Try
+						If ObjRK IsNot Nothing Then ObjRK.Close()
 						ObjRK = Registry.LocalMachine.OpenSubKey("SYSTEM\ControlSet001\Control\Keyboard Layouts\" & EachItem)
 						' kbdus.dll layouts are never listed, so they cannot be picked for
 						' deletion. An entry without "Layout File" throws and is skipped.
