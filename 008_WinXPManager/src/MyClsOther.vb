@@ -240,6 +240,8 @@ Module MyClsOther
         Dim fileCounts As Long
         Dim objPD As LORVARA.ProgressDialog
         Dim iProgress As Integer
+        Dim blnCancelled As Boolean
+        Dim blnFailed As Boolean
 
         Public Sub New(ByVal sourcePath As String, ByVal newPath As String, ByVal ShowProgressDialog As Boolean)
             strSourcePath = sourcePath
@@ -285,9 +287,9 @@ Module MyClsOther
             strCopyOrMove = "移动文件"
             ProFiles()
             Try
-                ' Deletes the whole source tree recursively once ProFiles returns. A delete
-                ' failure is ignored.
-                IO.Directory.Delete(strSourcePath, True)
+                ' Deletes the whole source tree recursively once ProFiles returns with every
+                ' file copied. A delete failure is ignored.
+                If Not blnCancelled AndAlso Not blnFailed Then IO.Directory.Delete(strSourcePath, True)
             Catch
             End Try
             Try
@@ -320,6 +322,7 @@ Module MyClsOther
                 CopyCurrentDirFile(strSourcePath, strNewPath)
                 CopyChildDir(strSourcePath)
             Catch ex As Exception
+                blnFailed = True
             End Try
         End Sub
 
@@ -328,8 +331,9 @@ Module MyClsOther
             For Each f As String In IO.Directory.GetFiles(strCurrentDirName)
                 If blnShowProgressDialog = True Then
                     ' When UpdateProgress returns True, the dialog is disposed and the rest of
-                    ' this folder's files are skipped.
+                    ' the files and folders are skipped.
                     If objPD.UpdateProgress(iProgress, fileCounts, f) = True Then
+                        blnCancelled = True
                         objPD.Dispose()
                         Exit Sub
                     End If
@@ -339,6 +343,7 @@ Module MyClsOther
                     ' Overwrites a file of the same name in the target.
                     IO.File.Copy(f, strNewPath & "\" & strNewFileName, True)
                 Catch
+                    blnFailed = True
                 End Try
                 If blnShowProgressDialog = True Then
                     ' The counter advances even when a copy fails, so progress follows files
@@ -354,6 +359,7 @@ Module MyClsOther
             Dim strNewDir As String
             Dim childDir = IO.Directory.GetDirectories(strCurrentDir)
             For Each dir As String In childDir
+                If blnCancelled Then Exit Sub
                 ' Rebuilds the relative path: with source C:\A, child C:\A\B\C maps to
                 ' newPath\B\C. strSourcePath must have no trailing backslash for this offset to
                 ' hold.
@@ -365,6 +371,7 @@ Module MyClsOther
                     CopyCurrentDirFile(dir, strNewDir)
                     CopyChildDir(dir)
                 Catch
+                    blnFailed = True
                 End Try
                 Application.DoEvents()
             Next
@@ -402,6 +409,7 @@ Module MyClsOther
 
         Shared Sub DelValueName(ByVal ValueName As String)
             ' throwOnMissingValue is False, so a missing value is ignored.
+            If ObjRK Is Nothing Then Return
             ObjRK.DeleteValue(ValueName, False)
         End Sub
     End Class
