@@ -538,7 +538,7 @@ Public Class MyClsWMIInfo
             uintAddArray("MaxClockSpeed: ", "MaxClockSpeed", "MHz")
             uintAddArray("CurrentClockSpeed: ", "CurrentClockSpeed", "MHz")
             'DeviceID: CPU0, L2CacheSize: 0, is pentium
-            If (info("L2CacheSize").ToString <> "0") Then uintAddArray("L2CacheSize: ", "L2CacheSize", "KB")
+            If (info("L2CacheSize") IsNot Nothing AndAlso info("L2CacheSize").ToString <> "0") Then uintAddArray("L2CacheSize: ", "L2CacheSize", "KB")
             uintAddArray("L2CacheSpeed: ", "L2CacheSpeed", "MHz")
             uintAddArray("ExtClock: ", "ExtClock", "MHZ")
             uintAddArray("AddressWidth: ", "AddressWidth", "bits")
@@ -586,7 +586,7 @@ Public Class MyClsWMIInfo
                     ' the address text does not carry into the gateway line. A null array throws
                     ' and drops the line.
                     For Each temp In info("IPAddress")
-                        tempIPAddress += temp
+                        tempIPAddress += temp + " "
                     Next
                     ObjAL.Add("IPAddress:  " + tempIPAddress)
                     tempIPAddress = ""
@@ -871,7 +871,7 @@ Public Class MyClsWMIInfo
             uintAddArray("FileSize: ", "FileSize", "Byte")
             uintAddArray("InitialSize: ", "InitialSize", "MB")
             uintAddArray("MaximumSize: ", "MaximumSize", "MB")
-            uintAddArray("FreeSpace: ", "FreeSpace ", "MB")
+            uintAddArray("FreeSpace: ", "FreeSpace", "MB")
             strAddArray("FileType: ", "FileType")
             strAddArray("Writeable: ", "Writeable")
             strAddArray("Readable: ", "Readable")
