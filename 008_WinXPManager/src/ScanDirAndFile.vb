@@ -211,9 +211,9 @@ Module ScanDirAndFile
                                     End If
                                 Else
                                     ' Index 1 is used because GetExtension keeps the leading dot,
-                                    ' so "*.~*" matches "a.~tm". A file with no extension makes
-                                    ' this throw, which ends the filter loop for that file.
-                                    If eachFileExt(1) = "~" Then
+                                    ' so "*.~*" matches "a.~tm". A file with no extension does
+                                    ' not match this entry.
+                                    If eachFileExt.Length > 1 AndAlso eachFileExt(1) = "~" Then
                                         blnCondition = True
                                     End If
                                 End If
@@ -225,9 +225,9 @@ Module ScanDirAndFile
                                         blnCondition = True
                                     End If
                                 Else
-                                    ' The filter part is not lowered, so only a lower-case name in
-                                    ' strFileFilter can match here.
-                                    If Me.TypeFileNameWithoutExtension = eachFileNameWithoutExtension.ToLower Then
+                                    ' The filter part is lowered too, so a name in strFileFilter
+                                    ' matches in any case.
+                                    If Me.TypeFileNameWithoutExtension.ToLower = eachFileNameWithoutExtension Then
                                         blnCondition = True
                                     End If
                                 End If
@@ -237,8 +237,8 @@ Module ScanDirAndFile
                                 End If
                             End If
 
-                            ' There is no Exit For after a match, so a file matching two entries
-                            ' is listed twice.
+                            ' The filter loop ends after a match, so a file matching two entries
+                            ' is listed once.
                             If blnCondition Then
                                 ' These two names are never listed, even when a filter matches
                                 ' them.
@@ -255,6 +255,8 @@ Module ScanDirAndFile
                                     blnAdding = False
                                     Application.DoEvents()
                                 End If
+                                blnCondition = False
+                                Exit For
                             End If
                             ' The flag is cleared for the next entry because it is declared
                             ' outside the filter loop.
@@ -263,7 +265,7 @@ Module ScanDirAndFile
                     Catch
                     End Try
                     ' This check runs whether or not a filter matched, so a .lnk can be listed
-                    ' once per match and again as broken. The zero-byte check below works the same
+                    ' once for a match and again as broken. The zero-byte check below works the same
                     ' way.
                     If ScanInvalidShortcut Then
                         Try
@@ -274,12 +276,12 @@ Module ScanDirAndFile
                                 ' empty target makes the index throw, and the Catch skips the
                                 ' shortcut.
                                 If System.IO.Path.GetFileNameWithoutExtension(objShellShortcut.Path)(0) <> "_" Then
-                                    If IO.File.Exists(objShellShortcut.Path) = False Then
+                                    If IO.File.Exists(objShellShortcut.Path) = False And IO.Directory.Exists(objShellShortcut.Path) = False Then
                                         ' This retries the target on the shortcut's own drive. For
                                         ' "E:\x.lnk" pointing at "C:\Apps\a.exe" it checks
                                         ' "E:\Apps\a.exe". The shortcut is listed only when both
                                         ' paths are missing.
-                                        If IO.File.Exists(EachItem(0) & objShellShortcut.Path.Remove(0, 1)) = False Then
+                                        If IO.File.Exists(EachItem(0) & objShellShortcut.Path.Remove(0, 1)) = False And IO.Directory.Exists(EachItem(0) & objShellShortcut.Path.Remove(0, 1)) = False Then
 
                                             blnAdding = True
 
