@@ -18,25 +18,27 @@ Module Startup
 
         '检测注册表中的Disable Performance Counters项目是否存在，若存在则移除该项目
         Try
-            Dim regc As RegistryKey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Services\PerfProc\Performance", True)
-            regc.DeleteValue("Disable Performance Counters", False)
+            Using regc As RegistryKey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Services\PerfProc\Performance", True)
+                regc.DeleteValue("Disable Performance Counters", False)
+            End Using
 
         Catch
         End Try
 
         Try
             '检测winmgmt服务状态
-            Dim regc As RegistryKey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Services\winmgmt")
-            ' A registry Start value of 4 means the service is disabled; a missing key gives a
-            ' null reference that the Catch below absorbs.
-            If regc.GetValue("Start") = 4 Then
-                ' sc.exe requires the space after "start=".
-                Shell("cmd /c sc.exe config winmgmt start= auto", AppWinStyle.Hide)
-                Shell("cmd /c sc.exe start winmgmt", AppWinStyle.Hide)
+            Using regc As RegistryKey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Services\winmgmt")
+                ' A registry Start value of 4 means the service is disabled; a missing key gives a
+                ' null reference that the Catch below absorbs.
+                If regc.GetValue("Start") = 4 Then
+                    ' sc.exe requires the space after "start=".
+                    Shell("cmd /c sc.exe config winmgmt start= auto", AppWinStyle.Hide)
+                    Shell("cmd /c sc.exe start winmgmt", AppWinStyle.Hide)
 
-                ' Shell returns without waiting, so this pause gives the service time to start.
-                System.Threading.Thread.Sleep(3000)
-            End If
+                    ' Shell returns without waiting, so this pause gives the service time to start.
+                    System.Threading.Thread.Sleep(3000)
+                End If
+            End Using
         Catch ex As Exception
 
             '服务不存在，不处理
