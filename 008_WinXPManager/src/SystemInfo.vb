@@ -158,8 +158,8 @@ Module SystemInfo
                     strAddArray("PrimaryOwnerName: ", "PrimaryOwnerName")
                     strAddArray("CurrentUserName: ", "UserName")
                     strAddArray("NetworkServerModeEnabled: ", "NetworkServerModeEnabled")
-                    strAddArray("Workgroup: ", "Domain")
-                    strAddArray("Domain: ", "Workgroup")
+                    strAddArray("Workgroup: ", "Workgroup")
+                    strAddArray("Domain: ", "Domain")
                     AddNode(ObjTN1, HardName, imageID)
                 Catch
                 End Try
