@@ -58,6 +58,7 @@ Public Class frmClearFile
             ' The match is on the exact type text, including the spelling "Removeable". Any other
             ' drive type is not listed.
             If strDrvName = "Local Disk" Or strDrvName = "Removeable Disk" Then
+                strArrDrv = New String(3) {}
                 Try
                     strArrDrv(0) = drv
                     strArrDrv(1) = strDrvName
@@ -122,6 +123,7 @@ Public Class frmClearFile
                         ' directory.
                         .StartScanFile(System.IO.Path.GetTempPath, Nothing)
                     End If
+                    ScanTempDir = False
                 End If
                 If ScanInvalidFolder Then .StartScanUselessDir(ScanSel.SubItems(0).Text)
                 If ScanEmptyFolder Then .StartScanNullDir(ScanSel.SubItems(0).Text)
@@ -175,7 +177,7 @@ Public Class frmClearFile
 
     Protected Function CalResultShow() As String
         Dim total As Long
-        Dim nums As Short
+        Dim nums As Integer
         Dim size As Double
         For i As Integer = 0 To livScanFile.Items.Count - 1
             Try
