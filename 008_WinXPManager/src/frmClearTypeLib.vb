@@ -27,7 +27,6 @@ Public Class frmClearTypeLib
         ObjMyClsClearTypeLib.getTypeLib(Me.livTypeLib)
         ObjMyClsClearTypeLib.getCLSID(Me.livTypeLib)
         MyClsOther.MyClsListViewSet.EnDisSingleButton(Me.livTypeLib, Me.btnDel)
-        Me.btnDel.Enabled = True
         Me.btnAnalyze.Enabled = True
         Me.Cursor = Cursors.Default
         ' ObjfrmMain must be assigned before Analyze is clicked.
