@@ -30,8 +30,8 @@ Partial Public Class frmIE
         Me.picMyXP3.Image = MyXP
         Me.picLine1.Image = Line
 
-        ' InitIE1 sets AddressCount, which livAutoAddress_Click compares against. DoEvents after
-        ' each step lets the form repaint while the next group of settings is read.
+        ' DoEvents after each step lets the form repaint while the next group of settings is
+        ' read.
         Call InitIE1()      'iE基本信息
         Application.DoEvents()
         Call InitIE2()      'IE选项
@@ -77,9 +77,6 @@ Partial Public Class frmIE
         'auto address
         Try
             Call ObjMyClsIE.GetAutoAddress(Me.livAutoAddress)
-            ' AddressCount is taken once, here; livAutoAddress_Click uses it to tell whether the
-            ' last item is selected.
-            AddressCount = Me.livAutoAddress.Items.Count
         Catch
 
         End Try
@@ -165,6 +162,9 @@ Partial Public Class frmIE
             ' goes in at 3. With nothing selected, SelectedItems(0) throws and the empty Catch
             ' turns that into a no-op.
             intIndex = ListViewName.SelectedItems(0).Index
+            If (DownOrUp = "Down" AndAlso intIndex >= ListViewName.Items.Count - 1) OrElse (DownOrUp = "Up" AndAlso intIndex <= 0) Then
+                Exit Sub
+            End If
             tmpItem = ListViewName.SelectedItems(0).Clone
             Application.DoEvents()
             ListViewName.SelectedItems(0).Remove()
@@ -216,8 +216,8 @@ Partial Public Class frmIE
             Me.BtnDel.Enabled = True
 
             With Me.livAutoAddress.SelectedItems(0)
-                ' AddressCount is the count taken in InitIE1.
-                If .Index = AddressCount - 1 Then
+                ' The current item count tells whether the last item is selected.
+                If .Index = Me.livAutoAddress.Items.Count - 1 Then
                     Me.BtnDown.Enabled = False
                     Me.BtnUp.Enabled = True
                 ElseIf .Index = 0 Then
@@ -508,9 +508,10 @@ Partial Public Class frmIE
     End Sub
 
     Private Sub btnSaveTBBG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveTBBG.Click
-        ' picPath is set only by btnFind_Click; until then it is Nothing, not the path shown at
-        ' load.
-        ObjMyClsIE.BGFilePath = picPath
+        ' picPath is set only by btnFind_Click; until then the background shown at load is kept.
+        If picPath IsNot Nothing Then
+            ObjMyClsIE.BGFilePath = picPath
+        End If
         MessageBox.Show("Settings has taken effect!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 

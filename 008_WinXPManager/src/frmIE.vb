@@ -152,11 +152,6 @@ Partial Public Class frmIE
     ''' </summary>
     Dim picPath As String
     ''' <summary>
-    ''' Short holds -32768 to 32767. With VB's default overflow checking, counting past 32767 throws
-    ''' OverflowException rather than wrapping.
-    ''' </summary>
-    Dim AddressCount As Short
-    ''' <summary>
     ''' Order matters here. InitIE is called only after InitializeComponent, so every control field
     ''' declared on this form already refers to a created control when it runs. Calling it earlier
     ''' would leave those fields Nothing.
