@@ -65,6 +65,9 @@ Public Class frmIME
             ' A,C,B and Up gives B,A,C. Callers must keep BtnUp disabled on the first item and
             ' BtnDown on the last.
             Dim i As Short = ListViewName.SelectedItems(0).Index
+            If (DownOrUp = "Down" AndAlso i >= ListViewName.Items.Count - 1) OrElse (DownOrUp = "Up" AndAlso i <= 0) Then
+                Exit Sub
+            End If
             ' The clone is taken before the Remove so the item inserted back keeps all its
             ' subitems.
             Dim LvItem As System.Windows.Forms.ListViewItem = ListViewName.SelectedItems(0).Clone
