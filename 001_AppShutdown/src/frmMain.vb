@@ -167,7 +167,7 @@ Public Class frmMain
                 ' One tick is about one second, so 1 to 10 minutes means 60 to 600 straight zero
                 ' readings. Matching on equality fires the shutdown only once per idle run.
                 If TotalStopTime = nudTimeSpan.Value * 60 Then
-                    Process.Start("ShutDownCommand.exe", """Power Off""")
+                    Process.Start(IO.Path.Combine(Application.StartupPath, "ShutDownCommand.exe"), """Power Off""")
                     Exit Try
                 End If
             Else

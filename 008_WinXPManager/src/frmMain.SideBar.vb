@@ -83,30 +83,29 @@ Partial Public Class frmMain
             Select Case objButtonItem.Text
                 Case "系统信息"
                     Try
-                        ' No path is given, so the shell resolves the name from the working
-                        ' directory and search path, not from Application.StartupPath as the
-                        ' updater launch does. Each launch has its own Catch so the user sees why
-                        ' a tool failed to start.
-                        System.Diagnostics.Process.Start("SystemInfo.exe")
+                        ' The path is built from Application.StartupPath, as the updater launch
+                        ' does. Each launch has its own Catch so the user sees why a tool failed
+                        ' to start.
+                        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "SystemInfo.exe"))
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try
 
                 Case "进程管理器"
                     Try
-                        System.Diagnostics.Process.Start("ProcessManager.exe")
+                        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "ProcessManager.exe"))
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try
                 Case "优化向导"
                     Try
-                        System.Diagnostics.Process.Start("OptimizationWizard.exe")
+                        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "OptimizationWizard.exe"))
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try
                 Case "一键清理"
                     Try
-                        System.Diagnostics.Process.Start("1-ClickCleaner.exe")
+                        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "1-ClickCleaner.exe"))
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try
@@ -148,37 +147,37 @@ Partial Public Class frmMain
                     BIStatus.Text = "多媒体设置."
                 Case "启动管理"
                     Try
-                        System.Diagnostics.Process.Start("StartupManager.exe")
+                        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "StartupManager.exe"))
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try
                 Case "磁盘分析"
                     Try
-                        System.Diagnostics.Process.Start("DiskAnalyzer.exe")
+                        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "DiskAnalyzer.exe"))
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try
                 Case "清理垃圾文件"
                     Try
-                        System.Diagnostics.Process.Start("JunkFileCleaner.exe")
+                        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "JunkFileCleaner.exe"))
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try
                 Case "查找重复文件"
                     Try
-                        System.Diagnostics.Process.Start("DuplicateFilesFinder.exe")
+                        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "DuplicateFilesFinder.exe"))
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try
                 Case "清理注册表"
                     Try
-                        System.Diagnostics.Process.Start("RegistryCleaner.exe")
+                        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "RegistryCleaner.exe"))
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try
                 Case "整理注册表碎片"
                     Try
-                        System.Diagnostics.Process.Start("RegistryDefrag.exe")
+                        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "RegistryDefrag.exe"))
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try
@@ -193,13 +192,13 @@ Partial Public Class frmMain
                     BIStatus.Text = "删除硬盘上的一些文件,以减少占用的空间."
                 Case "智能卸载"
                     Try
-                        System.Diagnostics.Process.Start("Uninstaller.exe")
+                        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "Uninstaller.exe"))
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try
                 Case "桌面清理"
                     Try
-                        System.Diagnostics.Process.Start("DesktopCleaner.exe")
+                        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "DesktopCleaner.exe"))
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try
@@ -223,14 +222,14 @@ Partial Public Class frmMain
                     BIStatus.Text = "设置在文件、文件夹、驱动器符号等上点击标鼠标右键所显示的菜单."
                 Case "墙纸更换器"
                     Try
-                        System.Diagnostics.Process.Start("WallpaperChanger.exe")
+                        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "WallpaperChanger.exe"))
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try
 
                 Case "运行快捷命令"
                     Try
-                        System.Diagnostics.Process.Start("RunShortcutCreator.exe")
+                        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "RunShortcutCreator.exe"))
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try
@@ -245,7 +244,7 @@ Partial Public Class frmMain
                     BIStatus.Text = "设置系统输入法."
                 Case "系统图标"
                     Try
-                        System.Diagnostics.Process.Start("IconManager.exe")
+                        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "IconManager.exe"))
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try
@@ -323,13 +322,13 @@ Partial Public Class frmMain
                     BIStatus.Text = "备份及设置Outlook Express电子邮件."
                 Case "Windows程序"
                     Try
-                        System.Diagnostics.Process.Start("WinUtilities.exe")
+                        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "WinUtilities.exe"))
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try
                 Case "定时关机及提醒"
                     Try
-                        System.Diagnostics.Process.Start("Shutdown.exe")
+                        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "Shutdown.exe"))
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try
@@ -353,7 +352,7 @@ Partial Public Class frmMain
                     BIStatus.Text = "指定本机其它任何用户的登录时间."
                 Case "文件分割器"
                     Try
-                        System.Diagnostics.Process.Start("FileSplitter.exe")
+                        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "FileSplitter.exe"))
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try

@@ -208,35 +208,35 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' One handler serves all tray tool items, and the sender's identity picks the program to
-    ''' start. Bare file names mean each tool must be found from the current directory or the search
-    ''' path. A failed start is silently ignored.
+    ''' start. Each tool is started from the program's own folder. A failed start is silently
+    ''' ignored.
     ''' </summary>
     Private Sub CMSTray_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MISystemInfo.Click, MIProcess.Click, MI1ClickCleaner.Click, MIRepairCenter.Click, MIServiceManager.Click, MIStartup.Click, MIMemory.Click, MIDiskAnalyzer.Click, MIJunkFileCleaner.Click, MIDuplicateFilesFinder.Click, MIRegCleaner.Click, MIRegDefrag.Click, MIUninstaller.Click, MIDesktopCleaner.Click, MIIcon.Click, MIWallpaper.Click, MIRunShortcutCreator.Click, MIFileSecurity.Click, MIOptimizationWizard.Click, MIPrivacyProtector.Click, MIIEManager.Click, MIWindows.Click, MIShutdown.Click, MIFileSplitter.Click
         Try
-            If sender Is Me.MISystemInfo Then Process.Start("SystemInfo.exe")
-            If sender Is Me.MIProcess Then Process.Start("ProcessManager.exe")
-            If sender Is Me.MI1ClickCleaner Then Process.Start("1-ClickCleaner.exe")
-            If sender Is Me.MIRepairCenter Then Process.Start("RepairCenter.exe")
-            If sender Is Me.MIServiceManager Then Process.Start("ServiceManager.exe")
-            If sender Is Me.MIStartup Then Process.Start("StartupManager.exe")
-            If sender Is Me.MIMemory Then Process.Start("ClearMem.exe")
-            If sender Is Me.MIDiskAnalyzer Then Process.Start("DiskAnalyzer.exe")
-            If sender Is Me.MIJunkFileCleaner Then Process.Start("JunkFileCleaner.exe")
-            If sender Is Me.MIDuplicateFilesFinder Then Process.Start("DuplicateFilesFinder.exe")
-            If sender Is Me.MIRegCleaner Then Process.Start("RegistryCleaner.exe")
-            If sender Is Me.MIRegDefrag Then Process.Start("RegistryDefrag.exe")
-            If sender Is Me.MIUninstaller Then Process.Start("Uninstaller.exe")
-            If sender Is Me.MIDesktopCleaner Then Process.Start("DesktopCleaner.exe")
-            If sender Is Me.MIIcon Then Process.Start("IconManager.exe")
-            If sender Is Me.MIWallpaper Then Process.Start("WallpaperChanger.exe")
-            If sender Is Me.MIRunShortcutCreator Then Process.Start("RunShortcutCreator.exe")
-            If sender Is Me.MIFileSecurity Then Process.Start("FileSecurity.exe")
-            If sender Is Me.MIOptimizationWizard Then Process.Start("OptimizationWizard.exe")
-            If sender Is Me.MIPrivacyProtector Then Process.Start("PrivacyProtector.exe")
-            If sender Is Me.MIIEManager Then Process.Start("IEManager.exe")
-            If sender Is Me.MIWindows Then Process.Start("WinUtilities.exe")
-            If sender Is Me.MIShutdown Then Process.Start("Shutdown.exe")
-            If sender Is Me.MIFileSplitter Then Process.Start("FileSplitter.exe")
+            If sender Is Me.MISystemInfo Then Process.Start(IO.Path.Combine(Application.StartupPath, "SystemInfo.exe"))
+            If sender Is Me.MIProcess Then Process.Start(IO.Path.Combine(Application.StartupPath, "ProcessManager.exe"))
+            If sender Is Me.MI1ClickCleaner Then Process.Start(IO.Path.Combine(Application.StartupPath, "1-ClickCleaner.exe"))
+            If sender Is Me.MIRepairCenter Then Process.Start(IO.Path.Combine(Application.StartupPath, "RepairCenter.exe"))
+            If sender Is Me.MIServiceManager Then Process.Start(IO.Path.Combine(Application.StartupPath, "ServiceManager.exe"))
+            If sender Is Me.MIStartup Then Process.Start(IO.Path.Combine(Application.StartupPath, "StartupManager.exe"))
+            If sender Is Me.MIMemory Then Process.Start(IO.Path.Combine(Application.StartupPath, "ClearMem.exe"))
+            If sender Is Me.MIDiskAnalyzer Then Process.Start(IO.Path.Combine(Application.StartupPath, "DiskAnalyzer.exe"))
+            If sender Is Me.MIJunkFileCleaner Then Process.Start(IO.Path.Combine(Application.StartupPath, "JunkFileCleaner.exe"))
+            If sender Is Me.MIDuplicateFilesFinder Then Process.Start(IO.Path.Combine(Application.StartupPath, "DuplicateFilesFinder.exe"))
+            If sender Is Me.MIRegCleaner Then Process.Start(IO.Path.Combine(Application.StartupPath, "RegistryCleaner.exe"))
+            If sender Is Me.MIRegDefrag Then Process.Start(IO.Path.Combine(Application.StartupPath, "RegistryDefrag.exe"))
+            If sender Is Me.MIUninstaller Then Process.Start(IO.Path.Combine(Application.StartupPath, "Uninstaller.exe"))
+            If sender Is Me.MIDesktopCleaner Then Process.Start(IO.Path.Combine(Application.StartupPath, "DesktopCleaner.exe"))
+            If sender Is Me.MIIcon Then Process.Start(IO.Path.Combine(Application.StartupPath, "IconManager.exe"))
+            If sender Is Me.MIWallpaper Then Process.Start(IO.Path.Combine(Application.StartupPath, "WallpaperChanger.exe"))
+            If sender Is Me.MIRunShortcutCreator Then Process.Start(IO.Path.Combine(Application.StartupPath, "RunShortcutCreator.exe"))
+            If sender Is Me.MIFileSecurity Then Process.Start(IO.Path.Combine(Application.StartupPath, "FileSecurity.exe"))
+            If sender Is Me.MIOptimizationWizard Then Process.Start(IO.Path.Combine(Application.StartupPath, "OptimizationWizard.exe"))
+            If sender Is Me.MIPrivacyProtector Then Process.Start(IO.Path.Combine(Application.StartupPath, "PrivacyProtector.exe"))
+            If sender Is Me.MIIEManager Then Process.Start(IO.Path.Combine(Application.StartupPath, "IEManager.exe"))
+            If sender Is Me.MIWindows Then Process.Start(IO.Path.Combine(Application.StartupPath, "WinUtilities.exe"))
+            If sender Is Me.MIShutdown Then Process.Start(IO.Path.Combine(Application.StartupPath, "Shutdown.exe"))
+            If sender Is Me.MIFileSplitter Then Process.Start(IO.Path.Combine(Application.StartupPath, "FileSplitter.exe"))
         Catch ex As Exception
         End Try
     End Sub

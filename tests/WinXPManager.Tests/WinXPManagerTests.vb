@@ -65,12 +65,13 @@ Public Class SideBarTests
     End Sub
 
     <Fact>
-    Public Sub SideBarItemStartsItsPartByNameFromTheCurrentFolder()
-        ' 一个记录自己被启动的程序,以部件的名字放在当前文件夹
+    Public Sub SideBarItemStartsItsPartFromTheProgramFolderWhateverTheCurrentFolder()
+        ' 一个记录自己被启动的程序,以部件的名字放在程序文件夹;当前文件夹是另一个空文件夹
         Dim host = Environment.GetEnvironmentVariable("PATH").Split(IO.Path.PathSeparator).Select(Function(d) IO.Path.Combine(d, "HostProgram.exe")).First(AddressOf IO.File.Exists)
         Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString)
         IO.Directory.CreateDirectory(dir)
-        IO.File.Copy(host, IO.Path.Combine(dir, "ProcessManager.exe"))
+        Dim part = IO.Path.Combine(Application.StartupPath, "ProcessManager.exe")
+        IO.File.Copy(host, part, True)
         Dim log = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "host-programs.log")
         Dim before = If(IO.File.Exists(log), IO.File.ReadAllLines(log).Length, 0)
         Dim f As New frmMain
@@ -79,7 +80,9 @@ Public Class SideBarTests
         Dim old = Environment.CurrentDirectory
         Environment.CurrentDirectory = dir
         Try
-            GetType(frmMain).GetMethod("SideBar1_ItemClick", flags).Invoke(f, New Object() {f.BIProcessManager, EventArgs.Empty})
+            Using New MsgAnswer("OK")
+                GetType(frmMain).GetMethod("SideBar1_ItemClick", flags).Invoke(f, New Object() {f.BIProcessManager, EventArgs.Empty})
+            End Using
         Finally
             Environment.CurrentDirectory = old
         End Try
@@ -87,7 +90,8 @@ Public Class SideBarTests
         While (Not IO.File.Exists(log) OrElse IO.File.ReadAllLines(log).Length = before) AndAlso Date.Now < deadline
             Threading.Thread.Sleep(200)
         End While
-        Assert.Equal(before + 1, IO.File.ReadAllLines(log).Length)
+        IO.File.Delete(part)
+        Assert.Equal(before + 1, If(IO.File.Exists(log), IO.File.ReadAllLines(log).Length, 0))
         f.Dispose()
     End Sub
 End Class
