@@ -364,7 +364,7 @@ Partial Public Class frmMain
         '
         'SideBar1
         '
-        Me.SideBar1.AccessibleRole = System.Windows.Forms.AccessibleRole.ProgressBar
+        Me.SideBar1.AccessibleRole = System.Windows.Forms.AccessibleRole.ToolBar
         Me.SideBar1.Appearance = DevComponents.DotNetBar.eSideBarAppearance.Flat
         Me.SideBar1.BackColor = System.Drawing.SystemColors.Window
         Me.SideBar1.BorderStyle = DevComponents.DotNetBar.eBorderType.None
@@ -408,7 +408,7 @@ Partial Public Class frmMain
         Me.SideBarPanelItem1.HeaderHotStyle.Font = New System.Drawing.Font("SimSun", 11.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Pixel, CType(134, Byte))
         Me.SideBarPanelItem1.HeaderHotStyle.ForeColor.Color = System.Drawing.SystemColors.ControlText
         Me.SideBarPanelItem1.HeaderHotStyle.GradientAngle = 90
-        Me.SideBarPanelItem1.HeaderMouseDownStyle.Font = New System.Drawing.Font("SimSun", 11.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Inch, CType(134, Byte))
+        Me.SideBarPanelItem1.HeaderMouseDownStyle.Font = New System.Drawing.Font("SimSun", 11.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Pixel, CType(134, Byte))
         Me.SideBarPanelItem1.HeaderSideHotStyle.BackColor1.Color = System.Drawing.Color.FromArgb(135, 173, 228)
         Me.SideBarPanelItem1.HeaderSideHotStyle.BackColor2.Color = System.Drawing.Color.FromArgb(227, 239, 255)
         Me.SideBarPanelItem1.HeaderSideHotStyle.Font = New System.Drawing.Font("SimSun", 11.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Pixel, CType(134, Byte))
