@@ -128,7 +128,7 @@ Public Class frmMouseRight
 
         Try
             ' This needs a selected row in the source list. Without one, SelectedItems(0) throws
-            ' and the Catch below ends the move silently.
+            ' and the Catch below ends the move with an error message.
             Dim StrName As String = FromListViewName.SelectedItems(0).Text
             Dim StrEngName As String = FromListViewName.SelectedItems(0).SubItems(1).Text
             Dim StrKeyPath As String = FromListViewName.SelectedItems(0).SubItems(2).Text
@@ -160,7 +160,8 @@ Public Class frmMouseRight
             ' The Restore buttons bring it back.
             INIDelete.INIDelete(Application.StartupPath & "\Config.ini", "AddedMR" & SubKeyName, StrName)
             FromListViewName.SelectedItems(0).Remove()
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -338,8 +339,10 @@ Public Class frmMouseRight
 
         ' This passes "Folder" as the subkey, so the INI section touched is "AddedMRFolder", the
         ' section InitFolderMR reads.
+        Dim CountBefore As Integer = livAddedFolderItem.Items.Count
         FromLivAddShellToLiv(livAddedFolderItem, livMRFolder, "Folder")
         Application.DoEvents()
+        If livAddedFolderItem.Items.Count = CountBefore Then Exit Sub
         MessageBox.Show("Settings has taken effect!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
         BtnFolderAdd.Enabled = False
     End Sub
@@ -449,8 +452,10 @@ Public Class frmMouseRight
 
     Private Sub BtnDriveAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDriveAdd.Click
 
+        Dim CountBefore As Integer = livAddedDriveItem.Items.Count
         FromLivAddShellToLiv(livAddedDriveItem, livMRDrive, "Drive")
         Application.DoEvents()
+        If livAddedDriveItem.Items.Count = CountBefore Then Exit Sub
         MessageBox.Show("Settings has taken effect!", "Finish", MessageBoxButtons.OK, MessageBoxIcon.Information)
         BtnDriveAdd.Enabled = False
 
