@@ -108,7 +108,7 @@ Public Class frmOE
                 ' paths with spaces intact.
                 Process.Start("regedit", "/e " & strCmdStr & " " & strCmdRoot)
             ElseIf blnRestore Then
-                Process.Start("regedit", "/s " & strCmdStr)
+                Process.Start("regedit", "/s " & strCmdStr).WaitForExit()
             End If
             Return True
         Catch
@@ -124,7 +124,7 @@ Public Class frmOE
             If blnBackup Then
                 Process.Start("regedit", "/e " & strCmdStr & " " & strCmdRoot)
             ElseIf blnRestore Then
-                Process.Start("regedit", "/s " & strCmdStr)
+                Process.Start("regedit", "/s " & strCmdStr).WaitForExit()
             End If
             Return True
         Catch
@@ -193,6 +193,7 @@ Public Class frmOE
         If chkBackupAccounts.Checked Then
             If Not BackupRestoreAccounts(True, False) Then
                 Me.Cursor = Cursors.Default
+                MainStatus(False, "", "备份帐户信息失败！")
                 MessageBox.Show("备份帐户信息失败！", "错误", _
                  MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Cursor = Cursors.Default
@@ -209,6 +210,7 @@ Public Class frmOE
                 objCopyFl = New MyClsOther.MyClsCopyMoveEntireDir(ObjMyClsOE.OEStoreRoot, backupPath & "emails", False)
                 objCopyFl.CopyAllFile()
             Catch
+                MainStatus(False, "", "备份邮件失败！")
                 MessageBox.Show("备份邮件失败！", "错误", _
                  MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Cursor = Cursors.Default
@@ -226,6 +228,7 @@ Public Class frmOE
                 ' copy.
                 File.Copy(addrbookPath, backupPath & "addressBook\" & addrbookFile, True)
             Catch
+                MainStatus(False, "", "备份地址簿失败！")
                 MessageBox.Show("备份地址簿失败！", "错误", _
                  MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Cursor = Cursors.Default
@@ -276,6 +279,10 @@ Public Class frmOE
                 Exit Sub
             End If
         End With
+        If Not File.Exists(backupPath & "regInfo\Identities.reg") Then
+            MessageBox.Show("未能恢复个人ID信息！", "失败", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         MainStatus(True, "正在恢复OE数据,请稍等...", "")
         Application.DoEvents()
         Me.Cursor = Cursors.WaitCursor
@@ -305,7 +312,7 @@ Public Class frmOE
         '恢复邮件
         Try
             ' Blocks the UI thread for 5 seconds before GetDefaultUserID. The regedit imports
-            ' above are started without waiting for them to finish.
+            ' above have already been waited on until they finished.
             Thread.Sleep(5000)
             Dim defaultUser As String = ObjMyClsOE.GetDefaultUserID()
             Dim appDataPath As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
