@@ -46,6 +46,8 @@ Partial Public Class frmOEM
                 picFileName = OFDOEM.FileName
             Catch
 
+            Finally
+                If fs IsNot Nothing Then fs.Close()
             End Try
 
         End If
@@ -59,6 +61,7 @@ Partial Public Class frmOEM
     Private Sub btnRecOEM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRecOEM.Click
         ObjMyClsOEM.RestoreOEM()
         picOEM.Image = Nothing
+        picFileName = Nothing
         txtManufacturer.Text = ""
         txtModel.Text = ""
         txtSupportInfo.Text = ""
@@ -79,6 +82,8 @@ Partial Public Class frmOEM
             fs.Close()
         Catch
 
+        Finally
+            If fs IsNot Nothing Then fs.Close()
         End Try
         txtManufacturer.Text = ObjMyClsOEM.getManufacturer
         txtModel.Text = ObjMyClsOEM.getModel
