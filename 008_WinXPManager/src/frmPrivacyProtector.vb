@@ -16,8 +16,8 @@ Public Class frmPrivacyProtector
     '---------------------------------------------------------------------------------------------------------
     Dim eachTreeNode As TreeNode
     ''' <summary>
-    ''' These fields are shared loop variables across several methods. A handler that loops over
-    ''' them must not run inside another such loop, or the outer loop's position is overwritten.
+    ''' These fields are shared loop variables across several methods. The cleaning loop, which
+    ''' lets other handlers run while it works, has its own.
     ''' </summary>
     Dim eachSubNode As TreeNode
     Dim objPD As ProgressDialog
@@ -96,6 +96,8 @@ Public Class frmPrivacyProtector
         Dim DoneNum As Byte
         Dim Num As Byte
         Dim ObjMyClsPP As MyClsPrivacyProtector
+        Dim eachTreeNode As TreeNode
+        Dim eachSubNode As TreeNode
 
         ' Children count only under a checked parent. A checked child under an unchecked parent is
         ' never cleaned.
