@@ -25,7 +25,7 @@ Public Class frmShutdown
 
     Private Sub NUDDay_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUDDay.TextChanged
         MCShutdown.SelectionStart = Date.Today
-        MCShutdown.SelectionEnd = Date.Today.AddDays(NUDDay.Text)
+        MCShutdown.SelectionEnd = Date.Today.AddDays(Val(NUDDay.Text))
         CalTime()
     End Sub
 
@@ -36,10 +36,10 @@ Public Class frmShutdown
     Private Sub CalTime()
         ' The delay counts from the moment an input changes, e.g. 0 days 1 h 30 min gives now plus
         ' 1:30:00.
-        ShutdownTime = Date.Now.AddDays(NUDDay.Text)
-        ShutdownTime = ShutdownTime.AddHours(NUDHour.Text)
-        ShutdownTime = ShutdownTime.AddMinutes(NUDMinute.Text)
-        ShutdownTime = ShutdownTime.AddSeconds(NUDSecond.Text)
+        ShutdownTime = Date.Now.AddDays(Val(NUDDay.Text))
+        ShutdownTime = ShutdownTime.AddHours(Val(NUDHour.Text))
+        ShutdownTime = ShutdownTime.AddMinutes(Val(NUDMinute.Text))
+        ShutdownTime = ShutdownTime.AddSeconds(Val(NUDSecond.Text))
         lblSDTime.Text = "Shutdown Time: " & ShutdownTime
     End Sub
 
@@ -184,9 +184,9 @@ Public Class frmShutdown
         ' Recomputed here because setting NUDDay.Text raises TextChanged only when the text
         ' actually changes.
         ShutdownTime = Date.Now.AddDays(DayDiff)
-        ShutdownTime = ShutdownTime.AddHours(NUDHour.Text)
-        ShutdownTime = ShutdownTime.AddMinutes(NUDMinute.Text)
-        ShutdownTime = ShutdownTime.AddSeconds(NUDSecond.Text)
+        ShutdownTime = ShutdownTime.AddHours(Val(NUDHour.Text))
+        ShutdownTime = ShutdownTime.AddMinutes(Val(NUDMinute.Text))
+        ShutdownTime = ShutdownTime.AddSeconds(Val(NUDSecond.Text))
         lblSDTime.Text = "Shutdown Time: " & ShutdownTime
     End Sub
 End Class
