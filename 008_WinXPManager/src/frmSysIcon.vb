@@ -114,6 +114,7 @@ Friend Class frmSysIcon
                 Dim TmpSetting As RegistryKey = Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\DriveIcons\" & Me.livLogicalDrvIcon.Items(X).Text.Chars(0) & "\DefaultIcon")
                 Application.DoEvents()
                 TmpSetting.SetValue("", Me.changeResult(X))
+                TmpSetting.Close()
             End If
         Next
 
@@ -123,7 +124,7 @@ Friend Class frmSysIcon
             ' This removes the overrides for every drive, including ones not set here. A missing
             ' key is ignored.
             Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\DriveIcons")
-        Catch
+        Catch ex As ArgumentException
         End Try
     End Sub
     Private Sub chkShellIconSize_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkShellIconSize.CheckedChanged
