@@ -319,12 +319,14 @@ Partial Public Class frmSysSpeed
         If GBBootItem.Enabled = True Then
             ' The read-only attribute is cleared first, then checked again. If the file is still
             ' read-only, the error message is shown instead of writing.
+            Dim bootAttr As IO.FileAttributes = System.IO.File.GetAttributes("c:\boot.ini")
             If InStr(System.IO.File.GetAttributes("c:\boot.ini").ToString.ToLower, "readonly") > 0 Then System.IO.File.SetAttributes("c:\boot.ini", IO.FileAttributes.Normal)
             If InStr(System.IO.File.GetAttributes("c:\boot.ini").ToString.ToLower, "readonly") = 0 Then
                 MyClsAccessINI.INIWrite("c:\boot.ini", "boot loader", "timeout", txtWaitTime.Text) '等待时间
-                ' A checked item is required. CheckedItems(0) throws if none is checked.
-                Dim sDO As String = livBootItem.CheckedItems.Item(0).SubItems(2).Text '默认启动系统
-                MyClsAccessINI.INIWrite("c:\boot.ini", "boot loader", "default", sDO) '默认启动系统
+                ' The default is written only when an item is checked.
+                Dim sDO As String = ""
+                If livBootItem.CheckedItems.Count > 0 Then sDO = livBootItem.CheckedItems.Item(0).SubItems(2).Text '默认启动系统
+                If sDO <> "" Then MyClsAccessINI.INIWrite("c:\boot.ini", "boot loader", "default", sDO) '默认启动系统
                 ' The whole section is deleted and rewritten from the list, so deleted or renamed
                 ' entries disappear and the list order becomes the file order.
                 MyClsAccessINI.INIDelete("c:\boot.ini", "operating systems") '删除
@@ -336,9 +338,9 @@ Partial Public Class frmSysSpeed
                 Next i
                 Application.DoEvents()
                 Try
-                    ' The read-only attribute is put back after writing. A failure here is
-                    ' ignored.
-                    System.IO.File.SetAttributes("c:\boot.ini", IO.FileAttributes.ReadOnly)
+                    ' The original attributes are put back after writing, with read-only set. A
+                    ' failure here is ignored.
+                    System.IO.File.SetAttributes("c:\boot.ini", bootAttr Or IO.FileAttributes.ReadOnly)
                 Catch ex As Exception
                 End Try
             Else
@@ -365,7 +367,13 @@ Partial Public Class frmSysSpeed
         Dim rst As Windows.Forms.DialogResult = MessageBox.Show("真的要恢复系统默认的设置吗?", "提示", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If rst = Windows.Forms.DialogResult.No Then Exit Sub
 
+        Dim bootAttr As IO.FileAttributes = IO.FileAttributes.Normal
+        If System.IO.File.Exists("c:\boot.ini") Then
+            bootAttr = System.IO.File.GetAttributes("c:\boot.ini")
+            System.IO.File.SetAttributes("c:\boot.ini", bootAttr And Not IO.FileAttributes.ReadOnly)
+        End If
         MyClsAccessINI.INIWrite("c:\boot.ini", "boot loader", "timeout", 30) '等待时间
+        If System.IO.File.Exists("c:\boot.ini") Then System.IO.File.SetAttributes("c:\boot.ini", bootAttr)
         Dim c As Control
         ' Only checkboxes placed directly on Panel3 are cleared.
         For Each c In Me.Panel3.Controls
