@@ -73,6 +73,7 @@ Public Class frmTheme
         Try
             Diagnostics.Process.Start(txtAppPath.Text)
         Catch
+            MessageBox.Show("Failure in starting the application!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Stop)
 
         End Try
     End Sub
