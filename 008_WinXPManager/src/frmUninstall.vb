@@ -48,7 +48,7 @@ Public Class frmUninstall
             MessageBox.Show("This program could not be uninstalled, you can log off it!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
-        Me.BtnDelProgram.Enabled = True
+        Me.BtnDelProgram.Enabled = False
     End Sub
 
     Private Sub BtnDelKey_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelKey.Click
@@ -102,6 +102,7 @@ Public Class frmUninstall
                 System.Diagnostics.Process.Start("rundll32.exe", "shell32.dll,Control_RunDLL appwiz.cpl,,2")
             End If
         Catch
+            MessageBox.Show("The components settings could not be applied!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
