@@ -39,8 +39,8 @@ Module publicVarFun
                     Case 0
                         Return "Windows 95"
                     Case 10
-                        Select Case OS.Version.Revision.ToString
-                            Case "2222A"
+                        Select Case OS.Version.Build
+                            Case 2222
                                 Return "Windows 98 Second Edition"
                             Case Else
                                 Return "Windows 98"
