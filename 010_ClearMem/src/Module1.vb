@@ -38,9 +38,9 @@ Module Module1
         Dim lCurrentBar As Integer
 
         'Draws the actual meter part
+        Dim oRed As Pen = New Pen(ColorTranslator.FromOle(&HC000), 2)
+        Dim oGreen As Pen = New Pen(ColorTranslator.FromOle(&H4000), 2)
         For lCurrentBar = 0 To 10
-            Dim oRed As Pen = New Pen(ColorTranslator.FromOle(&HC000), 2)
-            Dim oGreen As Pen = New Pen(ColorTranslator.FromOle(&H4000), 2)
             ' Bars sit 3 pixels apart, from y=5 down to y=35, each 50 pixels wide.
             Dim oStartPoint As New Point(SPACE, SPACE + (lCurrentBar * 3))
             Dim oEndPoint As New Point(BAR_WIDTH + SPACE, SPACE + (lCurrentBar * 3) + 1)
@@ -57,7 +57,10 @@ Module Module1
             Else
                 oGraph.DrawLine(oGreen, oStartPoint, oEndPoint)
             End If
+            oGraph.Dispose()
         Next
+        oRed.Dispose()
+        oGreen.Dispose()
     End Sub
 
     Public Sub SetProcessWorkingSetSize()
