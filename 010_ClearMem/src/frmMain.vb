@@ -65,18 +65,24 @@ Partial Friend Class frmMain
         ' The button stays disabled until the helper exits, because the DoEvents loop below would
         ' otherwise let a second click start another helper.
         btnStart.Enabled = False
-        If chkAutoClearCB.Checked = True Then Clipboard.SetDataObject("")
+        Try
+            If chkAutoClearCB.Checked = True Then Clipboard.SetDataObject("")
 
-        ' The helper gets total physical memory in bytes, which GetData stores and Load runs
-        ' first.
-        Dim proFM As Process = Diagnostics.Process.Start("FreeMem.exe", CStr(intTotalPhyMemByte))
-        While proFM.HasExited = False
-            Application.DoEvents()
-        End While
+            ' The helper gets total physical memory in bytes, which GetData stores and Load runs
+            ' first.
+            Using proFM As Process = Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "FreeMem.exe"), CStr(intTotalPhyMemByte))
+                While proFM.HasExited = False
+                    Application.DoEvents()
+                End While
+            End Using
 
-        Call SetProcessWorkingSetSize()
-        btnStart.Enabled = True
-        Me.Cursor = Cursors.Default
+            Call SetProcessWorkingSetSize()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        Finally
+            btnStart.Enabled = True
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
     Private Sub GetData()
