@@ -149,11 +149,12 @@ Module Module1
         Const SPIF_SENDWININICHANGE As Short = &H2
 
         Function SetWallpaper(ByVal uri As Uri, ByVal style As Style) As Boolean
+            Dim img As System.Drawing.Image = Nothing
+            Dim strm As System.IO.Stream = Nothing
+            Dim key As Microsoft.Win32.RegistryKey = Nothing
+            Dim client As System.Net.WebClient = Nothing
             Try
-                Dim img As System.Drawing.Image
-                Dim strm As System.IO.Stream
-                Dim key As Microsoft.Win32.RegistryKey
-                Dim client As New System.Net.WebClient
+                client = New System.Net.WebClient
 
                 strm = client.OpenRead(uri.ToString)
                 img = Drawing.Bitmap.FromStream(strm)
@@ -184,6 +185,11 @@ Module Module1
                 Return True
             Catch
                 Return False
+            Finally
+                If key IsNot Nothing Then key.Close()
+                If img IsNot Nothing Then img.Dispose()
+                If strm IsNot Nothing Then strm.Dispose()
+                If client IsNot Nothing Then client.Dispose()
             End Try
         End Function
 
