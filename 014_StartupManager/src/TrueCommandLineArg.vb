@@ -118,14 +118,20 @@ Public Class TrueCommandLineArg
 
 		Dim Mykey As Microsoft.Win32.RegistryKey
 		Mykey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\App Paths")
-		For Each inputString As String In Mykey.GetSubKeyNames
-			Try
-				' The name must match exactly. The entry's Path value is returned, or "" when
-				' absent, and errors on one entry are skipped.
-				If filePath = inputString Then Return CType(Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\App Paths\" & inputString).GetValue("Path", ""), String)
-			Catch ex As Exception
-			End Try
-		Next
+		Using Mykey
+			For Each inputString As String In Mykey.GetSubKeyNames
+				Try
+					' The name matches in any letter case. The entry's default value (the program's full
+					' path) is returned, or "" when absent, and errors on one entry are skipped.
+					If String.Equals(filePath, inputString, StringComparison.OrdinalIgnoreCase) Then
+						Using subKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\App Paths\" & inputString)
+							Return CType(subKey.GetValue("", ""), String)
+						End Using
+					End If
+				Catch ex As Exception
+				End Try
+			Next
+		End Using
 		Return ""
 
 	End Function
