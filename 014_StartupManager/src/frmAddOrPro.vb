@@ -86,7 +86,9 @@ Public Class frmAddOrPro
             End If
 
             ' An edit removes the old entry and then adds a new one. Delete failures are ignored.
+            Dim blnChecked As Boolean = True
             If Me.Text = "Properties" Then
+                blnChecked = objFrmMain.livStartup.SelectedItems(0).Checked
                 Try
                     ' The row stays selected, so the entry is re-added on its own side; GetAutoRun reloads the list.
                     ObjMyClsAutoRun.DelSelItem(objFrmMain.livStartup.SelectedItems(0))
@@ -95,9 +97,8 @@ Public Class frmAddOrPro
             End If
 
             Try
-                ' If no item is selected, this lookup throws and the entry is added with True
-                ' instead.
-                ObjMyClsAutoRun.AddAutoItem(ObjMyClsAutoRun.CreateSection(cboSection.Text, objFrmMain.livStartup.SelectedItems(0).Checked), txtName.Text, txtTarget.Text)
+                ' New entries are added enabled; an edited entry keeps its previous checked state.
+                ObjMyClsAutoRun.AddAutoItem(ObjMyClsAutoRun.CreateSection(cboSection.Text, blnChecked), txtName.Text, txtTarget.Text)
             Catch ex As Exception
                 ObjMyClsAutoRun.AddAutoItem(ObjMyClsAutoRun.CreateSection(cboSection.Text, True), txtName.Text, txtTarget.Text)
             End Try
@@ -107,8 +108,8 @@ Public Class frmAddOrPro
             Me.Close()
 
         Catch ex As Exception
-            ' Only empty fields are reported. Any other failure leaves the dialog open with no
-            ' message.
+            ' Empty fields are reported by name. Any other failure is shown with its message and
+            ' leaves the dialog open.
             If txtName.Text = "" Then
                 MessageBox.Show("Please insert a application name.", "Application name missing", MessageBoxButtons.OK, MessageBoxIcon.Stop)
                 Exit Sub
@@ -121,6 +122,7 @@ Public Class frmAddOrPro
                 MessageBox.Show("Please insert a section.", "Section missing", MessageBoxButtons.OK, MessageBoxIcon.Stop)
                 Exit Sub
             End If
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

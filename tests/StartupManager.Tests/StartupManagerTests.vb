@@ -97,6 +97,8 @@ Public Class StartupManagerTests
     Public Sub AddWritesANewEntryAndDeleteRemovesIt()
         Dim arrEntry() As String = NewEntry()
         Dim frm As StartupManager.frmMain = ShowLoaded()
+        ' A disabled row is selected; the new entry is still added enabled.
+        RowOf(frm, arrEntry(0)).Checked = False
         RowOf(frm, arrEntry(0)).Selected = True
         strAddName = arrEntry(0) & "Second"
         strAddTarget = arrEntry(1)
@@ -112,8 +114,8 @@ Public Class StartupManagerTests
         tmrAnswer.Stop()
         Assert.Null(ValueOf(strRun, strAddName))
         Assert.Null(RowOf(frm, strAddName))
-        Assert.Equal(arrEntry(1), ValueOf(strRun, arrEntry(0)))
+        Assert.Equal(arrEntry(1), ValueOf(strRun & "-", arrEntry(0)))
         frm.Dispose()
-        Registry.CurrentUser.OpenSubKey(strRun, True).DeleteValue(arrEntry(0))
+        Registry.CurrentUser.OpenSubKey(strRun & "-", True).DeleteValue(arrEntry(0))
     End Sub
 End Class
