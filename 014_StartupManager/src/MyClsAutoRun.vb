@@ -64,9 +64,7 @@ Public Class MyClsAutoRun
                     keyPath = "Software\Microsoft\Windows\CurrentVersion\Policies\Explorer\Run"
                     Return Registry.CurrentUser.CreateSubKey(keyPath)
                 Case "Startup folder\All Users"
-                    ' Swaps the current user name in the Startup path for "All Users". Every
-                    ' occurrence of the name in the path is replaced.
-                    Return StartMenuFolder(Environment.SpecialFolder.Startup).Replace(Environment.UserName, "All Users")
+                    Return StartMenuFolder(Environment.SpecialFolder.CommonStartup)
                 Case "Startup folder\Current User"
                     Return StartMenuFolder(Environment.SpecialFolder.Startup)
                 Case Else
@@ -106,8 +104,8 @@ Public Class MyClsAutoRun
                 Case "Startup folder\All Users"
                     ' Disabled shortcuts are kept under Start Menu\Programs\DisableStartup rather
                     ' than in a second Startup folder.
-                    KeyPath2 = StartMenuFolder(Environment.SpecialFolder.StartMenu) & "\Programs\DisableStartup"
-                    Return KeyPath2.Replace(Environment.UserName, "All Users")
+                    KeyPath2 = StartMenuFolder(Environment.SpecialFolder.CommonStartMenu) & "\Programs\DisableStartup"
+                    Return KeyPath2
                 Case "Startup folder\Current User"
                     Return StartMenuFolder(Environment.SpecialFolder.StartMenu) & "\Programs\DisableStartup"
                 Case Else
@@ -124,7 +122,7 @@ Public Class MyClsAutoRun
     Private Function StartMenuFolder(ByVal folder As Environment.SpecialFolder) As String
         Dim strPath As String = Environment.GetFolderPath(folder)
         If strPath = "" Then
-            strPath = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Microsoft\Windows\Start Menu" & If(folder = Environment.SpecialFolder.Startup, "\Programs\Startup", "")
+            strPath = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Microsoft\Windows\Start Menu" & If(folder = Environment.SpecialFolder.Startup OrElse folder = Environment.SpecialFolder.CommonStartup, "\Programs\Startup", "")
             Directory.CreateDirectory(strPath)
         End If
         Return strPath

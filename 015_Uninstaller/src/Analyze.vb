@@ -56,17 +56,20 @@ Public Class Analyze
     '搜索文件和文件夹（按软件名）
     Public Sub SearchFilesAndDirectorys()
         Try
-            If System.IO.Directory.Exists(ItemInstallLocation) = True Then GetAllDirFilesRecurse(ItemInstallLocation)
+            Try
+                If System.IO.Directory.Exists(ItemInstallLocation) = True Then GetAllDirFilesRecurse(ItemInstallLocation)
+            Catch ex As Exception
+            End Try
             '扫描当前用户开始菜单
             Dim tmpCurrentStartMenuDirPath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.StartMenu)
-            Dim tmpAllUsersStartMenuPath As String = tmpCurrentStartMenuDirPath.Replace(System.Environment.UserName, "All Users")
+            Dim tmpAllUsersStartMenuPath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonStartMenu)
             ScanSMCurrentDirectory(tmpCurrentStartMenuDirPath)   '扫描当前用户开始菜单
             ScanSMCurrentDirectory(tmpAllUsersStartMenuPath)     '扫描所有用户开始菜单
             '扫描当前用户桌面、快速启动栏
             Dim tmpDesktopPath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop)      '获取当前用户桌面路径
-            Dim tmpAllUsersDesktopPath As String = tmpDesktopPath.Replace(System.Environment.UserName, "All Users")         '获取所有用户桌面路径
+            Dim tmpAllUsersDesktopPath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonDesktopDirectory)         '获取所有用户桌面路径
             Dim tmpQuickLaunchPath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Microsoft\Internet Explorer\Quick Launch"  '获取快速启动栏路径
-            Dim tmpAllUsersQuickLaunchPath As String = tmpQuickLaunchPath.Replace(System.Environment.UserName, "All Users")     '获取所有用户快速启动栏路径
+            Dim tmpAllUsersQuickLaunchPath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\Microsoft\Internet Explorer\Quick Launch"     '获取所有用户快速启动栏路径
             ScanDesktopAndQL(tmpDesktopPath)
             ScanDesktopAndQL(tmpAllUsersDesktopPath)
             ScanDesktopAndQL(tmpQuickLaunchPath)
@@ -76,7 +79,7 @@ Public Class Analyze
                 Try
                     Dim tmpInstallerPath(2) As String
                     tmpInstallerPath(0) = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Microsoft\Installer"
-                    tmpInstallerPath(1) = tmpInstallerPath(0).Replace(System.Environment.UserName, "All Users")
+                    tmpInstallerPath(1) = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\Microsoft\Installer"
                     tmpInstallerPath(2) = System.Environment.ExpandEnvironmentVariables("%WinDir%") & "\Installer"
                     Dim i As Byte
                     For i = 0 To tmpInstallerPath.Length - 1
@@ -157,8 +160,8 @@ Public Class Analyze
     '遍历文件和文件夹
     Private Sub GetAllDirFilesRecurse(ByVal CurrentDir As String)
         ' Only the direct entries of CurrentDir are listed, and a subfolder appears as one entry.
-        ' There is no Try here. For the install location, an error stops the whole search. For an
-        ' Installer folder, it only skips that folder.
+        ' There is no Try here. For the install location or an Installer folder, an error only
+        ' skips that folder.
         objFrmAnalyze.DotNetBarManager1.Bars("statusBar1").Items("LIStatus").Text = CompactPath(CurrentDir, g, txtStatusWidth)
         System.Windows.Forms.Application.DoEvents()
         Dim DirectoryName As New System.IO.DirectoryInfo(CurrentDir)
@@ -262,7 +265,6 @@ Public Class Analyze
                                     SearchSubKey = CurrentSubKey & "\" & CurSubKeyName
                                 End If
                                 Try
-                                    MainKey.OpenSubKey(SearchSubKey)
                                     ScanRegistry(MainKey, SearchSubKey, IsOnlyGetSubKey)
                                 Catch ex As Exception
 
@@ -276,6 +278,7 @@ Public Class Analyze
             Catch ex As Exception
 
             End Try
+            If RegKey IsNot Nothing AndAlso RegKey IsNot MainKey Then RegKey.Close()
         Catch ex As Exception
 
         End Try
@@ -307,7 +310,9 @@ Public Class Analyze
                     tmpRegKey = Microsoft.Win32.Registry.LocalMachine
             End Select
             ' A key that is already gone counts as removed.
-            If tmpRegKey.OpenSubKey(tmpSubKeyName) Is Nothing Then Return True
+            Using tmpExistingKey As Microsoft.Win32.RegistryKey = tmpRegKey.OpenSubKey(tmpSubKeyName)
+                If tmpExistingKey Is Nothing Then Return True
+            End Using
             Try
                 tmpRegKey.DeleteSubKeyTree(tmpSubKeyName)
                 Return True
