@@ -70,10 +70,13 @@ Module Module1
                 Application.DoEvents()
                 Try
                     ' The /s switch imports without regedit's confirmation prompt.
-                    Shell("regedit.exe /s " & Chr(34) & fileRegInput & Chr(34), AppWinStyle.NormalFocus, True)
+                    Using p As Process = Process.Start("regedit.exe", "/s " & Chr(34) & fileRegInput & Chr(34))
+                        p.WaitForExit()
+                        If p.ExitCode <> 0 Then Throw New Exception()
+                    End Using
                     MessageBox.Show("已成功还原注册表！", "完成", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     StatusBar("statusBar1").Items("LIStatus").Text = "已成功还原注册表！"
-                    ' True is returned whenever Shell completes without an exception.
+                    ' True is returned only when regedit exits with code 0.
                     Return True
                 Catch
                     MessageBox.Show("未能还原注册表！", "失败", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -92,7 +95,9 @@ Module Module1
             Try
                 ' OpenSubKey gives Nothing when the key is absent, so a first run falls through to
                 ' the empty string.
-                Return CType(Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\" & LORVARA.SoftwareInfo.CompanyName & "\" & LORVARA.SoftwareInfo.ProductName).GetValue("BackupRegistryDirectory", ""), String)
+                Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\" & LORVARA.SoftwareInfo.CompanyName & "\" & LORVARA.SoftwareInfo.ProductName)
+                    Return CType(key.GetValue("BackupRegistryDirectory", ""), String)
+                End Using
             Catch ex As Exception
 
             End Try
@@ -100,7 +105,9 @@ Module Module1
         End Get
         Set(ByVal value As String)
             Try
-                Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\" & LORVARA.SoftwareInfo.CompanyName & "\" & LORVARA.SoftwareInfo.ProductName).SetValue("BackupRegistryDirectory", value)
+                Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\" & LORVARA.SoftwareInfo.CompanyName & "\" & LORVARA.SoftwareInfo.ProductName)
+                    key.SetValue("BackupRegistryDirectory", value)
+                End Using
             Catch ex As Exception
 
             End Try
