@@ -64,9 +64,12 @@ Module Module2
                 StatusBar("statusBar1").Items("LIStatus").Text = "Restoring registry, please wait..."
                 Application.DoEvents()
                 Try
-                    ' /s imports without a confirmation prompt. Only an exception from Shell
-                    ' reaches Catch, since regedit's exit code is not read.
-                    Shell("regedit.exe /s """ & strAccept & """", AppWinStyle.NormalFocus, True)
+                    ' /s imports without a confirmation prompt. A non-zero exit code from
+                    ' regedit is treated as a failure and reaches Catch.
+                    Using p As Process = Process.Start("regedit.exe", "/s """ & strAccept & """")
+                        p.WaitForExit()
+                        If p.ExitCode <> 0 Then Throw New Exception("regedit import failed")
+                    End Using
                     MessageBox.Show("Registry has been successfully restored!", "Finished", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     StatusBar("statusBar1").Items("LIStatus").Text = "Registry has been successfully restored!"
                     RestoreReg = True
