@@ -264,7 +264,7 @@ Module ScanDirAndFile
                                         blnNeedScan = True
                                     End If
                                 Else
-                                    If TypeFileNameWithoutExtension = eachFileNameWithoutExtension.ToLower Then
+                                    If TypeFileNameWithoutExtension.ToLower() = eachFileNameWithoutExtension.ToLower Then
                                         blnNeedScan = True
                                     End If
                                 End If
@@ -275,8 +275,8 @@ Module ScanDirAndFile
                                 End If
                             End If
 
-                            ' The flag is tested and cleared once per pattern, so a file matching
-                            ' two patterns is added twice.
+                            ' The pattern loop ends after a match, so a file matching two patterns
+                            ' is added once.
                             If blnNeedScan = True Then
                                 If (Path.GetFileName(EachItem).ToLower <> "data.bak") And (Path.GetFileName(EachItem).ToLower <> "wpa.bak") Then
                                     'Some sys file I dont scan, DO NOT DELETE THOSE FILE, OR PROTECTING FOLDER WILL BE DELETED TOO AND THE PROCESS WILL BE STOP
@@ -296,6 +296,8 @@ Module ScanDirAndFile
                                     blnAdding = False
                                     Application.DoEvents()
                                 End If
+                                blnNeedScan = False
+                                Exit For
                             End If 'If blnNeedScan = True then
                             blnNeedScan = False
                         Next strEachFileType
@@ -310,15 +312,15 @@ Module ScanDirAndFile
                                 ' Targets whose file name starts with "_" are never reported. An
                                 ' empty target path throws here, and the catch drops the shortcut.
                                 If Path.GetFileNameWithoutExtension(objShellShortcut.Path)(0) <> "_" Then
-                                    ' File.Exists is false for folders, so a shortcut pointing at
-                                    ' an existing folder still counts as broken here.
-                                    If File.Exists(objShellShortcut.Path) = False Then
+                                    ' File.Exists is false for folders, so Directory.Exists is
+                                    ' checked too and a shortcut to an existing folder is kept.
+                                    If File.Exists(objShellShortcut.Path) = False AndAlso Directory.Exists(objShellShortcut.Path) = False Then
                                         ' Retries the target with its first character replaced by
                                         ' the shortcut's own first character, normally the drive
                                         ' letter. A target "D:\app\x.exe" for a shortcut on C: is
                                         ' also tried as "C:\app\x.exe", and the link is reported
                                         ' only if both are missing.
-                                        If File.Exists(EachItem(0) & objShellShortcut.Path.Remove(0, 1)) = False Then
+                                        If File.Exists(EachItem(0) & objShellShortcut.Path.Remove(0, 1)) = False AndAlso Directory.Exists(EachItem(0) & objShellShortcut.Path.Remove(0, 1)) = False Then
                                             blnAdding = True
                                             arrItem(0) = EachItem
                                             arrItem(1) = MyClsGetFileDirInfo.GetFileSize(EachItem)

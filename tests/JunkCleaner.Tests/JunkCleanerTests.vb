@@ -23,6 +23,7 @@ Public Class JunkCleanerTests
     <Fact>
     Public Sub FileScanFindsPatternsEmptyFilesAndBrokenShortcuts()
         MakeFile("a.tmp") : MakeFile("~b.doc") : MakeFile("c.~xx") : MakeFile("keep.txt") : MakeFile("tiny.dat", "x")
+        MakeFile("~f.tmp") : MakeFile("thumbs.db")
         MakeFile("empty.dat", "")
         MakeFile("sub/d.tmp")
         MakeFile("skipped/e.tmp")
@@ -32,9 +33,12 @@ Public Class JunkCleanerTests
         Dim lnkGood As New clsShortcut.ShellShortcut(Path.Combine(strDir, "good.lnk"))
         lnkGood.Path = MakeFile("there.exe")
         lnkGood.Save()
+        Dim lnkFolder As New clsShortcut.ShellShortcut(Path.Combine(strDir, "folder.lnk"))
+        lnkFolder.Path = Path.Combine(strDir, "sub")
+        lnkFolder.Save()
 
-        Dim rows() As String = Scan(Sub(s) s.StartScanFile(strDir, {"*.tmp", "~*.*", "*.~*"}, {Path.Combine(strDir, "skipped")}, True, True))
-        Assert.Equal({"a.tmp|.tmp file", "broken.lnk|Invalid link file", "c.~xx|.~xx file", "empty.dat|0 byte file", "sub" & Path.DirectorySeparatorChar & "d.tmp|.tmp file", "~b.doc|.doc file"}, rows)
+        Dim rows() As String = Scan(Sub(s) s.StartScanFile(strDir, {"*.tmp", "~*.*", "*.~*", "Thumbs.*"}, {Path.Combine(strDir, "skipped")}, True, True))
+        Assert.Equal({"a.tmp|.tmp file", "broken.lnk|Invalid link file", "c.~xx|.~xx file", "empty.dat|0 byte file", "sub" & Path.DirectorySeparatorChar & "d.tmp|.tmp file", "thumbs.db|.db file", "~b.doc|.doc file", "~f.tmp|.tmp file"}, rows)
     End Sub
 
     <Fact>
