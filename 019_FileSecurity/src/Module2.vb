@@ -13,12 +13,12 @@ Module Module2
 	Function CapsLockOpen() As Boolean
 		Dim keyState(255) As Byte
 		GetKeyboardState(keyState(0))
-		' Index 20 is the Caps Lock virtual key; any nonzero state byte counts as on.
-		CapsLockOpen = CBool(keyState(20) <> 0)
+		' Index 20 is the Caps Lock virtual key; the low toggle bit of its state byte means on.
+		CapsLockOpen = CBool((keyState(20) And 1) <> 0)
 	End Function
 
 	Public Sub DrawShadeColor(ByVal controlName As Control, ByVal startColor As Color, ByVal endColor As Color)
-		Dim drawArea As Rectangle = New Rectangle(controlName.Location.X, controlName.Location.Y, controlName.Width, controlName.Height)
+		Dim drawArea As Rectangle = New Rectangle(0, 0, controlName.Width, controlName.Height)
 		Dim fillBitmap As New Bitmap(drawArea.Width, drawArea.Height, Imaging.PixelFormat.Format24bppRgb)
 
 		Dim fillBrush As System.Drawing.Drawing2D.LinearGradientBrush = _
