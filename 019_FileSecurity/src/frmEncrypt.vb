@@ -164,6 +164,9 @@ Public Class frmEncrypt
                     End If
                     ObjLVI.Selected = False
                 Catch
+                    ObjLVI.SubItems(1).Text = "Aborted"
+                    ObjLVI.ImageIndex = 1
+                    ObjLVI.Selected = False
                 End Try
             Next
             EndWork("Encrypt files finished!")
@@ -216,6 +219,9 @@ Public Class frmEncrypt
                     End If
                     ObjLVI.Selected = False
                 Catch
+                    ObjLVI.SubItems(1).Text = "Aborted"
+                    ObjLVI.ImageIndex = 1
+                    ObjLVI.Selected = False
                 End Try
             Next
             EndWork("Decrypt files finished!")
@@ -240,6 +246,8 @@ Public Class frmEncrypt
         If chkAutoClose.Checked = True Then
             End
         Else
+            btnEncryptData.Enabled = True
+            btnDecryptData.Enabled = True
             btnBack.Enabled = True
             pbEncrypt.Visible = False
             sbpDec.Text = strStatus

@@ -49,6 +49,7 @@ Public Class FileSecurityTests
         strAnswer = "abc"
         Dim frmEN As FileSecurity.frmEncrypt = OpenTool(New FileSecurity.frmEncrypt, strFile)
         frmEN.btnEncryptData.PerformClick()
+        Assert.True(frmEN.btnEncryptData.Enabled)
         frmEN.Dispose()
         Assert.False(File.Exists(strFile))
         Assert.StartsWith("!@#", File.ReadAllText(strFile & ".lock"))
