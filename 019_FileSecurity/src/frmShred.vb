@@ -69,8 +69,11 @@ Public Class frmShred
 							arrItem(0) = strCItem
 							arrItem(1) = "Pending"
 							ObjLVI = New ListViewItem(arrItem)
-							ILShred.Images.Add(MyClsIcon.GetDefaultIcon(arrItem(0), MyClsIcon.IconSize.Small, ""))
-							ObjLVI.ImageIndex = ILShred.Images.Count - 1
+							Dim folderIcon As Icon = MyClsIcon.GetDefaultIcon(arrItem(0), MyClsIcon.IconSize.Small, "")
+							If Not folderIcon Is Nothing Then
+								ILShred.Images.Add(folderIcon)
+								ObjLVI.ImageIndex = ILShred.Images.Count - 1
+							End If
 							livSelFile.Items.Add(ObjLVI)
 							Call Application.DoEvents()
 							intLoop = intLoop + 1
