@@ -84,13 +84,13 @@ Public Class LEDClock
         If s.Substring(2, 1) <> ":" Or s.Substring(5, 1) <> ":" Then : Return False : End If
         Dim sUnit As String
         sUnit = s.Substring(0, 2)
-        If Not IsNumeric(sUnit) Then : Return False : End If
+        If Not (sUnit Like "##") Then : Return False : End If
         If CType(sUnit, Integer) > 23 Then : Return False : End If
         sUnit = s.Substring(3, 2)
-        If Not IsNumeric(sUnit) Then : Return False : End If
+        If Not (sUnit Like "##") Then : Return False : End If
         If CType(sUnit, Integer) > 59 Then : Return False : End If
         sUnit = s.Substring(6, 2)
-        If Not IsNumeric(sUnit) Then : Return False : End If
+        If Not (sUnit Like "##") Then : Return False : End If
         If CType(sUnit, Integer) > 59 Then : Return False : End If
 
         Return True
@@ -112,6 +112,7 @@ Public Class LEDClock
         '开始之前,必须先初始化(newObj.time="00:00:00")
         If CanUse = True Then
             IsNull = False
+            Me.Stop()
             CountThread = New Thread(AddressOf MyCountDownThreadProc)
             CountThread.Start()
         End If
@@ -234,7 +235,7 @@ Public Class LEDClock
     End Sub
 
     Protected Overrides Sub OnForeColorChanged(ByVal e As System.EventArgs)
-
+        MyBase.OnForeColorChanged(e)
         Dim c As Control
         For Each c In Controls
             c.ForeColor = Me.ForeColor
