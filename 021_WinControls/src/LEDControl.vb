@@ -290,8 +290,10 @@ Public Class LEDControl
                     ' In Visual Basic, * binds tighter than \, so this is (3 * Height) \ 4. For
                     ' height 32 that is 24, which gives a top edge at y 22.
                     g.DrawRectangle(lbPen, Me.Width \ 2 - 1, 3 * Me.Height \ 4 - 2, 2, 2)
+                    lbPen.Dispose()
                     lbPen = Nothing
             End Select
+            bPen.Dispose()
             bPen = Nothing
         End Sub
 #End Region
