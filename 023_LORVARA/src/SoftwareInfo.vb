@@ -30,7 +30,7 @@ Public Class SoftwareInfo
     Public Shared ReadOnly Property ProductVersion As String
         Get
             Dim currentAssembly As System.Reflection.Assembly = System.Reflection.Assembly.GetExecutingAssembly
-            Return "v" & currentAssembly.GetName.Version.ToString.Substring(0, 5)
+            Return "v" & currentAssembly.GetName.Version.ToString(3)
         End Get
     End Property
     Public Shared ReadOnly Property MyCopyright() As String
