@@ -24,12 +24,7 @@ Module Module2
                 If FileOrDirIsExist(strFile) Then
                     Return strFile
                 Else
-                    Dim temp1 = noPathToFullPath(strFile)
-                    If temp1 <> "" Then
-                        Return temp1
-                    Else
-                        Return ""
-                    End If
+                    Return noPathToFullPath(strFile)
                 End If
 
             Catch ex As Exception
