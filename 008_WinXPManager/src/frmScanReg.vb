@@ -54,7 +54,9 @@ Public Class frmScanReg
 #Region "Sub StartScanReg"
     Private Sub StartScanReg()
         Dim i As Integer
-        With CType(Me.Invoke(New GetCheckedItemsDelegate(AddressOf GetCheckedItems)), ArrayList)
+        Dim arrChecked As ArrayList = Nothing
+        RunOnOwner(Me, Sub() arrChecked = New ArrayList(clbSelectedItem.CheckedItems))
+        With arrChecked
             For i = 0 To .Count - 1
                 Dim objItem As Object = .Item(i)
                 With ObjMyClsScanReg
@@ -101,16 +103,9 @@ Public Class frmScanReg
             ' Runs once, after every checked category has been scanned. The Else branch in
             ' proOther writes a "stopped" status first, and the completed branch then overwrites
             ' it.
-            Me.Invoke(New ProOtherDelegate(AddressOf proOther), False, True)
+            RunOnOwner(Me, Sub() proOther(False, True))
         End With
     End Sub
-
-    Private Delegate Function GetCheckedItemsDelegate() As ArrayList
-    Private Delegate Sub ProOtherDelegate(ByVal blnStart As Boolean, ByVal blnCompleted As Boolean)
-
-    Private Function GetCheckedItems() As ArrayList
-        Return New ArrayList(clbSelectedItem.CheckedItems)
-    End Function
 #End Region
 #Region "Sub BtnStartStop_Click"
     Private Sub BtnStartStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnStartStop.Click
