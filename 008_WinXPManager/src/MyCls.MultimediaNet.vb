@@ -487,14 +487,28 @@ Partial Module MyCls
         ''' Network and sharing settings. The integer properties pass values through with no range
         ''' check.
         ''' </summary>
+        ''' <remarks>
+        ''' MTU is a value of each adapter's key under Interfaces: the first adapter's is read and
+        ''' every adapter's is written.
+        ''' </remarks>
         Public Property MTU() As Integer
             Get
                 MainRK = Registry.LocalMachine
-                Return MyClsREG_DWORD.GetRegValue("SYSTEM\CurrentControlSet\Services\Tcpip\Parameters\Interfaces", "MTU")
+                Try
+                    For Each sAdapter As String In MainRK.OpenSubKey("SYSTEM\CurrentControlSet\Services\Tcpip\Parameters\Interfaces").GetSubKeyNames()
+                        Return MyClsREG_DWORD.GetRegValue("SYSTEM\CurrentControlSet\Services\Tcpip\Parameters\Interfaces\" & sAdapter, "MTU")
+                    Next
+                Catch
+                End Try
             End Get
             Set(ByVal Value As Integer)
                 MainRK = Registry.LocalMachine
-                MyClsREG_DWORD.SetRegValue("SYSTEM\CurrentControlSet\Services\Tcpip\Parameters\Interfaces", "MTU", Value)
+                Try
+                    For Each sAdapter As String In MainRK.OpenSubKey("SYSTEM\CurrentControlSet\Services\Tcpip\Parameters\Interfaces").GetSubKeyNames()
+                        MyClsREG_DWORD.SetRegValue("SYSTEM\CurrentControlSet\Services\Tcpip\Parameters\Interfaces\" & sAdapter, "MTU", Value)
+                    Next
+                Catch
+                End Try
             End Set
         End Property
         Public Property TCPWindowSize() As Integer

@@ -98,60 +98,73 @@ Public Class frmCheckFav
         Dim ILFavIELocal As New ImageList
         Dim objfile As ListViewItem
         Dim TestInfo As String
+        Dim aryItems As New ArrayList
 
-        If chkTimeOut.Checked = True Then
-            ' The designer limits the value to 100–30000 ms. When the box is unchecked, intTimeOut
-            ' keeps whatever value it already holds.
-            MyClsTestNet.intTimeOut = nudTimeOut.Text
-        End If
+        ' The check runs on a thread of its own: what it reads from or changes in the windows is
+        ' handed to their thread, and only the web test runs here.
+        RunOnOwner(Me, Sub()
+                           If chkTimeOut.Checked = True Then
+                               ' The designer limits the value to 100–30000 ms. When the box is
+                               ' unchecked, intTimeOut keeps whatever value it already holds.
+                               MyClsTestNet.intTimeOut = nudTimeOut.Text
+                           End If
+                           aryItems.AddRange(livCheckFav.Items)
+                       End Sub)
 
-        For Each objfile In livCheckFav.Items
+        For Each objfile In aryItems
             ' Rows already marked "OK" are skipped, so a rerun only retests the rows that failed
             ' or were never tested.
             If objfile.SubItems.Item(3).Text <> "OK" Then
-                livCheckFav.Focus()
-                objfile.Selected = True
+                RunOnOwner(Me, Sub()
+                                   livCheckFav.Focus()
+                                   objfile.Selected = True
 
-                objfile.ImageIndex = -1
-                objfile.Checked = False
-                objfile.SubItems.Item(3).Text = "Connection..."
-                objfile.EnsureVisible()
+                                   objfile.ImageIndex = -1
+                                   objfile.Checked = False
+                                   objfile.SubItems.Item(3).Text = "Connection..."
+                                   objfile.EnsureVisible()
+                               End Sub)
                 Application.DoEvents()
 
                 TestInfo = MyClsTestNet.IsWebAccessible(objfile.SubItems.Item(1).Text)
-                If TestInfo = "OK" Then
-                    Try
-                        ' If the host cannot be parsed or resolved, the IP column keeps its old
-                        ' text and the row is still marked "OK".
-                        objfile.SubItems.Item(2).Text = _
-                        HostNameToIP(URLToHostName(objfile.SubItems.Item(1).Text))
-                    Catch
-                    End Try
-                    objfile.SubItems.Item(3).Text = "OK"
-                    objfile.ImageIndex = 1
-                ElseIf TestInfo = "NoHttp" Then
-                    objfile.SubItems.Item(3).Text = "The Url is not http type"
-                    objfile.Checked = False
-                Else
-                    objfile.SubItems.Item(3).Text = TestInfo
-                    ' Failed rows are left checked so that Delete acts on exactly these entries.
-                    objfile.Checked = True
-                    objfile.ImageIndex = 2
-                    BtnDelete.Enabled = True
-                End If
+                RunOnOwner(Me, Sub()
+                                   If TestInfo = "OK" Then
+                                       Try
+                                           ' If the host cannot be parsed or resolved, the IP column
+                                           ' keeps its old text and the row is still marked "OK".
+                                           objfile.SubItems.Item(2).Text = _
+                                           HostNameToIP(URLToHostName(objfile.SubItems.Item(1).Text))
+                                       Catch
+                                       End Try
+                                       objfile.SubItems.Item(3).Text = "OK"
+                                       objfile.ImageIndex = 1
+                                   ElseIf TestInfo = "NoHttp" Then
+                                       objfile.SubItems.Item(3).Text = "The Url is not http type"
+                                       objfile.Checked = False
+                                   Else
+                                       objfile.SubItems.Item(3).Text = TestInfo
+                                       ' Failed rows are left checked so that Delete acts on exactly
+                                       ' these entries.
+                                       objfile.Checked = True
+                                       objfile.ImageIndex = 2
+                                       BtnDelete.Enabled = True
+                                   End If
 
-                ' Only tested rows advance the bar. On a rerun it stops short of the Maximum,
-                ' which was set to the full item count.
-                ObjfrmMain.ProgressBarItem1.Value() += 1
-                objfile.Selected = False
+                                   ' Only tested rows advance the bar. On a rerun it stops short of
+                                   ' the Maximum, which was set to the full item count.
+                                   ObjfrmMain.ProgressBarItem1.Value() += 1
+                                   objfile.Selected = False
+                               End Sub)
                 Application.DoEvents()
             End If
         Next
 
-        btnCheck.Text = "Start Check"
-        ObjfrmMain.ProgressBarItem1.Value() = 0
-        ObjfrmMain.ProgressBarItem1.Visible = False
-        ObjfrmMain.BIStatus.Text = "The URls in Favorites have been checked."
+        RunOnOwner(Me, Sub()
+                           btnCheck.Text = "Start Check"
+                           ObjfrmMain.ProgressBarItem1.Value() = 0
+                           ObjfrmMain.ProgressBarItem1.Visible = False
+                           ObjfrmMain.BIStatus.Text = "The URls in Favorites have been checked."
+                       End Sub)
         Application.DoEvents()
     End Sub
 
@@ -222,12 +235,15 @@ Public Class frmCheckFav
     Private Sub btnIPtoDisk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIPtoDisk.Click
         Try
             ' Opening with append set to False empties the hosts file. The reopen below appends to
-            ' it, so the file ends up holding only the header and the rows written here.
+            ' it, so the file ends up holding only the header and the rows written here. A hosts
+            ' file that cannot be written is reported and left as it is.
             ObjSW = New StreamWriter(HostFilePath, False)
             ObjSW.Write("")
             ObjSW.Flush()
             ObjSW.Close()
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
         ObjSW = New StreamWriter(HostFilePath, True)

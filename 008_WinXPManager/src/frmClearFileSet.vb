@@ -301,6 +301,8 @@ Public Class frmClearFileSet
         Dim i As Short
         Dim strFileType As String
         With ObjMyClsAccessINI
+            ' The section is written anew, so a deleted file type leaves the file too.
+            .INIDelete(Application.StartupPath & "\Config.ini", "FileType")
             For i = 0 To livFileType.Items.Count - 1
                 ' SubItems(1) must exist for every item. Items loaded from the INI or added by
                 ' BtnAddItem_Click always have a second column.

@@ -110,6 +110,49 @@ Public Class SideBarFormsTests
         Assert.True(New MyCls.MyClsNet().HiddenServerName)
         net.fDenyTSConnections = True
         Assert.Equal(0, Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Terminal Server").GetValue("fDenyTSConnections"))
+        ' MTU belongs to each adapter's key under Interfaces.
+        Const Interfaces As String = "SYSTEM\CurrentControlSet\Services\Tcpip\Parameters\Interfaces"
+        Registry.LocalMachine.CreateSubKey(Interfaces & "\{A1}")
+        net.MTU = 1492
+        Assert.Equal(1492, Registry.LocalMachine.OpenSubKey(Interfaces & "\{A1}").GetValue("MTU"))
+        Assert.Null(Registry.LocalMachine.OpenSubKey(Interfaces).GetValue("MTU"))
+        Assert.Equal(1492, New MyCls.MyClsNet().MTU)
+    End Sub
+
+    ' 清理文件的设置: a file type deleted and saved is gone when the settings open again.
+    <Fact>
+    Public Sub ClearFileSettingsLeaveOutADeletedFileType()
+        ' The settings are read beside the program: the shipped file goes there for this test.
+        Dim ini As String = IO.Path.Combine(Application.StartupPath, "Config.ini")
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Config.ini"), ini, True)
+        Try
+            Dim f As New frmClearFileSet
+            f.Show()
+            Dim gone As ListViewItem = f.livFileType.Items(0)
+            gone.Selected = True
+            Handler(f, "BtnDel_Click")
+            Using New MsgAnswer("OK")
+                Handler(f, "BtnSaveToDisk_Click")
+            End Using
+            Dim g As New frmClearFileSet
+            Dim texts = g.livFileType.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList()
+            Assert.DoesNotContain(gone.Text, texts)
+            Assert.Equal(f.livFileType.Items.Count, texts.Count)
+            f.Dispose()
+            g.Dispose()
+        Finally
+            IO.File.Delete(ini)
+        End Try
+    End Sub
+
+    ' 收藏夹检查: a hosts file that cannot be written is reported, not a crash.
+    <Fact>
+    Public Sub CheckFavoritesReportsAHostsFileItCannotWrite()
+        Dim f As New frmCheckFav
+        Using New MsgAnswer("OK")
+            Handler(f, "btnIPtoDisk_Click")
+        End Using
+        f.Dispose()
     End Sub
 
     <Fact>
