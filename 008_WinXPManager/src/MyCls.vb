@@ -140,10 +140,9 @@ Partial Module MyCls
             Set(ByVal Value As String)
                 Try
                     Select Case Value
-                        ' Value is a String, so only text that converts to True takes this branch.
-                        ' "None", "False" or any other text falls to Case Else and removes the
-                        ' overrides.
-                        Case True
+                        ' Only the text "True" takes this branch. "None", "False" or any other
+                        ' text falls to Case Else and removes the overrides.
+                        Case CStr(True)
                             ' The setter opens both instances 0001 and 0002 for writing. If either
                             ' key is missing, the exception stops the rest of the writes and is
                             ' swallowed. Writes already made on the first instance stay.
