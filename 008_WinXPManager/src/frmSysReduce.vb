@@ -283,7 +283,8 @@ Public Class frmSysReduce
     Private Sub btnAddPaper_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddPaper.Click
         Me.OpenWPFD.Filter = "图像文件(*.BMP;*.JPG;*.GIF;*.PNG)|*.BMP;*.JPG;*.JPEG;*.GIF;*.PNG|所有文件(*.*)|*.*"
         Me.OpenWPFD.InitialDirectory = "c:\"
-        Me.OpenWPFD.ShowDialog()
+        ' Cancel adds nothing, even though FileName still holds an earlier choice.
+        If Me.OpenWPFD.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         AddPWFile = Me.OpenWPFD.FileName
         ' An empty FileName means no file was chosen.
         If AddPWFile <> "" Then
@@ -347,8 +348,11 @@ Public Class frmSysReduce
     Private Sub BtnDelSCR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelSCR.Click
         Dim intCurIndex As Short = CShort(Me.livSCR.SelectedItems(0).Index)
         ' The preview is ended before the prompt, because the running .scr file cannot be deleted
-        ' while its process holds it open.
-        Process.GetProcessById(PreviewProcessId).Kill()
+        ' while its process holds it open. A preview that has already ended, or none, is skipped.
+        Try
+            Process.GetProcessById(PreviewProcessId).Kill()
+        Catch
+        End Try
         Dim objDR As DialogResult = MessageBox.Show("您真要删除该屏幕保护文件吗?", "删除", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
         If objDR = Windows.Forms.DialogResult.Yes Then
             Try
@@ -370,14 +374,18 @@ Public Class frmSysReduce
             ObjfrmMain.BIStatus.Text = "所选项目已删除完毕!"
         Else
             ' The user declined, so the preview that was ended above is started again for the same
-            ' item.
-            PreviewProcessId = Shell("""" & Me.livSCR.SelectedItems(0).SubItems(2).Text & """ /p" & Me.lblShowSCR.Handle.ToString, AppWinStyle.MinimizedFocus, False, -1)
+            ' item, as a new selection starts it.
+            Try
+                PreviewProcessId = Shell("""" & Me.livSCR.SelectedItems(0).SubItems(2).Text & """ /p" & Me.lblShowSCR.Handle.ToString, AppWinStyle.MinimizedFocus, False, -1)
+            Catch
+            End Try
         End If
     End Sub
 
     Private Sub btnManageSCR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnManageSCR.Click
         Try
-            Process.Start("rundll32.exe", " desk.cpl InstallScreenSaver c:\win\system\Flying Windows.scr")
+            ' Opens Display Properties on its Screen Saver tab.
+            Process.Start("rundll32.exe", " shell32.dll,Control_RunDLL desk.cpl,,1")
         Catch
         End Try
     End Sub

@@ -79,6 +79,23 @@ Public Class WindowsFolderTests
         Assert.True(IO.File.Exists(IO.Path.Combine(sys, "kbdfr.dll")))
         Assert.Null(Registry.LocalMachine.OpenSubKey(Layouts & "\00000407"))
         Registry.LocalMachine.DeleteSubKeyTree(Layouts & "\0000040c", False)
+        ' No preview runs (a .scr does not start here): No keeps the screen saver, Yes deletes it.
+        f.Show()
+        f.TabControl1.SelectedTab = f.TabPage3
+        Dim logon As ListViewItem = f.livSCR.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "logon.scr")
+        logon.Selected = True
+        Using New MsgAnswer("No")
+            Handler(f, "BtnDelSCR_Click")
+        End Using
+        Assert.True(IO.File.Exists(IO.Path.Combine(sys, "logon.scr")))
+        logon.Selected = True
+        Using New MsgAnswer("Yes")
+            Handler(f, "BtnDelSCR_Click")
+        End Using
+        Assert.False(IO.File.Exists(IO.Path.Combine(sys, "logon.scr")))
+        ' Manage opens Display Properties on the Screen Saver tab.
+        Handler(f, "btnManageSCR_Click")
+        Assert.True(Threading.SpinWait.SpinUntil(Function() OlderSideBarTests.HostLog.Contains("desk.cpl,,1"), 10000))
         f.Dispose()
     End Sub
 
