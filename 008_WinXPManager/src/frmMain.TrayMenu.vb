@@ -93,8 +93,8 @@ Partial Public Class frmMain
 
     Private Sub TSMISettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMISettings.Click
         ' Keeps a single settings child window and brings it forward on later clicks instead of
-        ' opening another.
-        If ObjSoftwareSet Is Nothing Then
+        ' opening another; once that window is closed, the next click opens a new one.
+        If ObjSoftwareSet Is Nothing OrElse ObjSoftwareSet.IsDisposed Then
             ObjSoftwareSet = New frmSoftwareSet
             ObjSoftwareSet.MdiParent = Me
             ObjSoftwareSet.Show()

@@ -64,6 +64,19 @@ Public Class SideBarTests
         f.Dispose()
     End Sub
 
+    ' 托盘菜单的设置:closing the settings window and choosing settings again opens a new one.
+    <Fact>
+    Public Sub SettingsOpenAgainAfterTheirWindowIsClosed()
+        Dim f As New frmMain
+        Dim setting = GetType(frmMain).GetField("ObjSoftwareSet", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        f.TSMISettings.PerformClick()
+        CType(setting.GetValue(f), Form).Close()
+        f.TSMISettings.PerformClick()
+        Dim again As Form = CType(setting.GetValue(f), Form)
+        Assert.False(again.IsDisposed)
+        f.Dispose()
+    End Sub
+
     <Fact>
     Public Sub SideBarItemStartsItsPartFromTheProgramFolderWhateverTheCurrentFolder()
         ' 一个记录自己被启动的程序,以部件的名字放在程序文件夹;当前文件夹是另一个空文件夹
