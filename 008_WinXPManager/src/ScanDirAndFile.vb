@@ -72,8 +72,8 @@ Module ScanDirAndFile
                         arrItem(1) = "Invalid folder"
                         ObjListViewItem = New ListViewItem(arrItem)
 
-                        ListViewName.Items.Add(ObjListViewItem)
-                        ObjListViewItem.EnsureVisible()
+                        RunOnOwner(ListViewName, Sub() ListViewName.Items.Add(ObjListViewItem))
+                        RunOnOwner(ListViewName, AddressOf ObjListViewItem.EnsureVisible)
                         ' DoEvents lets the window repaint and handle input mid-scan, so user
                         ' events can run between two additions.
                         Application.DoEvents()
@@ -88,7 +88,7 @@ Module ScanDirAndFile
                 ' without stopping the walk. An error on the start folder itself reaches the
                 ' caller.
                 Try
-                    ObjfrmMain.BIStatus.Text = "Searching invalid folder: " & EachItem
+                    RunOnOwner(ObjfrmMain, Sub() ObjfrmMain.BIStatus.Text = "Searching invalid folder: " & EachItem)
                     Application.DoEvents()
                     Call ScanUselessChildDir(EachItem)
                 Catch
@@ -106,7 +106,7 @@ Module ScanDirAndFile
                     ' A match on these names, in any case, skips the folder and its whole subtree.
                     If IO.Path.GetFileName(EachItem).ToLower <> "windows" And IO.Path.GetFileName(EachItem).ToLower <> "common files" And IO.Path.GetFileName(EachItem).ToLower <> "microsoft office" Then
                         If MyClsOther.MyClsGetFileInfo.IsHiddenDir(EachItem) = False And MyClsOther.MyClsGetFileInfo.IsSysDir(EachItem) = False Then
-                            ObjfrmMain.BIStatus.Text = "Searching empty folder: " & EachItem
+                            RunOnOwner(ObjfrmMain, Sub() ObjfrmMain.BIStatus.Text = "Searching empty folder: " & EachItem)
                             Application.DoEvents()
                             ' The folder is tested before its children, and subfolders count as
                             ' entries, so a folder holding only empty folders is not listed
@@ -129,8 +129,8 @@ Module ScanDirAndFile
                     arrItem(1) = "空目录"
                     ObjListViewItem = New ListViewItem(arrItem)
 
-                    ListViewName.Items.Add(ObjListViewItem)
-                    ObjListViewItem.EnsureVisible()
+                    RunOnOwner(ListViewName, Sub() ListViewName.Items.Add(ObjListViewItem))
+                    RunOnOwner(ListViewName, AddressOf ObjListViewItem.EnsureVisible)
                     blnAdding = False
                     Application.DoEvents()
                 End If
@@ -185,7 +185,7 @@ Module ScanDirAndFile
                                                                      ByVal ScanInvalidShortcut As Boolean, ByVal Scan0Byte As Boolean)
             Dim blnCondition As Boolean = False
             For Each EachItem In IO.Directory.GetFiles(strCurrentDirName, "*.*")
-                ObjfrmMain.BIStatus.Text = "Searching " & EachItem
+                RunOnOwner(ObjfrmMain, Sub() ObjfrmMain.BIStatus.Text = "Searching " & EachItem)
                 Application.DoEvents()
                 If AllowScan(EachItem) = True Then
                     eachFileNameWithoutExtension = System.IO.Path.GetFileNameWithoutExtension(EachItem).ToLower
@@ -249,8 +249,8 @@ Module ScanDirAndFile
                                     arrItem(1) = MyClsOther.MyClsGetFileInfo.GetFileSize(EachItem)
                                     ObjListViewItem = New ListViewItem(arrItem)
 
-                                    ListViewName.Items.Add(ObjListViewItem)
-                                    ObjListViewItem.EnsureVisible()
+                                    RunOnOwner(ListViewName, Sub() ListViewName.Items.Add(ObjListViewItem))
+                                    RunOnOwner(ListViewName, AddressOf ObjListViewItem.EnsureVisible)
 
                                     blnAdding = False
                                     Application.DoEvents()
@@ -290,8 +290,8 @@ Module ScanDirAndFile
                                             arrItem(1) = MyClsOther.MyClsGetFileInfo.GetFileSize(EachItem)
                                             ObjListViewItem = New ListViewItem(arrItem)
 
-                                            ListViewName.Items.Add(ObjListViewItem)
-                                            ObjListViewItem.EnsureVisible()
+                                            RunOnOwner(ListViewName, Sub() ListViewName.Items.Add(ObjListViewItem))
+                                            RunOnOwner(ListViewName, AddressOf ObjListViewItem.EnsureVisible)
 
                                             blnAdding = False
                                             Application.DoEvents()
@@ -312,8 +312,8 @@ Module ScanDirAndFile
                                 arrItem(1) = "0"
                                 ObjListViewItem = New ListViewItem(arrItem)
 
-                                ListViewName.Items.Add(ObjListViewItem)
-                                ObjListViewItem.EnsureVisible()
+                                RunOnOwner(ListViewName, Sub() ListViewName.Items.Add(ObjListViewItem))
+                                RunOnOwner(ListViewName, AddressOf ObjListViewItem.EnsureVisible)
 
                                 blnAdding = False
                                 Application.DoEvents()
@@ -351,7 +351,7 @@ Module ScanDirAndFile
         ''' <param name="strFileFilter"></param> 
         ''' <remarks></remarks>
         Public Sub StartScanFile(ByVal strScanedDirName As String, ByVal strFileFilter() As String)
-            ObjfrmMain.BIStatus.Text = "Searching " & strScanedDirName
+            RunOnOwner(ObjfrmMain, Sub() ObjfrmMain.BIStatus.Text = "Searching " & strScanedDirName)
             Application.DoEvents()
             Call ScanCurrentDirFile(strScanedDirName, strFileFilter)
             Call ScanChildDir(strScanedDirName, strFileFilter)
@@ -371,7 +371,7 @@ Module ScanDirAndFile
                 ' The flag is reset for each file. True means the file's extension matched a
                 ' filter entry.
                 blnDoubleScan = False
-                ObjfrmMain.BIStatus.Text = "Searching " & EachItem
+                RunOnOwner(ObjfrmMain, Sub() ObjfrmMain.BIStatus.Text = "Searching " & EachItem)
                 Application.DoEvents()
                 Try
                     If strFileFilter IsNot Nothing Then
@@ -390,8 +390,8 @@ Module ScanDirAndFile
                         arrItem(1) = MyClsOther.MyClsGetFileInfo.GetFileSize(EachItem)
                         ObjListViewItem = New ListViewItem(arrItem)
 
-                        ListViewName.Items.Add(ObjListViewItem)
-                        ObjListViewItem.EnsureVisible()
+                        RunOnOwner(ListViewName, Sub() ListViewName.Items.Add(ObjListViewItem))
+                        RunOnOwner(ListViewName, AddressOf ObjListViewItem.EnsureVisible)
                         blnAdding = False
                         Application.DoEvents()
                     End If

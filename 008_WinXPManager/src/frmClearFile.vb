@@ -79,11 +79,22 @@ Public Class frmClearFile
     End Sub
 
     Private Sub StartScan()
-        livScanFile.Items.Clear()
+        RunOnOwner(livScanFile, AddressOf livScanFile.Items.Clear)
         Dim strFilter As String
         Dim ScanInvalidShortcut, Scan0Byte, ScanEmptyFolder, ScanTempDir, ScanInvalidFolder As Boolean
+        ' The scan runs on a thread of its own, so the settings and the checked drives are read on
+        ' the form's thread first.
+        Dim aryOtherItems As New ArrayList, aryFileTypes() As String, aryDrives As New ArrayList
+        Dim blnScanSysFiles, blnScanReadOnlyFiles As Boolean
+        RunOnOwner(Me, Sub()
+                           aryOtherItems.AddRange(ObjfrmSetClearFile.GetAllOtherCheckedItems)
+                           aryFileTypes = ObjfrmSetClearFile.GetAllFileTypeCheckedItems
+                           blnScanSysFiles = ObjfrmSetClearFile.GetAllowScanSysFiles
+                           blnScanReadOnlyFiles = ObjfrmSetClearFile.GetAllowScanOnlyReadFile
+                           aryDrives.AddRange(Me.LivDrv.CheckedItems)
+                       End Sub)
         ' These strings must match the settings form's item texts exactly.
-        For Each strFilter In ObjfrmSetClearFile.GetAllOtherCheckedItems
+        For Each strFilter In aryOtherItems
             Select Case strFilter
                 Case "Search invalid Shortcut"
                     ScanInvalidShortcut = True
@@ -100,24 +111,24 @@ Public Class frmClearFile
 
         With ObjMyClsScanDirAndFile
             .SetListViewName = Me.livScanFile
-            .SetAllowScanSysFile = ObjfrmSetClearFile.GetAllowScanSysFiles
-            .SetAllowScanOnlyReadFile = ObjfrmSetClearFile.GetAllowScanOnlyReadFile
+            .SetAllowScanSysFile = blnScanSysFiles
+            .SetAllowScanOnlyReadFile = blnScanReadOnlyFiles
             Dim ScanFileTypeCount As Byte
             Try
                 ' If GetAllFileTypeCheckedItems returns Nothing, .Length throws and the count
                 ' falls back to 0.
-                ScanFileTypeCount = ObjfrmSetClearFile.GetAllFileTypeCheckedItems.Length
+                ScanFileTypeCount = aryFileTypes.Length
             Catch
                 ScanFileTypeCount = 0
             End Try
             Dim ScanSel As ListViewItem
-            For Each ScanSel In Me.LivDrv.CheckedItems
+            For Each ScanSel In aryDrives
                 ' The drive's file scan runs when any file type is checked or the shortcut or
                 ' zero-length search is on.
-                If ScanFileTypeCount <> 0 Or ScanInvalidShortcut Or Scan0Byte Then .StartScanFile(ScanSel.SubItems(0).Text, ObjfrmSetClearFile.GetAllFileTypeCheckedItems, ScanInvalidShortcut, Scan0Byte)
+                If ScanFileTypeCount <> 0 Or ScanInvalidShortcut Or Scan0Byte Then .StartScanFile(ScanSel.SubItems(0).Text, aryFileTypes, ScanInvalidShortcut, Scan0Byte)
                 If ScanTempDir Then
                     If ScanFileTypeCount <> 0 Then
-                        .StartScanFile(System.IO.Path.GetTempPath, ObjfrmSetClearFile.GetAllFileTypeCheckedItems)
+                        .StartScanFile(System.IO.Path.GetTempPath, aryFileTypes)
                     Else
                         ' With no file types checked, Nothing is passed as the filter for the temp
                         ' directory.
@@ -130,12 +141,14 @@ Public Class frmClearFile
             Next
         End With
 
-        BtnStartStop.Text = "Start Search"
-        BtnChangeSet.Enabled = True
-        ObjfrmMain.BIStatus.Text = "Searching completed! " & CalResultShow()
-        Me.LivDrv.Enabled = True
-        picSearchFile.Visible = False
-        MyClsListViewSet.EnDisButton(livScanFile, BtnSelectAll, BtnUnSelectAll, BtnDel)
+        RunOnOwner(Me, Sub()
+                           BtnStartStop.Text = "Start Search"
+                           BtnChangeSet.Enabled = True
+                           ObjfrmMain.BIStatus.Text = "Searching completed! " & CalResultShow()
+                           Me.LivDrv.Enabled = True
+                           picSearchFile.Visible = False
+                           MyClsListViewSet.EnDisButton(livScanFile, BtnSelectAll, BtnUnSelectAll, BtnDel)
+                       End Sub)
 
         ScanThread.Abort()
     End Sub
