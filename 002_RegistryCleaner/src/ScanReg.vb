@@ -416,11 +416,11 @@ NextVersion:
     End Class
 
     ''' <summary>
-    ''' Runs a change to a window's control. The scan runs on a thread of its own; Windows lets it
-    ''' change the window, under Mono the call is handed to the control's thread.
+    ''' Runs a change to a window's control. The scan runs on a thread of its own, so the call is
+    ''' handed to the control's thread.
     ''' </summary>
     Friend Sub RunOnOwner(ByVal ctl As Control, ByVal job As MethodInvoker)
-        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso ctl.InvokeRequired Then
+        If ctl.InvokeRequired Then
             ctl.Invoke(job)
         Else
             job()

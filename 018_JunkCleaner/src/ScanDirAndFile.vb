@@ -480,14 +480,12 @@ Module ScanDirAndFile
     End Class
 
     ''' <summary>
-    ''' Windows carries out a call on a control in the thread that made the control, and the scan
-    ''' thread rests on that. Mono carries it out in the calling thread, racing the form's thread:
-    ''' a row scrolled into view there waited for ever for its X event, so Stop Scan hung. Under
-    ''' Mono the call is handed to the control's thread; a hand-over is a message there, so the
+    ''' The scan runs on a thread of its own, and a control may be used only from the thread that
+    ''' made it: the call is handed to the control's thread. A hand-over is a message there, so the
     ''' scan pauses a moment after each, letting the form's DoEvents (Stop Scan) come back.
     ''' </summary>
     Friend Sub RunOnOwner(ByVal ctl As Control, ByVal job As MethodInvoker)
-        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso ctl.InvokeRequired Then
+        If ctl.InvokeRequired Then
             ctl.Invoke(job)
             Threading.Thread.Sleep(1)
         Else

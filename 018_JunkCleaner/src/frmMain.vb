@@ -217,9 +217,18 @@ InvalidDrive:
         '*************************************************************************************
         ObjMyClsScanDirAndFile = New MyClsScanDirAndFile(livScanFile, StatusBar1, ilListView)
         Dim strOtherItem As String, blnFileShortcut, blnZeroSizeFile, blnEmptyDir, blnTempFolder, blnInvalidFolder As Boolean
+        ' The scan runs on a thread of its own, so the options and the checked drives are read on
+        ' the form's thread first.
+        Dim aryOtherItems As New ArrayList, aryTypes(), arySkipFolders() As String, aryDrives As New ArrayList
+        RunOnOwner(Me, Sub()
+                           aryOtherItems.AddRange(ObjfrmOptions.GetAllOtherCheckedItems())
+                           aryTypes = ObjfrmOptions.GetTypeCheckedItems()
+                           arySkipFolders = ObjfrmOptions.GetSkipFolderItems()
+                           aryDrives.AddRange(livDrive.CheckedItems)
+                       End Sub)
         ' These strings must match the item text in frmOptions exactly. An item whose text
         ' differs leaves its flag False.
-        For Each strOtherItem In ObjfrmOptions.GetAllOtherCheckedItems()
+        For Each strOtherItem In aryOtherItems
             Select Case strOtherItem
                 Case "Find shortcuts that do not point to valid target"
                     blnFileShortcut = True
@@ -237,7 +246,7 @@ InvalidDrive:
             'count types number
             Try
                 ' A Nothing result makes .Length throw, which is taken as zero chosen types.
-                i = ObjfrmOptions.GetTypeCheckedItems().Length
+                i = aryTypes.Length
             Catch
                 i = 0
             End Try
@@ -248,14 +257,14 @@ InvalidDrive:
                 .StartScanFile(System.IO.Path.GetTempPath, Nothing)
             End If
             Dim drive As ListViewItem
-            For Each drive In livDrive.CheckedItems
+            For Each drive In aryDrives
                 ' The per-drive file scan runs only when at least one file type is checked, or
                 ' the shortcut or zero-size check is on. i is the class field that
                 ' CalResultShow also uses as its loop counter, so it holds the type count only
                 ' until that runs.
-                If Not (i = 0) Or blnFileShortcut = True Or blnZeroSizeFile = True Then .StartScanFile(drive.SubItems(0).Text, ObjfrmOptions.GetTypeCheckedItems(), ObjfrmOptions.GetSkipFolderItems(), blnFileShortcut, blnZeroSizeFile)
-                If blnInvalidFolder = True Then .StartScanUselessDir(drive.SubItems(0).Text, ObjfrmOptions.GetSkipFolderItems())
-                If blnEmptyDir = True Then .StartScanNullDir(drive.SubItems(0).Text, ObjfrmOptions.GetSkipFolderItems())
+                If Not (i = 0) Or blnFileShortcut = True Or blnZeroSizeFile = True Then .StartScanFile(drive.SubItems(0).Text, aryTypes, arySkipFolders, blnFileShortcut, blnZeroSizeFile)
+                If blnInvalidFolder = True Then .StartScanUselessDir(drive.SubItems(0).Text, arySkipFolders)
+                If blnEmptyDir = True Then .StartScanNullDir(drive.SubItems(0).Text, arySkipFolders)
             Next
         End With
         RunOnOwner(Me, Sub() proScanState(False, False, True))
