@@ -180,7 +180,7 @@ Public Class frmDetails
         Dim intTotalModuleSize As Integer
         Dim intLop As Integer
 
-        For intLop = 1 To SelProcess.Modules.Count - 1
+        For intLop = 0 To SelProcess.Modules.Count - 1
             Try
 
 
