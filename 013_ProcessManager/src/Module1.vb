@@ -90,7 +90,7 @@ Module Module1
         End Function
         ' DllImports
         'Extract Icons From File
-        <DllImport("shell32.dll", EntryPoint:="ExtractIconEx", CallingConvention:=CallingConvention.Cdecl)> _
+        <DllImport("shell32.dll", EntryPoint:="ExtractIconEx", CallingConvention:=CallingConvention.StdCall)> _
         Private Function ExtractIconEx(ByVal lpszFile As String, _
         ByVal nIconIndex As Integer, _
         ByVal phiconLarge() As IntPtr, _
@@ -99,12 +99,12 @@ Module Module1
         End Function
 
         'destroys registerd System Resource
-        <DllImport("user32", EntryPoint:="DestroyIcon", CallingConvention:=CallingConvention.Cdecl)> _
+        <DllImport("user32", EntryPoint:="DestroyIcon", CallingConvention:=CallingConvention.StdCall)> _
         Private Function DestroyIcon(ByVal hIcon As IntPtr) As Boolean
         End Function
 
         ' fills ICONINFO structure for a given icon handle
-        <DllImport("user32", EntryPoint:="GetIconInfo", CallingConvention:=CallingConvention.Cdecl)> _
+        <DllImport("user32", EntryPoint:="GetIconInfo", CallingConvention:=CallingConvention.StdCall)> _
         Private Function GetIconInfo(ByVal hIcon As IntPtr, _
         ByRef piconinfo As ICONINFO) As Boolean
         End Function
