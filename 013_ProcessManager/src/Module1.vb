@@ -45,8 +45,9 @@ Module Module1
             Dim dataIn As System.Drawing.Imaging.BitmapData
             dataIn = bmSource.LockBits(rect, System.Drawing.Imaging.ImageLockMode.ReadOnly, bmSource.PixelFormat)
             ' The color bits are read again as 32bpp ARGB with the same stride, so alpha bytes in
-            ' the icon's color bitmap are kept rather than treated as plain RGB.
-            Dim bmOut As New Bitmap(dataIn.Width, dataIn.Height, dataIn.Stride, System.Drawing.Imaging.PixelFormat.Format32bppArgb, dataIn.Scan0)
+            ' the icon's color bitmap are kept rather than treated as plain RGB. They are copied
+            ' into a bitmap of its own before the source is unlocked.
+            Dim bmOut As New Bitmap(New Bitmap(dataIn.Width, dataIn.Height, dataIn.Stride, System.Drawing.Imaging.PixelFormat.Format32bppArgb, dataIn.Scan0))
             bmSource.UnlockBits(dataIn)
             ' A color built from ARGB values names itself in hex without leading zeros, so an
             ' alpha below &H10 gives fewer than 8 characters; fully transparent black gives "0".
