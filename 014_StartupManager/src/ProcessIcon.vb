@@ -12,15 +12,15 @@ Module ProcessIcon
 
 	Public Declare Function ExtractIcon Lib "shell32.dll" Alias "ExtractIconA" (ByVal hInst As IntPtr, ByVal lpszExeFileName As String, ByVal nIconIndex As Integer) As IntPtr
 
-	<DllImport("shell32.dll", EntryPoint:="ExtractIconEx", CallingConvention:=CallingConvention.Cdecl)> _
+	<DllImport("shell32.dll", EntryPoint:="ExtractIconEx", CallingConvention:=CallingConvention.StdCall)> _
 	Private Function ExtractIconEx(ByVal lpszFile As String, ByVal nIconIndex As Integer, ByVal phiconLarge As IntPtr(), ByVal phiconSmall As IntPtr, ByVal nIcons As Integer) As Boolean
 	End Function
 
-	<DllImport("user32", CallingConvention:=CallingConvention.Cdecl)> _
+	<DllImport("user32", CallingConvention:=CallingConvention.StdCall)> _
 	Private Function DestroyIcon(ByVal hIcon As IntPtr) As Boolean
 	End Function
 
-	<DllImport("user32", CallingConvention:=CallingConvention.Cdecl)> _
+	<DllImport("user32", CallingConvention:=CallingConvention.StdCall)> _
 	Private Function GetIconInfo(ByVal hIcon As IntPtr, ByRef piconinfo As ICONINFO) As Boolean
 	End Function
 
