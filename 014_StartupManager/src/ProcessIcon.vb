@@ -75,12 +75,13 @@ Module ProcessIcon
 		End Try
 	End Function
 	''' <summary>
-	''' Reads the same pixel bytes again as 32bpp ARGB, so the alpha channel is kept.
+	''' Reads the same pixel bytes again as 32bpp ARGB, so the alpha channel is kept, and copies
+	''' them into a bitmap of its own before the source is unlocked.
 	''' </summary>
 	Private Function FixAlphaBitmap(ByVal bmSource As Bitmap) As Bitmap
 		Dim rect As New Rectangle(0, 0, bmSource.Width, bmSource.Height)
 		Dim bmData As BitmapData = bmSource.LockBits(rect, System.Drawing.Imaging.ImageLockMode.ReadOnly, bmSource.PixelFormat)
-		Dim bmAlpha As New Bitmap(bmData.Width, bmData.Height, bmData.Stride, Imaging.PixelFormat.Format32bppArgb, bmData.Scan0)
+		Dim bmAlpha As New Bitmap(New Bitmap(bmData.Width, bmData.Height, bmData.Stride, Imaging.PixelFormat.Format32bppArgb, bmData.Scan0))
 		bmSource.UnlockBits(bmData)
 		'Check to see if fucked up
 		If bmAlpha.GetPixel(15, 15).Name.Length < 8 Then Return Nothing
