@@ -3,7 +3,8 @@ Imports Xunit
 Imports WinXP_Manager
 
 ''' <summary>
-''' Answers every message box that opens while it lives (Mono's MessageBoxForm) with the given button.
+''' Answers every message box or file dialog that opens while it lives (Mono's MessageBoxForm,
+''' the DialogForm of its file dialogs) with the given button.
 ''' </summary>
 Friend Class MsgAnswer
     Implements IDisposable
@@ -17,7 +18,7 @@ Friend Class MsgAnswer
 
     Private Sub tmr_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmr.Tick
         For Each frm As Form In Application.OpenForms
-            If frm.GetType.Name.Contains("MessageBox") Then
+            If frm.GetType.Name.Contains("MessageBox") OrElse frm.GetType.Name = "DialogForm" Then
                 Dim btn As Button = Nothing
                 For Each ctl As Control In frm.Controls
                     If TypeOf ctl Is Button AndAlso (btn Is Nothing OrElse ctl.Text.Replace("&", "") = answer) Then btn = ctl

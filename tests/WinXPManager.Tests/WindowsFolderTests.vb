@@ -79,6 +79,13 @@ Public Class WindowsFolderTests
         Assert.True(IO.File.Exists(IO.Path.Combine(sys, "kbdfr.dll")))
         Assert.Null(Registry.LocalMachine.OpenSubKey(Layouts & "\00000407"))
         Registry.LocalMachine.DeleteSubKeyTree(Layouts & "\0000040c", False)
+        ' Cancel in the add dialog adds nothing, though the dialog still holds an earlier choice.
+        Make("pick.bmp")
+        f.OpenWPFD.FileName = IO.Path.Combine(win, "pick.bmp")
+        Using New MsgAnswer("Cancel")
+            Handler(f, "btnAddPaper_Click")
+        End Using
+        Assert.False(IO.File.Exists(IO.Path.Combine(win, "Web", "Wallpaper", "pick.bmp")))
         ' No preview runs (a .scr does not start here): No keeps the screen saver, Yes deletes it.
         f.Show()
         f.TabControl1.SelectedTab = f.TabPage3
