@@ -110,7 +110,7 @@ Partial Public Class frmMain
                         MessageBox.Show(ex.Message)
                     End Try
                 Case "修理中心"
-                    If ObjfrmSysRepair Is Nothing Then
+                    If ObjfrmSysRepair Is Nothing OrElse ObjfrmSysRepair.IsDisposed Then
                         ObjfrmSysRepair = New frmSysRepair
                         ObjfrmSysRepair.MdiParent = Me
                         ObjfrmSysRepair.Show()
@@ -118,9 +118,9 @@ Partial Public Class frmMain
                         ObjfrmSysRepair.Activate()
                     End If
                 Case "系统提速"
-                    ' Single instance per tool window. While the stored reference is set, the
-                    ' existing window is brought forward instead of a second copy being created.
-                    If ObjfrmSysSpeed Is Nothing Then
+                    ' Single instance per tool window. While the stored window is open, it is
+                    ' brought forward instead of a second copy being created.
+                    If ObjfrmSysSpeed Is Nothing OrElse ObjfrmSysSpeed.IsDisposed Then
                         ObjfrmSysSpeed = New frmSysSpeed
                         ObjfrmSysSpeed.MdiParent = Me
                         ObjfrmSysSpeed.Show()
@@ -129,7 +129,7 @@ Partial Public Class frmMain
                     End If
                     BIStatus.Text = "优化系统速度."
                 Case "服务管理器"
-                    If ObjfrmService Is Nothing Then
+                    If ObjfrmService Is Nothing OrElse ObjfrmService.IsDisposed Then
                         ObjfrmService = New frmService
                         ObjfrmService.MdiParent = Me
                         ObjfrmService.Show()
@@ -137,7 +137,7 @@ Partial Public Class frmMain
                         ObjfrmService.Activate()
                     End If
                 Case "多媒体"
-                    If ObjfrmMultimedia Is Nothing Then
+                    If ObjfrmMultimedia Is Nothing OrElse ObjfrmMultimedia.IsDisposed Then
                         ObjfrmMultimedia = New frmMultimedia
                         ObjfrmMultimedia.MdiParent = Me
                         ObjfrmMultimedia.Show()
@@ -182,7 +182,7 @@ Partial Public Class frmMain
                         MessageBox.Show(ex.Message)
                     End Try
                 Case "系统减肥"
-                    If ObjfrmSysReduce Is Nothing Then
+                    If ObjfrmSysReduce Is Nothing OrElse ObjfrmSysReduce.IsDisposed Then
                         ObjfrmSysReduce = New frmSysReduce
                         ObjfrmSysReduce.MdiParent = Me
                         ObjfrmSysReduce.Show()
@@ -203,7 +203,7 @@ Partial Public Class frmMain
                         MessageBox.Show(ex.Message)
                     End Try
                 Case "系统个性"
-                    If ObjfrmSysPerSet Is Nothing Then
+                    If ObjfrmSysPerSet Is Nothing OrElse ObjfrmSysPerSet.IsDisposed Then
                         ObjfrmSysPerSet = New frmSysPerSet
                         ObjfrmSysPerSet.MdiParent = Me
                         ObjfrmSysPerSet.Show()
@@ -212,7 +212,7 @@ Partial Public Class frmMain
                     End If
                     BIStatus.Text = "系统个性设置."
                 Case "鼠标右键"
-                    If ObjfrmContextMenu Is Nothing Then
+                    If ObjfrmContextMenu Is Nothing OrElse ObjfrmContextMenu.IsDisposed Then
                         ObjfrmContextMenu = New frmMouseRight
                         ObjfrmContextMenu.MdiParent = Me
                         ObjfrmContextMenu.Show()
@@ -234,7 +234,7 @@ Partial Public Class frmMain
                         MessageBox.Show(ex.Message)
                     End Try
                 Case "输入法"
-                    If ObjfrmIME Is Nothing Then
+                    If ObjfrmIME Is Nothing OrElse ObjfrmIME.IsDisposed Then
                         ObjfrmIME = New frmIME
                         ObjfrmIME.MdiParent = Me
                         ObjfrmIME.Show()
@@ -249,7 +249,7 @@ Partial Public Class frmMain
                         MessageBox.Show(ex.Message)
                     End Try
                 Case "系统安全"
-                    If ObjfrmSysSecurity Is Nothing Then
+                    If ObjfrmSysSecurity Is Nothing OrElse ObjfrmSysSecurity.IsDisposed Then
                         ObjfrmSysSecurity = New frmSysSecurity
                         ObjfrmSysSecurity.MdiParent = Me
                         ObjfrmSysSecurity.Show()
@@ -258,7 +258,7 @@ Partial Public Class frmMain
                     End If
                     BIStatus.Text = "系统安全设置."
                 Case "驱动器及程序"
-                    If ObjSecDrvFile Is Nothing Then
+                    If ObjSecDrvFile Is Nothing OrElse ObjSecDrvFile.IsDisposed Then
                         ObjSecDrvFile = New frmSecDrvFile
                         ObjSecDrvFile.MdiParent = Me
                         ObjSecDrvFile.Show()
@@ -267,7 +267,7 @@ Partial Public Class frmMain
                     End If
                     BIStatus.Text = "设置驱动器、程序及文件等."
                 Case "文件及文件夹"
-                    If ObjfrmFileFolderSec Is Nothing Then
+                    If ObjfrmFileFolderSec Is Nothing OrElse ObjfrmFileFolderSec.IsDisposed Then
                         ObjfrmFileFolderSec = New frmFileFolderSec
                         ObjfrmFileFolderSec.MdiParent = Me
                         ObjfrmFileFolderSec.Show()
@@ -276,7 +276,7 @@ Partial Public Class frmMain
                     End If
                     BIStatus.Text = "提高文件及文件夹的安全性."
                 Case "隐私保护"
-                    If ObjfrmPrivacyProtector Is Nothing Then
+                    If ObjfrmPrivacyProtector Is Nothing OrElse ObjfrmPrivacyProtector.IsDisposed Then
                         ObjfrmPrivacyProtector = New frmPrivacyProtector
                         ObjfrmPrivacyProtector.MdiParent = Me
                         ObjfrmPrivacyProtector.Show()
@@ -285,7 +285,7 @@ Partial Public Class frmMain
                     End If
                     BIStatus.Text = "清除本机用户的操作记录以保护个人隐私."
                 Case "数据备份"
-                    If ObjfrmBackupData Is Nothing Then
+                    If ObjfrmBackupData Is Nothing OrElse ObjfrmBackupData.IsDisposed Then
                         ObjfrmBackupData = New frmBackupData
                         ObjfrmBackupData.MdiParent = Me
                         ObjfrmBackupData.Show()
@@ -294,7 +294,7 @@ Partial Public Class frmMain
                     End If
                     BIStatus.Text = "备份激活文件及个人数据."
                 Case "网络设置与应用"
-                    If ObjfrmNet Is Nothing Then
+                    If ObjfrmNet Is Nothing OrElse ObjfrmNet.IsDisposed Then
                         ObjfrmNet = New frmNet
                         ObjfrmNet.MdiParent = Me
                         ObjfrmNet.Show()
@@ -303,7 +303,7 @@ Partial Public Class frmMain
                     End If
                     BIStatus.Text = "系统网络优化."
                 Case "IE管理器"
-                    If ObjfrmIE Is Nothing Then
+                    If ObjfrmIE Is Nothing OrElse ObjfrmIE.IsDisposed Then
                         ObjfrmIE = New frmIE
                         ObjfrmIE.MdiParent = Me
                         ObjfrmIE.Show()
@@ -312,7 +312,7 @@ Partial Public Class frmMain
                     End If
                     BIStatus.Text = "设置Internet Explorer浏览器."
                 Case "OE电子邮件"
-                    If ObjfrmOE Is Nothing Then
+                    If ObjfrmOE Is Nothing OrElse ObjfrmOE.IsDisposed Then
                         ObjfrmOE = New frmOE
                         ObjfrmOE.MdiParent = Me
                         ObjfrmOE.Show()
@@ -333,7 +333,7 @@ Partial Public Class frmMain
                         MessageBox.Show(ex.Message)
                     End Try
                 Case "微软产品键"
-                    If ObjfrmProductKey Is Nothing Then
+                    If ObjfrmProductKey Is Nothing OrElse ObjfrmProductKey.IsDisposed Then
                         ObjfrmProductKey = New frmProductKey
                         ObjfrmProductKey.MdiParent = Me
                         ObjfrmProductKey.Show()
@@ -342,7 +342,7 @@ Partial Public Class frmMain
                     End If
                     BIStatus.Text = "帮您找回微软产品的注册码."
                 Case "限制登录时间"
-                    If ObjLogonTime Is Nothing Then
+                    If ObjLogonTime Is Nothing OrElse ObjLogonTime.IsDisposed Then
                         ObjLogonTime = New frmLogonTime
                         ObjLogonTime.MdiParent = Me
                         ObjLogonTime.Show()

@@ -61,6 +61,10 @@ Public Class SideBarTests
         Assert.False(f.BIWelcome.Checked)
         click.Invoke(f, New Object() {f.BIProductKey, EventArgs.Empty})
         Assert.Same(child, t.GetField("ObjfrmProductKey", flags).GetValue(f))
+        ' Once that window is closed, the item opens a new one.
+        CType(child, Form).Close()
+        click.Invoke(f, New Object() {f.BIProductKey, EventArgs.Empty})
+        Assert.False(CType(t.GetField("ObjfrmProductKey", flags).GetValue(f), Form).IsDisposed)
         f.Dispose()
     End Sub
 
