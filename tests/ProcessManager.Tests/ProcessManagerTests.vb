@@ -52,6 +52,16 @@ Public Class ProcessManagerTests
             tmrAnswer.Start()
             frm.menuOpen.PerformClick()
             Assert.True(Threading.SpinWait.SpinUntil(Function() IO.File.Exists(strLog) AndAlso IO.File.ReadAllText(strLog).Contains("explorer " & IO.Path.GetDirectoryName(oSleep.MainModule.FileName) & vbLf), 10000))
+            ' The details' module list holds every module, the program's own first.
+            Dim det As New ProcessManager.frmDetails
+            det.Show()
+            Dim dtEnd As Date = Now.AddSeconds(10)
+            Do While det.cboName.SelectedIndex < 0 AndAlso Now < dtEnd
+                Application.DoEvents()
+            Loop
+            det.TabControl1.SelectedTab = det.tpModules
+            Assert.Equal(oSleep.Modules.Count, det.livModule.Items.Count)
+            det.Dispose()
             frm.menuTerminate.PerformClick()
             tmrAnswer.Stop()
             Assert.True(oSleep.WaitForExit(5000))
